@@ -1,0 +1,4 @@
+Partial Class frmCGDD
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,501 @@
+Imports Microsoft.Office.Interop
+Imports Microsoft.Office.Interop.Word
+Imports Microsoft.Office.Interop.Word.Document
+
+Imports System
+Imports System.Data
+Imports System.Drawing.Printing
+
+Partial Public Class frmHire
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Validates the contract form one field at a time, then, after the user confirms, inserts the
+    ''' contract row, a deposit receivable and, depending on the plan chosen in ComboBox1, rent
+    ''' receivables and settlement rows, and writes a text payment schedule into DescriTextBox. The
+    ''' month count in TextBox11 is kept current by both date pickers' ValueChanged handlers and
+    ''' sets how many periods each plan loops over. Button6_Click uses the same count to preview the
+    ''' schedule and the first payment without saving anything. Every receivable shares one
+    ''' time-based code, and settlement rows extend it with a period suffix. After a save the Hire
+    ''' table is refilled and the submit buttons are hidden, typing a contract number refills
+    ''' HireNR2 for it, and the grid is shaded in alternating colours.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim str6 As String
+        ' Builds the shared receivable code from the current time down to the minute. The parts
+        ' are not zero-padded, so its length varies, and every submit within the same minute
+        ' produces the same code.
+        str6 = "YSBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
+        Dim str7 As String
+        ' The description is captured before any branch below overwrites DescriTextBox with
+        ' schedule text, so the saved rows carry what the user typed.
+        str7 = DescriTextBox.Text
+
+        Dim object5 As Object
+        Dim str3, str4, str5, str8, str9, str10, str11, str12, str13, str14, str15 As String
+        ' The checks run in order and stop at the first failure, so the user sees one message at a
+        ' time. Nothing is saved until every check passes. TextBox11 is never checked here.
+        If TextBox1.Text = "" Then
+            str3 = "客户编号不能为空！"
+            MsgBox(str3, MsgBoxStyle.Exclamation, "提示 ")
+        Else
+            If TextBox2.Text = "" Then
+                str4 = "客户名称不能为空！"
+                MsgBox(str4, MsgBoxStyle.Exclamation, "提示 ")
+            Else
+                If BHTextBox.Text = "" Then
+                    str5 = "合同编号不能为空！"
+                    MsgBox(str5, MsgBoxStyle.Exclamation, "提示 ")
+                Else
+                    If TextBox4.Text = "" Then
+                        str8 = "联系人不能为空！"
+                        MsgBox(str8, MsgBoxStyle.Exclamation, "提示 ")
+                    Else
+                        If TextBox6.Text = "" Then
+                            str9 = "联系人电话不能为空！"
+                            MsgBox(str9, MsgBoxStyle.Exclamation, "提示 ")
+                        Else
+                            If CKComboBox.Text = "" Then
+                                str10 = "计费方式不能为空！"
+                                MsgBox(str10, MsgBoxStyle.Exclamation, "提示 ")
+                            Else
+                                If ComboBox1.Text = "" Then
+                                    str11 = "付款方式不能为空！"
+                                    MsgBox(str11, MsgBoxStyle.Exclamation, "提示 ")
+                                Else
+                                    ' IsNumeric only guards the later CSng conversions of deposit,
+                                    ' rent and this payment. It does not check that the amounts
+                                    ' are positive.
+                                    If Not IsNumeric(TextBox7.Text) Then
+                                        str12 = "押金应为数字！"
+                                        MsgBox(str12, MsgBoxStyle.Exclamation, "提示 ")
+                                    Else
+                                        If Not IsNumeric(TextBox8.Text) Then
+                                            str13 = "租金应为数字！"
+                                            MsgBox(str13, MsgBoxStyle.Exclamation, "提示 ")
+                                        Else
+                                            If Not IsNumeric(TextBox9.Text) Then
+                                                str14 = "本次付款应为数字！"
+                                                MsgBox(str14, MsgBoxStyle.Exclamation, "提示 ")
+                                            Else
+                                                ' Compares the full DateTime values, time of day
+                                                ' included. An equal start and return time passes.
+                                                If DateOnDateTimePicker.Value > DateTimePicker1.Value Then
+                                                    str15 = "租赁时间不能晚于归还时间！"
+                                                    MsgBox(str15, MsgBoxStyle.Exclamation, "提示 ")
+                                                Else
+                                                    ' DefaultButton2 makes No the default, so pressing
+                                                    ' Enter cancels. Only an explicit Yes goes on to
+                                                    ' save.
+                                                    object5 = MsgBox("您是否确定要提交该项记录", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "提示")
+                                                    If object5 = MsgBoxResult.Yes Then
+                                                        Try
+                                                            ' The contract row is inserted first with status
+                                                            ' "在租", the start and return dates, a fixed third
+                                                            ' date, the billing method, the payment plan, the
+                                                            ' deposit and the rent.
+                                                            HireTableAdapter.InsertQuery(BHTextBox.Text, TextBox1.Text, TextBox2.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox3.Text, DateOnDateTimePicker.Value, DateTimePicker1.Value, CDate("2069-1-1"), CKComboBox.Text, str7, "在租", TextBox7.Text, ComboBox1.Text, TextBox8.Text)
+                                                            Dim Data_GetMonth_First_Day As DateTime
+                                                            ' This first-of-month and month-end pair for the
+                                                            ' start date is only written to a settlement row in
+                                                            ' the yearly branch, which recomputes it anyway.
+                                                            Data_GetMonth_First_Day = New DateTime(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
+                                                            Dim MonthLastDay As DateTime
+                                                            MonthLastDay = Data_GetMonth_Last_Day(DateOnDateTimePicker.Value)
+
+                                                            ' The deposit receivable is inserted for every plan.
+                                                            ' Its amount is the deposit text in both amount
+                                                            ' arguments, it is dated on the lease start, typed
+                                                            ' "押金" and left as "待付".
+                                                            YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, TextBox7.Text, TextBox7.Text, JBRComboBox.Text, DateOnDateTimePicker.Value, "押金", 0, "", Today, "待付", "", 1, 1, 0)
+
+                                                            ' The monthly plan only builds schedule text: no
+                                                            ' rent receivable or settlement row is inserted in
+                                                            ' this branch.
+                                                            If ComboBox1.Text = "月付" Then
+                                                                Dim str20 As String
+                                                                str20 = ""
+
+                                                                Dim aaaa, bbbb, cccc As Integer
+                                                                Dim StrStr1 As String
+                                                                Dim DDDD As New DateTime
+
+
+                                                                ' The loop runs months−1 times, starting one month
+                                                                ' after the start date. A 6-month lease lists the 5
+                                                                ' dates at +1 to +5 months, each showing the rent
+                                                                ' from TextBox8. A non-numeric TextBox11 throws here
+                                                                ' and is caught below.
+                                                                bbbb = TextBox11.Text - 1
+                                                                aaaa = 1
+                                                                cccc = -1
+                                                                DDDD = DateOnDateTimePicker.Value
+                                                                For cccc = aaaa To bbbb
+                                                                    StrStr1 = str6 & "-" & cccc
+
+                                                                    Dim Data_GetMonth_First_Day2 As DateTime
+                                                                    Data_GetMonth_First_Day2 = New DateTime(DDDD.AddMonths(cccc).Year, DDDD.AddMonths(cccc).Month, 1)
+                                                                    Dim Data_GetMonth_Last_Day2 As DateTime
+                                                                    Data_GetMonth_Last_Day2 = Data_GetMonth_Last_Day(DDDD.AddMonths(cccc))
+
+                                                                    str20 = str20.ToString & DDDD.AddMonths(cccc) & "需要付款：" & CSng(TextBox8.Text) & "元"
+                                                                Next
+                                                                DescriTextBox.Text = str20
+                                                            End If
+
+                                                            If ComboBox1.Text = "季付" Then
+                                                                ' An up-front rent receivable dated today, with
+                                                                ' TextBox8 as the amount and TextBox8×12 as the
+                                                                ' second amount, is added before the quarterly ones.
+                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
+
+                                                                Dim str20 As String
+                                                                str20 = ""
+
+                                                                Dim aaaa, bbbb, cccc As Integer
+
+                                                                Dim StrStr1 As String
+                                                                Dim DDDD As New DateTime
+
+                                                                ' The month count divided by 4 is rounded to an
+                                                                ' Integer by VB's banker's rounding. 12 months gives
+                                                                ' 3 quarters (+3, +6, +9 months), and 14 months
+                                                                ' gives 3.5, which rounds to 4.
+                                                                bbbb = TextBox11.Text / 4
+                                                                aaaa = 1
+                                                                DDDD = DateOnDateTimePicker.Value
+                                                                For cccc = aaaa To bbbb
+
+                                                                    ' Each settlement row gets the shared code plus "-"
+                                                                    ' and the period number, so rows of one contract
+                                                                    ' stay distinct within one submit.
+                                                                    StrStr1 = str6 & "-" & cccc
+                                                                    Dim Data_GetMonth_First_Day2 As DateTime
+                                                                    ' The period's month boundaries come from the
+                                                                    ' payment date 3×n months after the start. The first
+                                                                    ' day is built directly, and the last is whatever
+                                                                    ' Data_GetMonth_Last_Day returns for that date.
+                                                                    Data_GetMonth_First_Day2 = New DateTime(DDDD.AddMonths(cccc * 3).Year, DDDD.AddMonths(cccc * 3).Month, 1)
+                                                                    Dim Data_GetMonth_Last_Day2 As DateTime
+                                                                    Data_GetMonth_Last_Day2 = Data_GetMonth_Last_Day(DDDD.AddMonths(cccc * 3))
+
+
+                                                                    ' Each schedule line shows the payment date and
+                                                                    ' three times the TextBox8 rent. Lines are appended
+                                                                    ' with no separator between them.
+                                                                    str20 = str20.ToString & DDDD.AddMonths(cccc * 3) & "需要付款：" & CSng(TextBox8.Text) * 3 & "元"
+
+                                                                    ' One receivable per quarter, dated on that
+                                                                    ' quarter's payment date and otherwise identical to
+                                                                    ' the up-front row.
+                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, DDDD.AddMonths(cccc * 3), str7, 0, "", Today, "待付", "", 1, 1, 0)
+
+                                                                    '计算场地租金
+                                                                    JSDTableAdapter.InsertQuery(StrStr1, TextBox2.Text, BHTextBox.Text, Year(DDDD.AddMonths(cccc * 3)), Month(DDDD.AddMonths(cccc * 3)), Data_GetMonth_First_Day2, Data_GetMonth_Last_Day2, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
+
+                                                                Next
+
+                                                                ' The generated schedule replaces the description
+                                                                ' box. The saved rows already hold the earlier text
+                                                                ' from str7.
+                                                                DescriTextBox.Text = str20
+
+
+                                                            End If
+
+                                                            If ComboBox1.Text = "半年付" Then
+
+                                                                ' As with quarterly, an up-front receivable dated
+                                                                ' today comes first. This branch inserts receivables
+                                                                ' only, with no settlement rows.
+                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
+
+
+                                                                Data_GetMonth_First_Day = New DateTime(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
+                                                                MonthLastDay = Data_GetMonth_Last_Day(DateOnDateTimePicker.Value)
+
+                                                                Dim str20 As String
+                                                                str20 = ""
+
+                                                                Dim aaaa, bbbb, cccc As Integer
+                                                                Dim StrStr1 As String
+                                                                Dim DDDD As New DateTime
+
+                                                                ' Computed as months/6−1 and then rounded. 12 months
+                                                                ' gives one extra payment at +6 months, and 15
+                                                                ' months gives 1.5, which rounds to 2 payments at +6
+                                                                ' and +12.
+                                                                bbbb = TextBox11.Text / 6 - 1
+                                                                aaaa = 1
+                                                                DDDD = DateOnDateTimePicker.Value
+                                                                For cccc = aaaa To bbbb
+                                                                    StrStr1 = str6 & "-" & cccc
+                                                                    Dim Data_GetMonth_First_Day2 As DateTime
+                                                                    Data_GetMonth_First_Day2 = New DateTime(DDDD.AddMonths(cccc * 6).Year, DDDD.AddMonths(cccc * 6).Month, 1)
+                                                                    Dim Data_GetMonth_Last_Day2 As DateTime
+                                                                    Data_GetMonth_Last_Day2 = Data_GetMonth_Last_Day(DDDD.AddMonths(cccc * 6))
+                                                                    ' Each schedule line shows six times the TextBox8
+                                                                    ' rent.
+                                                                    str20 = str20.ToString & DDDD.AddMonths(cccc * 6) & "需要付款：" & CSng(TextBox8.Text) * 6 & "元"
+
+                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, DDDD.AddMonths(cccc * 6), str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                Next
+                                                                DescriTextBox.Text = str20
+                                                            End If
+
+                                                            If ComboBox1.Text = "年付" Then
+
+                                                                ' The yearly branch also starts with a receivable
+                                                                ' dated today, followed by a "-0" settlement row for
+                                                                ' the start month.
+                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
+
+                                                                Data_GetMonth_First_Day = New DateTime(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
+                                                                MonthLastDay = Data_GetMonth_Last_Day(DateOnDateTimePicker.Value)
+                                                                ' Suffix "-0" keeps the start-month settlement row
+                                                                ' apart from the loop rows, which are numbered from
+                                                                ' 1.
+                                                                JSDTableAdapter.InsertQuery(str6 & "-0", TextBox2.Text, BHTextBox.Text, Year(DateOnDateTimePicker.Value), Month(DateOnDateTimePicker.Value), Data_GetMonth_First_Day, MonthLastDay, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
+
+                                                                Dim str20 As String
+                                                                str20 = ""
+
+                                                                Dim cccc As Integer
+                                                                ' Computed as months/12−1 and rounded. 24 months
+                                                                ' gives 1 extra year, 36 gives 2, and 12 gives 0, so
+                                                                ' the loop body never runs and only the up-front
+                                                                ' rows exist.
+                                                                cccc = TextBox11.Text / 12 - 1
+
+                                                                Dim aaaa As Integer
+                                                                aaaa = 1
+                                                                Dim eeee As Integer
+                                                                Dim DDDD As New DateTime
+                                                                DDDD = DateOnDateTimePicker.Value
+                                                                For eeee = aaaa To cccc
+                                                                    Dim StrStr1 As String
+                                                                    StrStr1 = str6 & "-" & eeee
+
+                                                                    ' Schedule lines step by whole years from the start
+                                                                    ' date and show twelve times the TextBox8 rent.
+                                                                    str20 = str20.ToString & DDDD.AddYears(eeee) & "需要付款：" & CSng(TextBox8.Text) * 12 & "元"
+
+
+                                                                    ' Receivables for later years are dated eeee years
+                                                                    ' after the start.
+                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, DDDD.AddYears(eeee), str7, 0, "", Today, "待付", "", 1, 1, 0)
+
+                                                                    ' The settlement row's period is taken from the date
+                                                                    ' eeee months after the start, not eeee years, so
+                                                                    ' year 1's row covers the month right after the
+                                                                    ' start month.
+                                                                    Data_GetMonth_First_Day = New DateTime(DDDD.AddMonths(eeee).Year, DDDD.AddMonths(eeee).Month, 1)
+                                                                    MonthLastDay = Data_GetMonth_Last_Day(DDDD.AddMonths(eeee))
+
+                                                                    JSDTableAdapter.InsertQuery(StrStr1, TextBox2.Text, BHTextBox.Text, Year(DDDD.AddMonths(eeee)), Month(DDDD.AddMonths(eeee)), Data_GetMonth_First_Day, MonthLastDay, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
+                                                                Next
+                                                                DescriTextBox.Text = str20
+
+
+                                                            End If
+
+                                                        Catch ex As DBConcurrencyException
+                                                            ' Any failure in the inserts or conversions above is
+                                                            ' reported here, and the method carries on to the
+                                                            ' lines after the Try. Rows already inserted before
+                                                            ' the failure stay in place.
+                                                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                                                        Catch ex As Exception
+                                                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                                                        End Try
+
+                                                        Dim str2 As String
+                                                        str2 = "信息添加成功！"
+                                                        MsgBox(str2, MsgBoxStyle.Exclamation, "提示 ")
+
+                                                        ' Refills the Hire table so the bound grid shows the
+                                                        ' new contract, then closes the adapter's connection
+                                                        ' explicitly.
+                                                        HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
+                                                        HireTableAdapter.Connection.Close()
+                                                        ' Hiding the submit button prevents a second save of
+                                                        ' the same contract from this form instance. Button2
+                                                        ' is hidden along with it.
+                                                        Button1.Visible = False
+                                                        Button2.Visible = False
+
+
+
+                                                    Else
+                                                    End If
+                                                End If
+                                            End If
+                                        End If
+                                    End If
+                                End If
+                            End If
+                        End If
+
+                    End If
+                End If
+            End If
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Previews the plan without touching the database. TextBox12 gets a day-based total, TextBox9
+    ''' a first payment including the deposit, and DescriTextBox a schedule built from the same loop
+    ''' counts as Button1_Click.
+    ''' </summary>
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Dim XZ As Single
+        ' Whole calendar days between start and return, which can be negative if the return date
+        ' is earlier. The day total is rent×days, for example 10 days at 50 gives 500.
+        XZ = DateDiff("d", DateOnDateTimePicker.Value, DateTimePicker1.Value)
+
+        ' Set for every plan before any branch. The "短租" branch below recomputes the same value.
+        TextBox12.Text = CSng(TextBox8.Text) * XZ
+
+        If ComboBox1.Text = "短租" Then
+            TextBox12.Text = CSng(TextBox8.Text) * XZ
+            ' For "短租" the payment shown is the full day-based rent plus the deposit.
+            TextBox9.Text = CSng(TextBox8.Text) * XZ + CSng(TextBox7.Text)
+        End If
+
+        If ComboBox1.Text = "月付" Then
+            ' Here TextBox8 is taken as a daily rate times 30 days. A rent of 100 with a 500
+            ' deposit shows 3500 as the first payment.
+            TextBox9.Text = CSng(TextBox8.Text) * 30 + CSng(TextBox7.Text)
+            Dim str20 As String
+            str20 = ""
+
+            Dim aaaa, bbbb, cccc As Integer
+            Dim DDDD As New DateTime
+
+            ' Same count as the saving code: months−1 schedule lines from one month after the
+            ' start. An empty or non-numeric TextBox11 makes this conversion throw, and nothing
+            ' catches it in this handler.
+            bbbb = TextBox11.Text - 1
+            aaaa = 1
+            DDDD = DateOnDateTimePicker.Value
+            For cccc = aaaa To bbbb
+                str20 = str20.ToString & DDDD.AddMonths(cccc) & "需要付款：" & CSng(TextBox8.Text) * 30 & "元"
+            Next
+            DescriTextBox.Text = str20
+        End If
+
+        If ComboBox1.Text = "季付" Then
+            ' Three 30-day months of rent plus the deposit, for example 100×90+500=9500.
+            TextBox9.Text = CSng(TextBox8.Text) * 30 * 3 + CSng(TextBox7.Text)
+            Dim str20 As String
+            str20 = ""
+
+            Dim aaaa, bbbb, cccc As Integer
+            Dim DDDD As New DateTime
+
+            ' Divided by 4 and rounded exactly as when saving, so the preview and the saved
+            ' quarterly receivables list the same dates.
+            bbbb = TextBox11.Text / 4
+            aaaa = 1
+            DDDD = DateOnDateTimePicker.Value
+            For cccc = aaaa To bbbb
+                str20 = str20.ToString & DDDD.AddMonths(cccc * 3) & "需要付款：" & CSng(TextBox8.Text) * 30 * 3 & "元"
+            Next
+            DescriTextBox.Text = str20
+        End If
+
+
+        If ComboBox1.Text = "半年付" Then
+            TextBox9.Text = CSng(TextBox8.Text) * 30 * 6 + CSng(TextBox7.Text)
+
+            Dim str20 As String
+            str20 = ""
+
+            Dim aaaa, bbbb, cccc As Integer
+            Dim DDDD As New DateTime
+
+            ' months/6−1, rounded. 12 months previews one extra half-year at +6 months, each line
+            ' showing 180 days of rent.
+            bbbb = TextBox11.Text / 6 - 1
+            aaaa = 1
+            DDDD = DateOnDateTimePicker.Value
+            For cccc = aaaa To bbbb
+                str20 = str20.ToString & DDDD.AddMonths(cccc * 6) & "需要付款：" & CSng(TextBox8.Text) * 30 * 6 & "元"
+            Next
+            DescriTextBox.Text = str20
+        End If
+
+        If ComboBox1.Text = "年付" Then
+            ' A year is counted as 360 days, 30×12, of rent plus the deposit.
+            TextBox9.Text = CSng(TextBox8.Text) * 30 * 12 + CSng(TextBox7.Text)
+            Dim str20 As String
+            str20 = ""
+
+            Dim cccc As Integer
+            ' months/12−1, rounded. A 12-month lease previews no further years, so the schedule
+            ' text ends up empty.
+            cccc = TextBox11.Text / 12 - 1
+
+            Dim aaaa As Integer
+            aaaa = 1
+            Dim eeee As Integer
+            Dim DDDD As New DateTime
+            DDDD = DateOnDateTimePicker.Value
+            For eeee = aaaa To cccc
+                str20 = str20.ToString & DDDD.AddYears(eeee) & "需要付款：" & CSng(TextBox8.Text) * 30 * 12 & "元"
+            Next
+            DescriTextBox.Text = str20
+        End If
+
+    End Sub
+
+    Private Sub DateOnDateTimePicker_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateOnDateTimePicker.ValueChanged
+
+        ' DateDiff with "m" counts month boundaries crossed, not full months, so the last day of
+        ' one month to the first of the next gives 1. The result drives every plan's loop count.
+        TextBox11.Text = DateDiff("m", DateOnDateTimePicker.Value, DateTimePicker1.Value)
+
+    End Sub
+
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
+
+        ' The same recalculation runs when the return date changes, so TextBox11 follows whichever
+        ' picker moved last.
+        TextBox11.Text = DateDiff("m", DateOnDateTimePicker.Value, DateTimePicker1.Value)
+
+    End Sub
+
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        ' Opens frmHireNR modally through its default instance. This form waits until that dialog
+        ' closes.
+        frmHireNR.ShowDialog()
+
+    End Sub
+    Private Sub BHTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BHTextBox.TextChanged
+        ' The HireNR2 table is refilled for the typed contract number on every keystroke, so a
+        ' partly typed number filters with that partial text.
+        Me.HireNR2TableAdapter.Fill(Me.DrabeDexDataSet2.HireNR2, BHTextBox.Text)
+        Me.HireNR2TableAdapter.Connection.Close()
+
+    End Sub
+    Private Sub RKDDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles RKDDataGridView.CellContentClick
+
+    End Sub
+
+    Private Sub RKDDataGridView_CellFormatting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKDDataGridView.CellFormatting
+
+        ' Rows are shaded by whether the row index is even or odd, giving alternating bands that
+        ' follow row position rather than data.
+        If e.RowIndex Mod 2 = 0 Then
+            e.CellStyle.BackColor = Color.AntiqueWhite
+
+        Else
+            e.CellStyle.BackColor = Color.PowderBlue
+        End If
+    End Sub
+
+    Private Sub RKDNRDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles RKDNRDataGridView.CellContentClick
+
+    End Sub
+End Class
