@@ -1,0 +1,90 @@
+-- drabeDex: the program's database (SQL Server, T-SQL).
+-- The SQL Server stand-in (stubs/SqlServer) runs this script on a new database file.
+
+-- Users and their right codes (the login dialog, GetPo / TestPower).
+CREATE TABLE Users (
+    UserID int IDENTITY(1,1) PRIMARY KEY,
+    UserName nvarchar(50) NOT NULL,
+    Password nvarchar(50) NOT NULL
+);
+CREATE TABLE UserRight (
+    UserRightID int IDENTITY(1,1) PRIMARY KEY,
+    UserName nvarchar(50) NOT NULL,
+    RightCode int NOT NULL
+);
+INSERT INTO Users (UserName, Password) VALUES (N'admin', N'admin');
+INSERT INTO UserRight (UserName, RightCode) VALUES
+(N'admin', 25),
+(N'admin', 26),
+(N'admin', 27),
+(N'admin', 28),
+(N'admin', 29),
+(N'admin', 30),
+(N'admin', 43),
+(N'admin', 44),
+(N'admin', 45),
+(N'admin', 46),
+(N'admin', 47),
+(N'admin', 48),
+(N'admin', 222),
+(N'admin', 223),
+(N'admin', 224),
+(N'admin', 225),
+(N'admin', 226),
+(N'admin', 227),
+(N'admin', 228),
+(N'admin', 229),
+(N'admin', 230),
+(N'admin', 231),
+(N'admin', 232),
+(N'admin', 233),
+(N'admin', 234),
+(N'admin', 235),
+(N'admin', 236),
+(N'admin', 237),
+(N'admin', 238),
+(N'admin', 239),
+(N'admin', 240),
+(N'admin', 241),
+(N'admin', 242),
+(N'admin', 243),
+(N'admin', 244),
+(N'admin', 245),
+(N'admin', 246),
+(N'admin', 247),
+(N'admin', 248),
+(N'admin', 249),
+(N'admin', 250),
+(N'admin', 251),
+(N'admin', 252),
+(N'admin', 253),
+(N'admin', 254),
+(N'admin', 255),
+(N'admin', 256),
+(N'admin', 257),
+(N'admin', 258),
+(N'admin', 259),
+(N'admin', 260),
+(N'admin', 261),
+(N'admin', 262),
+(N'admin', 263),
+(N'admin', 264),
+(N'admin', 265),
+(N'admin', 266),
+(N'admin', 267),
+(N'admin', 268),
+(N'admin', 269),
+(N'admin', 270),
+(N'admin', 271),
+(N'admin', 272),
+(N'admin', 273),
+(N'admin', 274),
+(N'admin', 275),
+(N'admin', 276),
+(N'admin', 277),
+(N'admin', 278),
+(N'admin', 279);
+
+-- == Rental, products, units and lookup tables (drabeDexDataSet2, 5, 6, 11, 12; eCommDBCall) ==
+
+-- == Purchasing and stock (drabeDexDataSet3, 4) ==
