@@ -1,0 +1,102 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's forms on one UI thread (the forms' default instances belong to the thread that made them)
+''' and answers what they show modally: message boxes (their texts are kept in Messages) and dialogs a test waits for.
+''' </summary>
+Public Module Ui
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Answers As New Queue(Of DialogResult)
+    Private ReadOnly Dialogs As New List(Of KeyValuePair(Of String, Action(Of Form)))
+    Private invoker As Control
+
+    Private Sub Start()
+        Dim ready As New ManualResetEvent(False)
+        Dim t As New Thread(Sub()
+                                invoker = New Control()
+                                invoker.CreateControl()
+                                Dim handle As IntPtr = invoker.Handle
+                                Dim timer As New System.Windows.Forms.Timer()
+                                timer.Interval = 50
+                                AddHandler timer.Tick, AddressOf Tick
+                                timer.Start()
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread, with the database started and the seeded user signed in.</summary>
+    Public Sub Run(ByVal action As Action)
+        TestDb.Start()
+        If invoker Is Nothing Then Start()
+        Messages.Clear()
+        Answers.Clear()
+        Dialogs.Clear()
+        Dim failure As Exception = Nothing
+        invoker.Invoke(New MethodInvoker(Sub()
+                                             Try
+                                                 RentalInventory.My.MyProject.Forms.frmMain.ToolStripStatusLabel5.Text = "admin"
+                                                 action()
+                                             Catch ex As Exception
+                                                 failure = ex
+                                             Finally
+                                                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                     f.Close()
+                                                 Next
+                                             End Try
+                                         End Sub))
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>The next message boxes are answered with these results, in order; later ones get OK or Yes.</summary>
+    Public Sub Answer(ByVal ParamArray results() As DialogResult)
+        For Each r As DialogResult In results
+            Answers.Enqueue(r)
+        Next
+    End Sub
+
+    ''' <summary>When the form named formName shows, the action runs on it (once).</summary>
+    Public Sub WhenShown(ByVal formName As String, ByVal action As Action(Of Form))
+        Dialogs.Add(New KeyValuePair(Of String, Action(Of Form))(formName, action))
+    End Sub
+
+    ''' <summary>Lets the UI thread handle its pending messages for a while.</summary>
+    Public Sub Pump(Optional ByVal milliseconds As Integer = 300)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        While Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim text As New List(Of String)
+                For Each fi As FieldInfo In f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
+                    If fi.FieldType Is GetType(String) AndAlso fi.GetValue(f) IsNot Nothing Then text.Add(CStr(fi.GetValue(f)))
+                Next
+                Messages.Add(String.Join(" ", text))
+                Dim result As DialogResult = DialogResult.OK
+                If Answers.Count > 0 Then
+                    result = Answers.Dequeue()
+                ElseIf f.AcceptButton IsNot Nothing Then
+                    result = f.AcceptButton.DialogResult
+                End If
+                f.DialogResult = result
+                Continue For
+            End If
+            Dim match = Dialogs.FirstOrDefault(Function(d) d.Key = f.Name)
+            If match.Value IsNot Nothing Then
+                Dialogs.Remove(match)
+                match.Value.Invoke(f)
+            End If
+        Next
+    End Sub
+End Module
