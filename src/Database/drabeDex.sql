@@ -87,4 +87,211 @@ INSERT INTO UserRight (UserName, RightCode) VALUES
 
 -- == Rental, products, units and lookup tables (drabeDexDataSet2, 5, 6, 11, 12; eCommDBCall) ==
 
+-- Lookup lists read by eCommDBCall: warehouses, employees, departments, suppliers, payment methods,
+-- purchase types, product types and product names (CPMC.CPLXID is the product type).
+CREATE TABLE CK (
+    CKID int IDENTITY(1,1) PRIMARY KEY,
+    MC nvarchar(50) NOT NULL
+);
+CREATE TABLE Employee (
+    EmployeeID int IDENTITY(1,1) PRIMARY KEY,
+    EmployeeName nvarchar(50) NOT NULL
+);
+CREATE TABLE BM (
+    BMID int IDENTITY(1,1) PRIMARY KEY,
+    MC nvarchar(50) NOT NULL
+);
+CREATE TABLE GYS (
+    GYSID int IDENTITY(1,1) PRIMARY KEY,
+    MC nvarchar(100) NOT NULL
+);
+CREATE TABLE ZFFS (
+    ZFFSID int IDENTITY(1,1) PRIMARY KEY,
+    MC nvarchar(50) NOT NULL
+);
+CREATE TABLE CGLX (
+    CGLXID int IDENTITY(1,1) PRIMARY KEY,
+    MC nvarchar(50) NOT NULL
+);
+CREATE TABLE CPLX (
+    CPLXID int IDENTITY(1,1) PRIMARY KEY,
+    MC nvarchar(50) NOT NULL
+);
+CREATE TABLE CPMC (
+    CPMCID int IDENTITY(1,1) PRIMARY KEY,
+    CPLXID int NOT NULL,
+    MC nvarchar(100) NOT NULL
+);
+
+-- Customers (frmHire looks the name up by CustomerNumber).
+CREATE TABLE Cus (
+    CusID int IDENTITY(1,1) PRIMARY KEY,
+    CustomerNumber nvarchar(50) NOT NULL,
+    CustomerName nvarchar(100) NOT NULL,
+    Contact nvarchar(50),
+    Phone nvarchar(50),
+    Address nvarchar(200)
+);
+
+-- Products (HWXX) and equipment units (QCLBK, one row per serial number; QCLBK.BH = HWXX.BH).
+CREATE TABLE HWXX (
+    HWXXID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50) NOT NULL,
+    CPLX nvarchar(50),
+    CPMC nvarchar(100),
+    GuiG nvarchar(50),
+    TXM nvarchar(50),
+    PP nvarchar(50),
+    JLDW nvarchar(50),
+    JHJ money,
+    Price money,
+    Price1 money,
+    Price2 money,
+    Price3 money,
+    Price4 money,
+    Descri nvarchar(200),
+    DKC decimal(18,0),
+    GKC decimal(18,0)
+);
+CREATE TABLE QCLBK (
+    QCLBKID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50) NOT NULL,
+    SerialNumber nvarchar(50) NOT NULL,
+    CK nvarchar(50),
+    Status nvarchar(20),
+    Descri nvarchar(200)
+);
+
+-- Rental contracts (Hire) and their lines (HireNR). A returned line has Status 归还 and GHSJ; checking it
+-- into stock sets QDSL (checked quantity), RKSJ (stock-in time) and Descri. The returned lines
+-- (drabeDexDataSet6.HireghNR) are the HireNR rows whose Status is 归还.
+CREATE TABLE Hire (
+    HireID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50) NOT NULL,
+    KHBH nvarchar(50),
+    KHMC nvarchar(100),
+    JBR nvarchar(50),
+    SFZ nvarchar(50),
+    Phone nvarchar(50),
+    GDDZ nvarchar(200),
+    DateOn datetime NOT NULL,
+    DateOff datetime NOT NULL,
+    SJDate datetime,
+    JFFS nvarchar(20),
+    Descri nvarchar(max),
+    Status nvarchar(20),
+    YaJin money,
+    FKFS nvarchar(20),
+    Price money
+);
+CREATE TABLE HireNR (
+    HireNRID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50) NOT NULL,
+    BM nvarchar(50),
+    LX nvarchar(50),
+    MC nvarchar(100),
+    GG nvarchar(50),
+    DW nvarchar(50),
+    SL nvarchar(50),
+    DJ money,
+    ZJ money NOT NULL,
+    Status nvarchar(20),
+    GHSJ datetime,
+    QDSL int,
+    RKSJ datetime,
+    Descri nvarchar(200)
+);
+
+-- Settlement schedule (JSD), receivables (YS: YSBH receivable number, BH contract number),
+-- suspension lines (CLBTNR) and loss compensation lines (DSPCNR) of a contract.
+CREATE TABLE JSD (
+    JSDID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    KHMC nvarchar(100),
+    HTBH nvarchar(50) NOT NULL,
+    ND int,
+    YD int,
+    D1 datetime,
+    D2 datetime,
+    ZJ money NOT NULL,
+    ZF money NOT NULL,
+    YKBT money NOT NULL,
+    DPF money NOT NULL,
+    SJSK money NOT NULL,
+    QFJE money,
+    JFFS nvarchar(20),
+    JSSJ datetime,
+    STATUS nvarchar(20)
+);
+CREATE TABLE YS (
+    YSID int IDENTITY(1,1) PRIMARY KEY,
+    YSBH nvarchar(50),
+    BH nvarchar(50) NOT NULL,
+    KHBH nvarchar(50),
+    Fee money,
+    SumFee money,
+    Employee nvarchar(50),
+    DateOn datetime,
+    Descri nvarchar(200),
+    SSFee money,
+    SKFS nvarchar(20),
+    LRSJ datetime,
+    Status nvarchar(20),
+    PJH nvarchar(50),
+    SL int,
+    ZQ int,
+    JMJE money
+);
+CREATE TABLE CLBTNR (
+    CLBTNRID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50) NOT NULL,
+    MC nvarchar(100),
+    GG nvarchar(50),
+    DW nvarchar(50),
+    SL1 nvarchar(50),
+    DateOn datetime,
+    DateOff datetime,
+    TS int,
+    DJ money,
+    ZJ money
+);
+CREATE TABLE DSPCNR (
+    DSPCNRID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50) NOT NULL,
+    MC nvarchar(100),
+    GG nvarchar(50),
+    DW nvarchar(50),
+    DateOn datetime,
+    SL nvarchar(50),
+    DJ money,
+    ZJ money
+);
+
+INSERT INTO CK (MC) VALUES (N'一号仓库'), (N'二号仓库');
+INSERT INTO Employee (EmployeeName) VALUES (N'张伟'), (N'李娜'), (N'王强');
+INSERT INTO BM (MC) VALUES (N'租赁部'), (N'采购部'), (N'仓储部'), (N'财务部');
+INSERT INTO GYS (MC) VALUES (N'北京华建机械设备有限公司'), (N'上海恒通工程机械有限公司');
+INSERT INTO ZFFS (MC) VALUES (N'现金'), (N'银行转账'), (N'支票');
+INSERT INTO CGLX (MC) VALUES (N'设备采购'), (N'配件采购');
+INSERT INTO CPLX (MC) VALUES (N'挖掘机'), (N'发电机'), (N'脚手架');
+INSERT INTO CPMC (CPLXID, MC) VALUES
+(1, N'小型挖掘机'),
+(1, N'中型挖掘机'),
+(2, N'柴油发电机'),
+(3, N'钢管脚手架');
+INSERT INTO Cus (CustomerNumber, CustomerName, Contact, Phone, Address) VALUES
+(N'KH001', N'北京城建第一工程公司', N'刘明', N'13800138001', N'北京市朝阳区建国路88号'),
+(N'KH002', N'上海浦东路桥建设公司', N'陈静', N'13900139002', N'上海市浦东新区世纪大道100号');
+INSERT INTO HWXX (BH, CPLX, CPMC, GuiG, TXM, PP, JLDW, JHJ, Price, Price1, Price2, Price3, Price4, Descri, DKC, GKC) VALUES
+(N'WJ001', N'挖掘机', N'小型挖掘机', N'SY60C', N'XXWJJ', N'三一', N'台', 300000, 800, 0, 0, 0, 0, N'', 1, 10),
+(N'FD001', N'发电机', N'柴油发电机', N'50kW', N'CYFDJ', N'康明斯', N'台', 60000, 300, 0, 0, 0, 0, N'', 2, 20),
+(N'JS001', N'脚手架', N'钢管脚手架', N'6m', N'GGJSJ', N'友发', N'套', 2000, 20, 0, 0, 0, 0, N'', 10, 200);
+-- Serial numbers are digits only: the return and revoke screens convert the serial to a number.
+INSERT INTO QCLBK (BH, SerialNumber, CK, Status, Descri) VALUES
+(N'WJ001', N'1001', N'一号仓库', N'待租', N''),
+(N'WJ001', N'1002', N'一号仓库', N'待租', N''),
+(N'FD001', N'2001', N'一号仓库', N'待租', N''),
+(N'FD001', N'2002', N'二号仓库', N'待租', N''),
+(N'JS001', N'3001', N'二号仓库', N'待租', N'');
+
 -- == Purchasing and stock (drabeDexDataSet3, 4) ==
