@@ -88,3 +88,245 @@ INSERT INTO UserRight (UserName, RightCode) VALUES
 -- == Rental, products, units and lookup tables (drabeDexDataSet2, 5, 6, 11, 12; eCommDBCall) ==
 
 -- == Purchasing and stock (drabeDexDataSet3, 4) ==
+-- Purchase orders (采购订单) and their lines. CGDDNR.Descri keeps the GYSXZID of the selection line a line came from.
+CREATE TABLE CGDD (
+    CGDDID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    DateOn datetime,
+    LX nvarchar(50),
+    CK nvarchar(50),
+    Employee nvarchar(50),
+    BM nvarchar(50),
+    Status nvarchar(10),
+    GYS nvarchar(100),
+    Address nvarchar(200),
+    HTBH nvarchar(50),
+    Phone nvarchar(50),
+    JHFS nvarchar(20),
+    JHSJ datetime,
+    JHAddress nvarchar(200),
+    FKYD nvarchar(200),
+    ZFFS nvarchar(20),
+    SFKP nvarchar(10),
+    FPLX nvarchar(20),
+    JSFS nvarchar(20),
+    Price money,
+    Descri nvarchar(200),
+    DYSQDBH nvarchar(50),
+    YFDH nvarchar(50)
+);
+CREATE TABLE CGDDNR (
+    CGDDNRID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    BM nvarchar(50),
+    MC nvarchar(100),
+    SL decimal(18,2),
+    Price money,
+    GuiG nvarchar(50),
+    JLDW nvarchar(20),
+    Descri nvarchar(200)
+);
+-- Supplier selection (供应商选择): approved lines purchase orders are made from. BH = the selection's number
+-- (CGDD.DYSQDBH), Status 审核 / 已下单, XD 否 / 是 = the line is taken into an order.
+CREATE TABLE GYSXZ (
+    GYSXZID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    DateOn datetime,
+    GYS nvarchar(100),
+    Address nvarchar(200),
+    Phone nvarchar(50),
+    BM nvarchar(50),
+    MC nvarchar(100),
+    SL decimal(18,2),
+    Price money,
+    GuiG nvarchar(50),
+    JLDW nvarchar(20),
+    Status nvarchar(10),
+    XD nvarchar(10),
+    Descri nvarchar(200)
+);
+-- Payables (应付单), one per approved purchase order (CGDH = CGDD.BH, BH = CGDD.YFDH).
+CREATE TABLE YFD (
+    YFDID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    CGDH nvarchar(50),
+    LX nvarchar(50),
+    DateOn datetime,
+    Price money,
+    GYS nvarchar(100),
+    LXR nvarchar(50),
+    Phone nvarchar(50),
+    FKFS nvarchar(20),
+    FKQX datetime,
+    SFKP nvarchar(10),
+    FPLX nvarchar(20),
+    JKFS nvarchar(20),
+    JBR nvarchar(50),
+    BM nvarchar(50),
+    Status nvarchar(10),
+    Descri nvarchar(200)
+);
+-- Arrival notes (到货单; DDBH = CGDD.BH; Status 审核 = free, 入库 = taken by a stock-in note) and their lines.
+CREATE TABLE DHD (
+    DHDID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    DDBH nvarchar(50),
+    DaetOn datetime,
+    CGLX nvarchar(50),
+    CK nvarchar(50),
+    GYS nvarchar(100),
+    JHFS nvarchar(20),
+    JHSJ datetime,
+    JHR nvarchar(50),
+    JHAddress nvarchar(200),
+    Phone nvarchar(50),
+    FKYD nvarchar(200),
+    SFKP nvarchar(10),
+    FPLX nvarchar(20),
+    JKFS nvarchar(20),
+    ZFFS nvarchar(20),
+    YFJS nvarchar(20),
+    YunFei money,
+    WLGS nvarchar(100),
+    WLLXR nvarchar(50),
+    WLPhone nvarchar(50),
+    Price money,
+    JBR nvarchar(50),
+    BM nvarchar(50),
+    Status nvarchar(10),
+    Descri nvarchar(200)
+);
+CREATE TABLE DHDNR (
+    DHDNRID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    BM nvarchar(50),
+    MC nvarchar(100),
+    SL decimal(18,2),
+    Price money,
+    GuiG nvarchar(50),
+    JLDW nvarchar(20),
+    Descri nvarchar(200)
+);
+-- Stock-in notes (入库单; DHD = DHD.BH; Status 未审核 / 审核) and their lines.
+CREATE TABLE RKD (
+    RKDID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    DHD nvarchar(50),
+    DateOn datetime,
+    LX nvarchar(50),
+    CK nvarchar(50),
+    GYS nvarchar(100),
+    JBR nvarchar(50),
+    BM nvarchar(50),
+    Descri nvarchar(200),
+    Status nvarchar(10)
+);
+CREATE TABLE RKDNR (
+    RKDNRID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    BM nvarchar(50),
+    MC nvarchar(100),
+    SL decimal(18,2),
+    Price money,
+    GuiG nvarchar(50),
+    JLDW nvarchar(20),
+    Descri nvarchar(200)
+);
+-- Stock ledger (库存账): one header per stock movement document (BH = RKD.BH or Hire.BH; LX 采购入库 / 租赁出库 /
+-- 租赁撤销入库 / 归还入库 …) and its lines (SL signed: out negative).
+CREATE TABLE KCZ (
+    KCZID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    DateOn datetime,
+    LX nvarchar(50),
+    CK nvarchar(50),
+    GYS nvarchar(100),
+    JBR nvarchar(50),
+    BM nvarchar(50),
+    Descri nvarchar(200)
+);
+CREATE TABLE KCZNR (
+    KCZNRID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    BM nvarchar(50),
+    MC nvarchar(100),
+    SL decimal(18,2),
+    Price money,
+    GuiG nvarchar(50),
+    JLDW nvarchar(20),
+    Descri nvarchar(200)
+);
+-- Current stock (当前库存): one row per product per movement. BH = the document, BM = HWXX.BH, SL = signed quantity,
+-- JE = Price × SL. A product's current stock is SUM(SL) of its rows.
+CREATE TABLE DQKC (
+    DQKCID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    BM nvarchar(50),
+    Price money,
+    SL decimal(18,2),
+    JE money,
+    DateOn datetime,
+    CK nvarchar(50)
+);
+-- Payment notes (付款单) and the payables they pay (FKDNR.DYBH = YFD.BH); accounts (账户), account movements, prepayments.
+CREATE TABLE FKD (
+    FKDID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    GLDD nvarchar(50),
+    DateOn datetime,
+    GYS nvarchar(100),
+    LXR nvarchar(50),
+    Phone nvarchar(50),
+    FKFS nvarchar(20),
+    JSJE money,
+    SFJE money,
+    JMJE money,
+    ZH nvarchar(50),
+    MC nvarchar(100),
+    JBR nvarchar(50),
+    BM nvarchar(50),
+    Status nvarchar(10),
+    Descri nvarchar(200)
+);
+CREATE TABLE FKDNR (
+    FKDNRID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    DYBH nvarchar(50),
+    Price money,
+    Status nvarchar(10)
+);
+CREATE TABLE ZHXX (
+    ZHXXID int IDENTITY(1,1) PRIMARY KEY,
+    ZH nvarchar(50),
+    YE money,
+    Descri nvarchar(200)
+);
+CREATE TABLE ZHMX (
+    ZHMXID int IDENTITY(1,1) PRIMARY KEY,
+    ZH nvarchar(50),
+    BH nvarchar(50),
+    DateOn datetime,
+    Price money,
+    Descri nvarchar(200)
+);
+CREATE TABLE YUFD (
+    YUFDID int IDENTITY(1,1) PRIMARY KEY,
+    BH nvarchar(50),
+    Price money,
+    GYS nvarchar(100),
+    DateOn datetime
+);
+
+-- Approved supplier selections for the purchase-order picker (no screen of this program makes them).
+INSERT INTO GYSXZ (BH, DateOn, GYS, Address, Phone, BM, MC, SL, Price, GuiG, JLDW, Status, XD, Descri) VALUES
+(N'XZ2024001', GETDATE(), N'北京华建机械设备有限公司', N'北京市丰台区南四环西路188号', N'010-63701234', N'WJ001', N'小型挖掘机', 2, 300000, N'SY60C', N'台', N'审核', N'否', N''),
+(N'XZ2024001', GETDATE(), N'北京华建机械设备有限公司', N'北京市丰台区南四环西路188号', N'010-63701234', N'FD001', N'柴油发电机', 3, 60000, N'50kW', N'台', N'审核', N'否', N''),
+(N'XZ2024002', GETDATE(), N'上海恒通工程机械有限公司', N'上海市嘉定区曹安公路2000号', N'021-59501234', N'JS001', N'钢管脚手架', 50, 2000, N'6m', N'套', N'审核', N'否', N'');
+-- Approved arrival notes with their lines for the stock-in picker (no screen of this program makes them).
+INSERT INTO DHD (BH, DDBH, DaetOn, CGLX, CK, GYS, JHFS, JHSJ, JHR, JHAddress, Phone, FKYD, SFKP, FPLX, JKFS, ZFFS, YFJS, YunFei, WLGS, WLLXR, WLPhone, Price, JBR, BM, Status, Descri) VALUES
+(N'DHD2024001', N'CGDD2024301', GETDATE(), N'设备采购', N'一号仓库', N'北京华建机械设备有限公司', N'送货', GETDATE(), N'赵刚', N'一号仓库', N'010-63701234', N'货到三十天内付清', N'是', N'增值税专用发票', N'货到付款', N'银行转账', N'供方承担', 0, N'', N'', N'', 780000, N'李娜', N'采购部', N'审核', N''),
+(N'DHD2024002', N'CGDD2024302', GETDATE(), N'配件采购', N'二号仓库', N'上海恒通工程机械有限公司', N'物流', GETDATE(), N'孙伟', N'二号仓库', N'021-59501234', N'月结', N'否', N'', N'月结', N'银行转账', N'需方承担', 800, N'德邦物流', N'周敏', N'13700137003', 100000, N'李娜', N'采购部', N'审核', N'');
+INSERT INTO DHDNR (BH, BM, MC, SL, Price, GuiG, JLDW, Descri) VALUES
+(N'DHD2024001', N'WJ001', N'小型挖掘机', 2, 300000, N'SY60C', N'台', N''),
+(N'DHD2024001', N'FD001', N'柴油发电机', 3, 60000, N'50kW', N'台', N''),
+(N'DHD2024002', N'JS001', N'钢管脚手架', 50, 2000, N'6m', N'套', N'');
