@@ -16,7 +16,7 @@ Public Class StartTests
                                                 login.Button1.PerformClick()
                                             End Sub)
                    main.Show()
-                   Assert.Equal({"用户名或密码错误！"}, Ui.Messages.Select(Function(m) m.Split(" "c)(0)))
+                   Assert.Equal({"用户名或密码错误！"}, Ui.Messages)
                    Assert.True(main.Visible)
                    Assert.Equal("admin", main.ToolStripStatusLabel5.Text)
                End Sub)

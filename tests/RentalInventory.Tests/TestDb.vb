@@ -12,7 +12,7 @@ Public Module TestDb
 
     Public Sub Start()
         If server IsNot Nothing Then Exit Sub
-        Dim root As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim root As String = Path.GetDirectoryName(GetType(TestDb).Assembly.Location)
         While Not File.Exists(Path.Combine(root, "RentalInventory.sln"))
             root = Path.GetDirectoryName(root.TrimEnd(Path.DirectorySeparatorChar))
         End While
@@ -24,15 +24,19 @@ Public Module TestDb
         File.Delete(dbFile)
         Dim exe As String = Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe")
         Dim schema As String = Path.Combine(root, "src", "Database", "drabeDex.sql")
-        Dim psi As New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" ""{3}""", exe, port, dbFile, schema))
+        Dim log As String = dbFile & ".log"
+        Dim psi As New ProcessStartInfo("bash", String.Format("-c 'exec mono ""{0}"" {1} ""{2}"" ""{3}"" > ""{4}"" 2>&1'", exe, port, dbFile, schema, log))
         psi.UseShellExecute = False
-        psi.RedirectStandardOutput = True
         server = Process.Start(psi)
-        Dim line As String = server.StandardOutput.ReadLine()
-        If line Is Nothing OrElse Not line.StartsWith("listening") Then Throw New Exception("SQL Server stand-in did not start: " & line)
+        While Not File.Exists(log) OrElse Not File.ReadAllText(log).StartsWith("listening")
+            If server.HasExited Then Throw New Exception("SQL Server stand-in did not start: " & File.ReadAllText(log))
+            Threading.Thread.Sleep(100)
+        End While
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
                                                              If Not server.HasExited Then server.Kill()
-                                                             File.Delete(dbFile)
+                                                             For Each f As String In Directory.GetFiles(Path.GetTempPath(), Path.GetFileName(dbFile) & "*")
+                                                                 File.Delete(f)
+                                                             Next
                                                          End Sub
         RentalInventory.My.MySettings.Default("drabeDexConnectionString") =
             "Data Source=127.0.0.1," & port & ";Initial Catalog=drabeDex;User ID=sa;Password=drabeDex;Encrypt=False"

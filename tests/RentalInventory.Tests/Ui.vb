@@ -42,6 +42,7 @@ Public Module Ui
                                              Try
                                                  RentalInventory.My.MyProject.Forms.frmMain.ToolStripStatusLabel5.Text = "admin"
                                                  action()
+                                                 Pump()
                                              Catch ex As Exception
                                                  failure = ex
                                              Finally
@@ -53,7 +54,7 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>The next message boxes are answered with these results, in order; later ones get OK or Yes.</summary>
+    ''' <summary>The next message boxes are answered with these results, in order; later ones get their first button.</summary>
     Public Sub Answer(ByVal ParamArray results() As DialogResult)
         For Each r As DialogResult In results
             Answers.Enqueue(r)
@@ -78,24 +79,20 @@ Public Module Ui
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
-                Dim text As New List(Of String)
-                For Each fi As FieldInfo In f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
-                    If fi.FieldType Is GetType(String) AndAlso fi.GetValue(f) IsNot Nothing Then text.Add(CStr(fi.GetValue(f)))
-                Next
-                Messages.Add(String.Join(" ", text))
-                Dim result As DialogResult = DialogResult.OK
-                If Answers.Count > 0 Then
-                    result = Answers.Dequeue()
-                ElseIf f.AcceptButton IsNot Nothing Then
-                    result = f.AcceptButton.DialogResult
-                End If
-                f.DialogResult = result
+                ' Mono's message box keeps its text and its buttons in private fields.
+                Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
+                Dim buttons() As Button = f.GetType().GetField("buttons", flags).GetValue(f)
+                Dim wanted As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.None)
+                Dim button As Button = If(buttons.FirstOrDefault(Function(x) x IsNot Nothing AndAlso x.DialogResult = wanted), buttons(0))
+                button.PerformClick()
                 Continue For
             End If
             Dim match = Dialogs.FirstOrDefault(Function(d) d.Key = f.Name)
             If match.Value IsNot Nothing Then
                 Dialogs.Remove(match)
-                match.Value.Invoke(f)
+                ' Run after this Tick returns: a timer does not tick again while its handler runs.
+                invoker.BeginInvoke(match.Value, f)
             End If
         Next
     End Sub
