@@ -61,7 +61,7 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>When the form named formName shows, the action runs on it (once).</summary>
+    ''' <summary>When a form named formName (or of that class, e.g. PrintPreviewDialog) shows, the action runs on it (once).</summary>
     Public Sub WhenShown(ByVal formName As String, ByVal action As Action(Of Form))
         Dialogs.Add(New KeyValuePair(Of String, Action(Of Form))(formName, action))
     End Sub
@@ -88,7 +88,7 @@ Public Module Ui
                 button.PerformClick()
                 Continue For
             End If
-            Dim match = Dialogs.FirstOrDefault(Function(d) d.Key = f.Name)
+            Dim match = Dialogs.FirstOrDefault(Function(d) d.Key = f.Name OrElse d.Key = f.GetType().Name)
             If match.Value IsNot Nothing Then
                 Dialogs.Remove(match)
                 ' Run after this Tick returns: a timer does not tick again while its handler runs.
