@@ -121,7 +121,7 @@ Partial Class frmHTPRINT
         ReportDataSource1.Name = "DataSet1"
         ReportDataSource1.Value = Me.HireBindingSource
         ReportDataSource2.Name = "DataSet2"
-        ReportDataSource2.Value = Me.HireNRBindingSource
+        ReportDataSource2.Value = Me.BindingSource1
         ReportDataSource3.Name = "DataSet3"
         ReportDataSource3.Value = Me.HireghNRBindingSource
         ReportDataSource4.Name = "DataSet4"

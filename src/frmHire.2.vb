@@ -498,4 +498,40 @@ Partial Public Class frmHire
     Private Sub RKDNRDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles RKDNRDataGridView.CellContentClick
 
     End Sub
+
+    ''' <summary>
+    ''' Prints the contract through Word: a new document gets the contract's header fields and then its
+    ''' equipment lines (the columns of RKDNRDataGridView from 编码 to 单价), and Word is made visible with it.
+    ''' </summary>
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Dim WordApp As Object
+        Dim WordDoc As Object
+        WordApp = CreateObject("Word.Application")
+        WordDoc = WordApp.Documents.Add()
+        WordDoc.Content.InsertAfter("租赁合同" & vbCrLf)
+        WordDoc.Content.InsertAfter("合同编号：" & BHTextBox.Text & vbCrLf)
+        WordDoc.Content.InsertAfter("客户编号：" & TextBox1.Text & "    客户名称：" & TextBox2.Text & vbCrLf)
+        WordDoc.Content.InsertAfter("联系人姓名：" & TextBox4.Text & "    联系人身份证：" & TextBox5.Text & "    联系人电话：" & TextBox6.Text & vbCrLf)
+        WordDoc.Content.InsertAfter("使用地址：" & TextBox3.Text & vbCrLf)
+        WordDoc.Content.InsertAfter("开始时间：" & DateOnDateTimePicker.Value.ToShortDateString & "    归还时间：" & DateTimePicker1.Value.ToShortDateString & vbCrLf)
+        WordDoc.Content.InsertAfter("计费方式：" & CKComboBox.Text & "    付款方式：" & ComboBox1.Text & vbCrLf)
+        WordDoc.Content.InsertAfter("押金：" & TextBox7.Text & "    日租金：" & TextBox8.Text & vbCrLf)
+        WordDoc.Content.InsertAfter("备注：" & DescriTextBox.Text & vbCrLf)
+        WordDoc.Content.InsertAfter(vbCrLf & "租赁明细" & vbCrLf)
+        Dim str1 As String
+        Dim i, j As Integer
+        str1 = ""
+        For j = 1 To 7
+            str1 = str1 & RKDNRDataGridView.Columns(j).HeaderText & vbTab
+        Next
+        WordDoc.Content.InsertAfter(str1 & vbCrLf)
+        For i = 0 To RKDNRDataGridView.RowCount - 1
+            str1 = ""
+            For j = 1 To 7
+                str1 = str1 & RKDNRDataGridView.Rows(i).Cells(j).Value & vbTab
+            Next
+            WordDoc.Content.InsertAfter(str1 & vbCrLf)
+        Next
+        WordApp.Visible = True
+    End Sub
 End Class

@@ -329,9 +329,9 @@ Partial Public Class frmHire
             While i < RKDNRDataGridView.RowCount
                 x1 = RKDNRDataGridView.Rows(i).Cells(1).Value
                 x2 = RKDNRDataGridView.Rows(i).Cells(3).Value
-                ' Quantity here comes from cell 6 through CSng and back to a string. A cell 6 of 2
-                ' and cell 7 of 50 give DQKC a product of 100.
-                x3 = CStr(CSng(RKDNRDataGridView.Rows(i).Cells(6).Value))
+                ' Quantity is the same 1 for every line here, undoing the approval's -1: cell 6 is the
+                ' serial number, not a quantity. A cell 7 of 50 gives DQKC a product of 50.
+                x3 = CStr(1)
                 x4 = RKDNRDataGridView.Rows(i).Cells(7).Value
                 x5 = RKDNRDataGridView.Rows(i).Cells(4).Value
                 x6 = RKDNRDataGridView.Rows(i).Cells(5).Value

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports System.Data.SqlClient
 
 Partial Public Class frmHire
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
@@ -48,7 +48,7 @@ Partial Public Class frmHire
     ''' Fills DataTable1 and Hire, loads the lists, passes the text of frmMain's status label to
     ''' GetPo, and then applies permissions.
     ''' </summary>
-    Private Sub frmHire_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmHire_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DataTable1TableAdapter.Fill(Me.DrabeDexDataSet11.DataTable1)
         Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
         Me.HireTableAdapter.Connection.Close()
@@ -113,13 +113,12 @@ Partial Public Class frmHire
 
         Try
 
-            Dim eCon As OleDbConnection = New OleDbConnection(myConnection)
+            Dim eCon As SqlConnection = New SqlConnection(myConnection)
             eCon.Open()
-            ' OleDb binds "?" placeholders by position, so the name given to the parameter below
-            ' does not matter.
-            Dim eCmd As OleDbCommand = New OleDbCommand("SELECT CustomerName From Cus where CustomerNumber=?", eCon)
-            eCmd.Parameters.AddWithValue("?", TextBox1.Text)
-            Dim eDr As OleDbDataReader = _
+            ' The customer number is passed as the named parameter @CustomerNumber.
+            Dim eCmd As SqlCommand = New SqlCommand("SELECT CustomerName From Cus where CustomerNumber=@CustomerNumber", eCon)
+            eCmd.Parameters.AddWithValue("@CustomerNumber", TextBox1.Text)
+            Dim eDr As SqlDataReader = _
                eCmd.ExecuteReader()
             Dim i As Integer = 0
             Dim j As Integer = 0

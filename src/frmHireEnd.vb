@@ -98,7 +98,7 @@ Public Class frmHireEnd
 
     End Sub
 
-    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
         If IsNumeric(TextBox5.Text) = False Then
             Dim regmsg As String = "数量应为数字！"
             MsgBox(regmsg, vbExclamation, "提示 ")

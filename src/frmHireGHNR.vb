@@ -26,8 +26,8 @@ Public Class frmHireGHNR
             frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
             frmHire.HireNRTableAdapter.Connection.Close()
 
-            ' The key is cell 0 of RKDDataGridView's current row, not the item grid.
-            HireNRTableAdapter.UpdateStatus("归还", DateOnDateTimePicker.Value, frmHire.RKDDataGridView.CurrentRow.Cells(0).Value)
+            ' The key is cell 0 (HireNRID) of the item grid's current row, the line this form opened with.
+            HireNRTableAdapter.UpdateStatus("归还", DateOnDateTimePicker.Value, frmHire.RKDNRDataGridView.CurrentRow.Cells(0).Value)
             frmHire.HireNRTableAdapter.Connection.Close()
 
             MsgBox("归还完成！", MsgBoxStyle.Exclamation, "提示 ")

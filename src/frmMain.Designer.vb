@@ -23,6 +23,10 @@ Partial Class frmMain
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.系统ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.退出ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.租赁管理ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.租赁ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.归还ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.合同信息ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel4 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel5 = New System.Windows.Forms.ToolStripStatusLabel()
@@ -33,7 +37,7 @@ Partial Class frmMain
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.系统ToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.系统ToolStripMenuItem, Me.租赁管理ToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 28)
@@ -52,6 +56,31 @@ Partial Class frmMain
         Me.退出ToolStripMenuItem.Name = "退出ToolStripMenuItem"
         Me.退出ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
         Me.退出ToolStripMenuItem.Text = "退出"
+        '
+        '租赁管理ToolStripMenuItem
+        '
+        Me.租赁管理ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.租赁ToolStripMenuItem, Me.归还ToolStripMenuItem, Me.合同信息ToolStripMenuItem})
+        Me.租赁管理ToolStripMenuItem.Name = "租赁管理ToolStripMenuItem"
+        Me.租赁管理ToolStripMenuItem.Size = New System.Drawing.Size(81, 24)
+        Me.租赁管理ToolStripMenuItem.Text = "租赁管理"
+        '
+        '租赁ToolStripMenuItem
+        '
+        Me.租赁ToolStripMenuItem.Name = "租赁ToolStripMenuItem"
+        Me.租赁ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.租赁ToolStripMenuItem.Text = "租赁"
+        '
+        '归还ToolStripMenuItem
+        '
+        Me.归还ToolStripMenuItem.Name = "归还ToolStripMenuItem"
+        Me.归还ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.归还ToolStripMenuItem.Text = "归还"
+        '
+        '合同信息ToolStripMenuItem
+        '
+        Me.合同信息ToolStripMenuItem.Name = "合同信息ToolStripMenuItem"
+        Me.合同信息ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.合同信息ToolStripMenuItem.Text = "合同信息"
         '
         'StatusStrip1
         '
@@ -95,6 +124,10 @@ Partial Class frmMain
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents 系统ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 退出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 租赁管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 租赁ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 归还ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 合同信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel

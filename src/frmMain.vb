@@ -11,4 +11,16 @@ Public Class frmMain
     Private Sub 退出ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出ToolStripMenuItem.Click
         Me.Close()
     End Sub
+
+    Private Sub 租赁ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 租赁ToolStripMenuItem.Click
+        frmHire.Show()
+    End Sub
+
+    Private Sub 归还ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 归还ToolStripMenuItem.Click
+        frmHireEnd.Show()
+    End Sub
+
+    Private Sub 合同信息ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 合同信息ToolStripMenuItem.Click
+        ContractInfoForm.Show()
+    End Sub
 End Class

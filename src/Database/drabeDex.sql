@@ -286,7 +286,7 @@ INSERT INTO HWXX (BH, CPLX, CPMC, GuiG, TXM, PP, JLDW, JHJ, Price, Price1, Price
 (N'WJ001', N'挖掘机', N'小型挖掘机', N'SY60C', N'XXWJJ', N'三一', N'台', 300000, 800, 0, 0, 0, 0, N'', 1, 10),
 (N'FD001', N'发电机', N'柴油发电机', N'50kW', N'CYFDJ', N'康明斯', N'台', 60000, 300, 0, 0, 0, 0, N'', 2, 20),
 (N'JS001', N'脚手架', N'钢管脚手架', N'6m', N'GGJSJ', N'友发', N'套', 2000, 20, 0, 0, 0, 0, N'', 10, 200);
--- Serial numbers are digits only: the return and revoke screens convert the serial to a number.
+-- Serial numbers are digits only: the return screen (frmHireGHNR) converts the serial to a number.
 INSERT INTO QCLBK (BH, SerialNumber, CK, Status, Descri) VALUES
 (N'WJ001', N'1001', N'一号仓库', N'待租', N''),
 (N'WJ001', N'1002', N'一号仓库', N'待租', N''),
