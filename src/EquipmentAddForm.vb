@@ -263,9 +263,9 @@ Public Class EquipmentAddForm
                         ' The arguments must stay in the order of the insert query's parameters:
                         ' serial, code, status, warehouse, note.
                         DataTable1TableAdapter.InsertQuery(TextBox4.Text, TextBox1.Text, ComboBox3.Text, ComboBox2.Text, TextBox6.Text)
-                        ' Reloads the stock list on the inventory form. Reading My.Forms.frmKCQCMX
+                        ' Reloads the stock list on the inventory form. Reading My.Forms.StockDetailForm
                         ' creates that form's default instance if none exists.
-                        My.Forms.frmKCQCMX.DataTable1TableAdapter.Fill(My.Forms.frmKCQCMX.DrabeDexDataSet11.DataTable1)
+                        My.Forms.StockDetailForm.DataTable1TableAdapter.Fill(My.Forms.StockDetailForm.DrabeDexDataSet11.DataTable1)
 
                         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
                         ' Stays disabled until another row is clicked, so repeated clicks do not

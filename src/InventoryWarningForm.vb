@@ -13,6 +13,9 @@ Public Class InventoryWarningForm
     End Sub
 
     Private Sub frmKCJG_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono sizes a tool strip text box to its text, which leaves an empty one 0 wide; keep the
+        ' designer's width so the search text can be typed.
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New Size(60, 0)
         Try
             ' Any exception here is caught and dropped, so a failed load leaves the grid with no
             ' rows and shows no message.

@@ -129,8 +129,8 @@ Public Class ReturnInventoryForm
 
 
         ' Checks run in a fixed order and stop at the first failure: stock-in mark, item code,
-        ' quantity, warehouse, then handler. TextBox8 holds column 9 of the selected item row, so
-        ' any non-empty value there blocks the check-in.
+        ' quantity, warehouse, then handler. TextBox8 holds column 8 (stock-in time) of the selected
+        ' item row, which every check-in sets, so any non-empty value there blocks the check-in.
         If Me.TextBox8.Text <> "" Then
             MsgBox("该记录已经清点入库，不能重复操作！", MsgBoxStyle.Exclamation, "提示 ")
         Else
@@ -156,9 +156,8 @@ Public Class ReturnInventoryForm
                                 ' The unit price is fixed at 0, so the amount danjia * sl is 0 for
                                 ' any quantity; for example, 0 * 3 = 0.
                                 Dim danjia As Single = 0
-                                ' The serial text is converted implicitly to Integer. A
-                                ' non-numeric value raises an exception before any database write.
-                                Dim sl As Integer = Me.SLTextBox.Text
+                                ' The checked quantity (TextBox2) is the quantity put back into stock.
+                                Dim sl As Integer = Me.TextBox2.Text
                                 Dim ggx As String = Me.GuiGTextBox.Text
                                 Dim jldw As String = Me.JLDWTextBox.Text
                                 ' The item row is matched by the ID in TextBox3 and gets the
@@ -210,8 +209,8 @@ Public Class ReturnInventoryForm
             Me.TextBox2.Text = 1
             Me.DescriTextBox.Text = ""
             ' Cell indexes follow the designer's column order: 0 ID, 1 code, 2 type, 3 name, 4
-            ' spec, 5 unit, 6 return time, 7 serial, 9 remark. Reordering the columns breaks this
-            ' mapping, and column 8 (stock-in time) is not copied.
+            ' spec, 5 unit, 6 return time, 7 serial, 8 stock-in time. Reordering the columns breaks this
+            ' mapping, and column 9 (remark) is not copied.
             Me.TextBox3.Text = Me.DataGridView2.CurrentRow.Cells(0).Value
             Me.BMTextBox.Text = Me.DataGridView2.CurrentRow.Cells(1).Value
             Me.TextBox1.Text = Me.DataGridView2.CurrentRow.Cells(2).Value
@@ -221,9 +220,9 @@ Public Class ReturnInventoryForm
 
             Me.DateTimePicker2.Value = Me.DataGridView2.CurrentRow.Cells(6).Value
             Me.SLTextBox.Text = Me.DataGridView2.CurrentRow.Cells(7).Value
-            ' ToString turns a DBNull into an empty string, so a null column 9 leaves TextBox8
-            ' empty and lets Button1_Click proceed.
-            Me.TextBox8.Text = Me.DataGridView2.CurrentRow.Cells(9).Value.ToString
+            ' ToString turns a DBNull into an empty string, so a line not yet checked in leaves
+            ' TextBox8 empty and lets Button1_Click proceed.
+            Me.TextBox8.Text = Me.DataGridView2.CurrentRow.Cells(8).Value.ToString
         End If
     End Sub
 

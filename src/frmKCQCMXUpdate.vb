@@ -5,9 +5,11 @@ Public Class frmKCQCMXUpdate
     End Sub
 
     Private Sub frmKCQCMXUpdate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Needs a selected row in frmKCQCMX whose first cell holds the record key.
-        Me.DataTable1TableAdapter.FillByID(Me.DrabeDexDataSet11.DataTable1, CDec(frmKCQCMX.DataGridView1.CurrentRow.Cells(0).Value))
+        ' Needs a selected row in StockDetailForm whose first cell holds the record key.
+        Me.DataTable1TableAdapter.FillByID(Me.DrabeDexDataSet11.DataTable1, CDec(StockDetailForm.DataGridView1.CurrentRow.Cells(0).Value))
         CKShow()
+        ' The same form is shown again at the next opening, so saving is enabled anew.
+        Button2.Enabled = True
     End Sub
 
     Public Sub CKShow()
@@ -42,8 +44,8 @@ Public Class frmKCQCMXUpdate
             ' The key is reread from the main grid's current row, so that selection must stay on
             ' this record. Status comes from the unbound ComboBox1, which starts at "待租" on every
             ' opening.
-            Me.DataTable1TableAdapter.UpdateQuery(TextBox4.Text, TextBox1.Text, ComboBox1.Text, ComboBox2.Text, TextBox6.Text, CDec(frmKCQCMX.DataGridView1.CurrentRow.Cells(0).Value))
-            frmKCQCMX.DataTable1TableAdapter.Fill(frmKCQCMX.DrabeDexDataSet11.DataTable1)
+            Me.DataTable1TableAdapter.UpdateQuery(TextBox4.Text, TextBox1.Text, ComboBox1.Text, ComboBox2.Text, TextBox6.Text, CDec(StockDetailForm.DataGridView1.CurrentRow.Cells(0).Value))
+            StockDetailForm.DataTable1TableAdapter.Fill(StockDetailForm.DrabeDexDataSet11.DataTable1)
             MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
 
             ' Disabled after success, so each opening saves once.

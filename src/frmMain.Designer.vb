@@ -23,6 +23,10 @@ Partial Class frmMain
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.系统ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.退出ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.库存管理ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.库存器材明细ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.库存警告ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.归还清点ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel4 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel5 = New System.Windows.Forms.ToolStripStatusLabel()
@@ -33,7 +37,7 @@ Partial Class frmMain
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.系统ToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.系统ToolStripMenuItem, Me.库存管理ToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 28)
@@ -52,6 +56,31 @@ Partial Class frmMain
         Me.退出ToolStripMenuItem.Name = "退出ToolStripMenuItem"
         Me.退出ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
         Me.退出ToolStripMenuItem.Text = "退出"
+        '
+        '库存管理ToolStripMenuItem
+        '
+        Me.库存管理ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.库存器材明细ToolStripMenuItem, Me.库存警告ToolStripMenuItem, Me.归还清点ToolStripMenuItem})
+        Me.库存管理ToolStripMenuItem.Name = "库存管理ToolStripMenuItem"
+        Me.库存管理ToolStripMenuItem.Size = New System.Drawing.Size(81, 24)
+        Me.库存管理ToolStripMenuItem.Text = "库存管理"
+        '
+        '库存器材明细ToolStripMenuItem
+        '
+        Me.库存器材明细ToolStripMenuItem.Name = "库存器材明细ToolStripMenuItem"
+        Me.库存器材明细ToolStripMenuItem.Size = New System.Drawing.Size(168, 24)
+        Me.库存器材明细ToolStripMenuItem.Text = "库存器材明细"
+        '
+        '库存警告ToolStripMenuItem
+        '
+        Me.库存警告ToolStripMenuItem.Name = "库存警告ToolStripMenuItem"
+        Me.库存警告ToolStripMenuItem.Size = New System.Drawing.Size(168, 24)
+        Me.库存警告ToolStripMenuItem.Text = "库存警告"
+        '
+        '归还清点ToolStripMenuItem
+        '
+        Me.归还清点ToolStripMenuItem.Name = "归还清点ToolStripMenuItem"
+        Me.归还清点ToolStripMenuItem.Size = New System.Drawing.Size(168, 24)
+        Me.归还清点ToolStripMenuItem.Text = "归还清点"
         '
         'StatusStrip1
         '
@@ -95,6 +124,10 @@ Partial Class frmMain
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents 系统ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 退出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 库存管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 库存器材明细ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 库存警告ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 归还清点ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel

@@ -11,4 +11,16 @@ Public Class frmMain
     Private Sub 退出ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出ToolStripMenuItem.Click
         Me.Close()
     End Sub
+
+    Private Sub 库存器材明细ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 库存器材明细ToolStripMenuItem.Click
+        StockDetailForm.Show()
+    End Sub
+
+    Private Sub 库存警告ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 库存警告ToolStripMenuItem.Click
+        InventoryWarningForm.Show()
+    End Sub
+
+    Private Sub 归还清点ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 归还清点ToolStripMenuItem.Click
+        ReturnInventoryForm.Show()
+    End Sub
 End Class
