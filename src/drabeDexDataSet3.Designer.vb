@@ -422,6 +422,12 @@ Namespace drabeDexDataSet3TableAdapters
         Public Function DeleteQueryBH(ByVal BH As String) As Integer
             Return Execute("DELETE FROM CGDDNR WHERE BH = @BH", "@BH", BH)
         End Function
+
+        ''' <summary>A line of order BH; Descri keeps the GYSXZID of the selection line it came from.</summary>
+        Public Function InsertQuery(ByVal BH As String, ByVal BM As String, ByVal MC As String, ByVal SL As Decimal, ByVal Price As Decimal, ByVal GuiG As String, ByVal JLDW As String, ByVal Descri As String) As Integer
+            Return Execute("INSERT INTO CGDDNR (BH, BM, MC, SL, Price, GuiG, JLDW, Descri) VALUES (@BH, @BM, @MC, @SL, @Price, @GuiG, @JLDW, @Descri)",
+                "@BH", BH, "@BM", BM, "@MC", MC, "@SL", SL, "@Price", Price, "@GuiG", GuiG, "@JLDW", JLDW, "@Descri", Descri)
+        End Function
     End Class
 
     ''' <summary>
@@ -435,6 +441,17 @@ Namespace drabeDexDataSet3TableAdapters
 
         Public Function Fill(ByVal dataTable As drabeDexDataSet3.GYSXZDataTable) As Integer
             Return FillTable(dataTable, "SELECT GYSXZID, BH, DateOn, GYS, Address, Phone, BM, MC, SL, Price, GuiG, JLDW, Status, XD, Descri FROM GYSXZ")
+        End Function
+
+        ''' <summary>The lines of the given status and ordered state (审核 / 否: free to be ordered).</summary>
+        Public Function FillByXD(ByVal dataTable As drabeDexDataSet3.GYSXZDataTable, ByVal Status As String, ByVal XD As String) As Integer
+            Return FillTable(dataTable, "SELECT GYSXZID, BH, DateOn, GYS, Address, Phone, BM, MC, SL, Price, GuiG, JLDW, Status, XD, Descri FROM GYSXZ WHERE Status = @Status AND XD = @XD",
+                "@Status", Status, "@XD", XD)
+        End Function
+
+        ''' <summary>Marks a line taken into an order (是) or not (否).</summary>
+        Public Function UpdateXD(ByVal XD As String, ByVal GYSXZID As Integer) As Integer
+            Return Execute("UPDATE GYSXZ SET XD = @XD WHERE GYSXZID = @GYSXZID", "@XD", XD, "@GYSXZID", GYSXZID)
         End Function
 
         ''' <summary>
@@ -476,6 +493,16 @@ Namespace drabeDexDataSet3TableAdapters
     Public Class DHDTableAdapter
         Inherits UpdatingTableAdapter
 
+        Private Const SelectSql As String = "SELECT DHDID, BH, DDBH, DaetOn, CGLX, CK, GYS, JHFS, JHSJ, JHR, JHAddress, Phone, FKYD, SFKP, FPLX, JKFS, ZFFS, YFJS, YunFei, WLGS, WLLXR, WLPhone, Price, JBR, BM, Status, Descri FROM DHD"
+
+        Public Function Fill(ByVal dataTable As drabeDexDataSet3.DHDDataTable) As Integer
+            Return FillTable(dataTable, SelectSql)
+        End Function
+
+        Public Function FillByStatus(ByVal dataTable As drabeDexDataSet3.DHDDataTable, ByVal Status As String) As Integer
+            Return FillTable(dataTable, SelectSql & " WHERE Status = @Status", "@Status", Status)
+        End Function
+
         ''' <summary>Sets the status of the arrival note BH (审核 = free, 入库 = taken by a stock-in note).</summary>
         Public Function FH(ByVal Status As String, ByVal BH As String) As Integer
             Return Execute("UPDATE DHD SET Status = @Status WHERE BH = @BH", "@Status", Status, "@BH", BH)
@@ -485,6 +512,10 @@ Namespace drabeDexDataSet3TableAdapters
     ''' <summary>到货单内容 (DHDNR).</summary>
     Public Class DHDNRTableAdapter
         Inherits UpdatingTableAdapter
+
+        Public Function Fill(ByVal dataTable As drabeDexDataSet3.DHDNRDataTable) As Integer
+            Return FillTable(dataTable, "SELECT DHDNRID, BH, BM, MC, SL, Price, GuiG, JLDW, Descri FROM DHDNR")
+        End Function
     End Class
 
     ''' <summary>入库单 (RKD).</summary>
@@ -596,6 +627,16 @@ Namespace drabeDexDataSet3TableAdapters
 
         Public Function DELETEQUERYBH(ByVal BH As String) As Integer
             Return Execute("DELETE FROM RKDNR WHERE BH = @BH", "@BH", BH)
+        End Function
+
+        Public Function InsertQuery(ByVal BH As String, ByVal BM As String, ByVal MC As String, ByVal SL As Decimal, ByVal Price As Decimal, ByVal GuiG As String, ByVal JLDW As String, ByVal Descri As String) As Integer
+            Return Execute("INSERT INTO RKDNR (BH, BM, MC, SL, Price, GuiG, JLDW, Descri) VALUES (@BH, @BM, @MC, @SL, @Price, @GuiG, @JLDW, @Descri)",
+                "@BH", BH, "@BM", BM, "@MC", MC, "@SL", SL, "@Price", Price, "@GuiG", GuiG, "@JLDW", JLDW, "@Descri", Descri)
+        End Function
+
+        Public Function UpdateQuery(ByVal BM As String, ByVal MC As String, ByVal SL As Decimal, ByVal Price As Decimal, ByVal GuiG As String, ByVal JLDW As String, ByVal Descri As String, ByVal Original_RKDNRID As Integer) As Integer
+            Return Execute("UPDATE RKDNR SET BM = @BM, MC = @MC, SL = @SL, Price = @Price, GuiG = @GuiG, JLDW = @JLDW, Descri = @Descri WHERE RKDNRID = @Original_RKDNRID",
+                "@BM", BM, "@MC", MC, "@SL", SL, "@Price", Price, "@GuiG", GuiG, "@JLDW", JLDW, "@Descri", Descri, "@Original_RKDNRID", Original_RKDNRID)
         End Function
     End Class
 

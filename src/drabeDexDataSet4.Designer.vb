@@ -168,36 +168,64 @@ Namespace drabeDexDataSet4TableAdapters
     ''' <summary>付款单 (FKD).</summary>
     Public Class FKDTableAdapter
         Inherits UpdatingTableAdapter
+
+        Public Function Fill(ByVal dataTable As drabeDexDataSet4.FKDDataTable) As Integer
+            Return FillTable(dataTable, "SELECT FKDID, BH, GLDD, DateOn, GYS, LXR, Phone, FKFS, JSJE, SFJE, JMJE, ZH, MC, JBR, BM, Status, Descri FROM FKD")
+        End Function
     End Class
 
     ''' <summary>付款单内容 (FKDNR): the payables (DYBH = YFD.BH) a payment note pays.</summary>
     Public Class FKDNRTableAdapter
         Inherits UpdatingTableAdapter
+
+        Public Function Fill(ByVal dataTable As drabeDexDataSet4.FKDNRDataTable) As Integer
+            Return FillTable(dataTable, "SELECT FKDNRID, BH, DYBH, Price, Status FROM FKDNR")
+        End Function
     End Class
 
     ''' <summary>账户信息 (ZHXX): the accounts payments are made from, with their balance YE.</summary>
     Public Class ZHXXTableAdapter
         Inherits UpdatingTableAdapter
+
+        Public Function Fill(ByVal dataTable As drabeDexDataSet4.ZHXXDataTable) As Integer
+            Return FillTable(dataTable, "SELECT ZHXXID, ZH, YE, Descri FROM ZHXX")
+        End Function
     End Class
 
     ''' <summary>账户明细 (ZHMX): the movements of an account.</summary>
     Public Class ZHMXTableAdapter
         Inherits UpdatingTableAdapter
+
+        Public Function Fill(ByVal dataTable As drabeDexDataSet4.ZHMXDataTable) As Integer
+            Return FillTable(dataTable, "SELECT ZHMXID, ZH, BH, DateOn, Price, Descri FROM ZHMX")
+        End Function
     End Class
 
     ''' <summary>预付单 (YUFD).</summary>
     Public Class YUFDTableAdapter
         Inherits UpdatingTableAdapter
+
+        Public Function Fill(ByVal dataTable As drabeDexDataSet4.YUFDDataTable) As Integer
+            Return FillTable(dataTable, "SELECT YUFDID, BH, Price, GYS, DateOn FROM YUFD")
+        End Function
     End Class
 
     ''' <summary>The 预付 sum shown on frmFKD (Expr1).</summary>
     Public Class DataTable1TableAdapter
         Inherits TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As drabeDexDataSet4.DataTable1DataTable) As Integer
+            Return FillTable(dataTable, "SELECT SUM(Price) AS Expr1 FROM YUFD")
+        End Function
     End Class
 
     ''' <summary>The 已付 sum shown on frmFKD (Expr1).</summary>
     Public Class DataTable2TableAdapter
         Inherits TableAdapterBase
+
+        Public Function Fill(ByVal dataTable As drabeDexDataSet4.DataTable2DataTable) As Integer
+            Return FillTable(dataTable, "SELECT SUM(SFJE) AS Expr1 FROM FKD")
+        End Function
     End Class
 
     ''' <summary>

@@ -47,7 +47,7 @@ Partial Public Class frmCGDD
     ''' Marks a non-numeric amount as soon as focus leaves the box; a numeric value clears the mark
     ''' with an empty message.
     ''' </summary>
-    Private Sub PriceTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PriceTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriceTextBox.Validated
         If Not IsNumeric(PriceTextBox.Text) Then
             ErrorProvider1.SetError(PriceTextBox, "请输入数字")
         Else
@@ -260,12 +260,12 @@ Partial Public Class frmCGDD
             ' delete.
             jg1 = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "提示")
             ' The grid loop must run before DeleteQueryBH: it reads each line's supplier-selection
-            ' key from column 7 of CGDDNRDataGridView, which still holds this order's lines only
+            ' key from column 8 of CGDDNRDataGridView, which still holds this order's lines only
             ' while BHTextBox keeps them loaded.
             If jg1 = vbYes Then
                 '修改供与选择中供应商寻单的信息
                 For i = 0 To CGDDNRDataGridView.RowCount - 1
-                    GYSXZTableAdapter.XDFH(CGDDNRDataGridView.Rows(i).Cells(7).Value)
+                    GYSXZTableAdapter.XDFH(CGDDNRDataGridView.Rows(i).Cells(8).Value)
                 Next
 
                 '使供应商选择表恢复标准
@@ -422,7 +422,7 @@ Partial Public Class frmCGDD
         Dim i7 As Decimal
 
         ' Each row adds its column 4 by column 5 to i7, e.g. 3 × 12.50 gives 37.50. Column 8 is
-        ' passed to XDFH here, where the delete handler uses column 7.
+        ' passed to XDFH here, as in the delete handler.
         For i = 0 To CGDDNRDataGridView.RowCount - 1
             '获取待更新内容
             s1 = CGDDNRDataGridView.Rows(i).Cells(2).Value

@@ -24,7 +24,7 @@ Partial Public Class frmCGDD
         End Select
     End Sub
 
-    Private Sub frmCGDD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmCGDD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.YFDTableAdapter.Fill(Me.DrabeDexDataSet3.YFD)
         ' Each adapter's connection is closed right after its fill, so none stays open during the
         ' loads that follow.

@@ -23,6 +23,11 @@ Partial Class frmMain
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.系统ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.退出ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.采购管理ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.采购订单ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.到货单ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.入库单ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.付款单ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel4 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel5 = New System.Windows.Forms.ToolStripStatusLabel()
@@ -33,7 +38,7 @@ Partial Class frmMain
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.系统ToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.系统ToolStripMenuItem, Me.采购管理ToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 28)
@@ -52,6 +57,37 @@ Partial Class frmMain
         Me.退出ToolStripMenuItem.Name = "退出ToolStripMenuItem"
         Me.退出ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
         Me.退出ToolStripMenuItem.Text = "退出"
+        '
+        '采购管理ToolStripMenuItem
+        '
+        Me.采购管理ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.采购订单ToolStripMenuItem, Me.到货单ToolStripMenuItem, Me.入库单ToolStripMenuItem, Me.付款单ToolStripMenuItem})
+        Me.采购管理ToolStripMenuItem.Name = "采购管理ToolStripMenuItem"
+        Me.采购管理ToolStripMenuItem.Size = New System.Drawing.Size(81, 24)
+        Me.采购管理ToolStripMenuItem.Text = "采购管理"
+        '
+        '采购订单ToolStripMenuItem
+        '
+        Me.采购订单ToolStripMenuItem.Name = "采购订单ToolStripMenuItem"
+        Me.采购订单ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.采购订单ToolStripMenuItem.Text = "采购订单"
+        '
+        '到货单ToolStripMenuItem
+        '
+        Me.到货单ToolStripMenuItem.Name = "到货单ToolStripMenuItem"
+        Me.到货单ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.到货单ToolStripMenuItem.Text = "到货单"
+        '
+        '入库单ToolStripMenuItem
+        '
+        Me.入库单ToolStripMenuItem.Name = "入库单ToolStripMenuItem"
+        Me.入库单ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.入库单ToolStripMenuItem.Text = "入库单"
+        '
+        '付款单ToolStripMenuItem
+        '
+        Me.付款单ToolStripMenuItem.Name = "付款单ToolStripMenuItem"
+        Me.付款单ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.付款单ToolStripMenuItem.Text = "付款单"
         '
         'StatusStrip1
         '
@@ -95,6 +131,11 @@ Partial Class frmMain
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents 系统ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 退出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 采购管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 采购订单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 到货单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 入库单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 付款单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel

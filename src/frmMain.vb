@@ -11,4 +11,20 @@ Public Class frmMain
     Private Sub 退出ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出ToolStripMenuItem.Click
         Me.Close()
     End Sub
+
+    Private Sub 采购订单ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 采购订单ToolStripMenuItem.Click
+        frmCGDD.Show()
+    End Sub
+
+    Private Sub 到货单ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 到货单ToolStripMenuItem.Click
+        frmDHD.Show()
+    End Sub
+
+    Private Sub 入库单ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 入库单ToolStripMenuItem.Click
+        frmRKD.Show()
+    End Sub
+
+    Private Sub 付款单ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 付款单ToolStripMenuItem.Click
+        frmFKD.Show()
+    End Sub
 End Class

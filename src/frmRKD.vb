@@ -416,12 +416,12 @@ Public Class frmRKD
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs)
-        frmRKNRA.Show()
+        frmRKDNRA.Show()
     End Sub
 
 
     Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs)
-        frmRKNRM.Show()
+        frmRKDNRM.Show()
     End Sub
 
 
