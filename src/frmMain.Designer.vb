@@ -31,6 +31,11 @@ Partial Class frmMain
         Me.库存器材明细ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.库存警告ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.归还清点ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.采购管理ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.采购订单ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.到货单ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.入库单ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.付款单ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel4 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel5 = New System.Windows.Forms.ToolStripStatusLabel()
@@ -41,7 +46,7 @@ Partial Class frmMain
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.系统ToolStripMenuItem, Me.租赁管理ToolStripMenuItem, Me.库存管理ToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.系统ToolStripMenuItem, Me.租赁管理ToolStripMenuItem, Me.库存管理ToolStripMenuItem, Me.采购管理ToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 28)
@@ -111,6 +116,37 @@ Partial Class frmMain
         Me.归还清点ToolStripMenuItem.Size = New System.Drawing.Size(168, 24)
         Me.归还清点ToolStripMenuItem.Text = "归还清点"
         '
+        '采购管理ToolStripMenuItem
+        '
+        Me.采购管理ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.采购订单ToolStripMenuItem, Me.到货单ToolStripMenuItem, Me.入库单ToolStripMenuItem, Me.付款单ToolStripMenuItem})
+        Me.采购管理ToolStripMenuItem.Name = "采购管理ToolStripMenuItem"
+        Me.采购管理ToolStripMenuItem.Size = New System.Drawing.Size(81, 24)
+        Me.采购管理ToolStripMenuItem.Text = "采购管理"
+        '
+        '采购订单ToolStripMenuItem
+        '
+        Me.采购订单ToolStripMenuItem.Name = "采购订单ToolStripMenuItem"
+        Me.采购订单ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.采购订单ToolStripMenuItem.Text = "采购订单"
+        '
+        '到货单ToolStripMenuItem
+        '
+        Me.到货单ToolStripMenuItem.Name = "到货单ToolStripMenuItem"
+        Me.到货单ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.到货单ToolStripMenuItem.Text = "到货单"
+        '
+        '入库单ToolStripMenuItem
+        '
+        Me.入库单ToolStripMenuItem.Name = "入库单ToolStripMenuItem"
+        Me.入库单ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.入库单ToolStripMenuItem.Text = "入库单"
+        '
+        '付款单ToolStripMenuItem
+        '
+        Me.付款单ToolStripMenuItem.Name = "付款单ToolStripMenuItem"
+        Me.付款单ToolStripMenuItem.Size = New System.Drawing.Size(152, 24)
+        Me.付款单ToolStripMenuItem.Text = "付款单"
+        '
         'StatusStrip1
         '
         Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel4, Me.ToolStripStatusLabel5})
@@ -161,6 +197,11 @@ Partial Class frmMain
     Friend WithEvents 库存器材明细ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 库存警告ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 归还清点ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 采购管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 采购订单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 到货单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 入库单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 付款单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
