@@ -8,6 +8,9 @@ Public Class ContractInfoForm
     End Sub
 
     Private Sub ContractInfoForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono sizes a tool strip text box to its text, which leaves an empty one 0 wide; keep the
+        ' designer's width so the search text can be typed.
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New Size(79, 0)
 
         Me.HireTableAdapter.FillByshenhe(Me.DrabeDexDataSet2.Hire)
 

@@ -25,6 +25,9 @@ Partial Public Class frmCGDD
     End Sub
 
     Private Sub frmCGDD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono sizes a tool strip text box to its text, which leaves an empty one 0 wide; keep the
+        ' designer's width so the search text can be typed.
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New Size(79, 0)
         Me.YFDTableAdapter.Fill(Me.DrabeDexDataSet3.YFD)
         ' Each adapter's connection is closed right after its fill, so none stays open during the
         ' loads that follow.

@@ -49,6 +49,9 @@ Partial Public Class frmHire
     ''' GetPo, and then applies permissions.
     ''' </summary>
     Private Sub frmHire_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono sizes a tool strip text box to its text, which leaves an empty one 0 wide; keep the
+        ' designer's width so the search text can be typed.
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New Size(60, 0)
         Me.DataTable1TableAdapter.Fill(Me.DrabeDexDataSet11.DataTable1)
         Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
         Me.HireTableAdapter.Connection.Close()

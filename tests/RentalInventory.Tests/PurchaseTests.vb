@@ -21,7 +21,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub NewPurchaseOrderIsSavedUnapproved()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim f As frmCGDD = NewOrder(NewSelection())
                 Assert.Equal({"记录已经成功添加"}, Ui.Messages)
                 Dim order As DataRow = TestDb.Query("SELECT * FROM CGDD WHERE BH = @p0", f.BHTextBox.Text).Rows(0)
@@ -35,7 +35,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub PickingSupplierLinesMakesTheOrderLines()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim xz As String = NewSelection()
                 Forms.frmMain.采购订单ToolStripMenuItem.PerformClick()
                 Dim f As frmCGDD = Forms.frmCGDD
@@ -54,7 +54,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub CancellingANewOrderDropsItsLinesAndGivesThemBack()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim xz As String = NewSelection()
                 Forms.frmMain.采购订单ToolStripMenuItem.PerformClick()
                 Dim f As frmCGDD = Forms.frmCGDD
@@ -72,7 +72,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub EditingAPurchaseOrderSavesIt()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim f As frmCGDD = NewOrder(NewSelection())
                 f.ToolStripButton2.PerformClick()
                 Assert.True(f.Button4.Visible)
@@ -88,7 +88,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub DeletingAPurchaseOrderGivesItsSelectionLinesBack()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim xz As String = NewSelection()
                 Dim f As frmCGDD = NewOrder(xz)
                 Dim bh As String = f.BHTextBox.Text
@@ -102,7 +102,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub ApprovingAPurchaseOrderCreatesItsPayable()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim xz As String = NewSelection()
                 Dim f As frmCGDD = NewOrder(xz)
                 f.ToolStripButton6.PerformClick()
@@ -118,7 +118,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub RevokingAPurchaseOrderRemovesItsPayable()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim xz As String = NewSelection()
                 Dim f As frmCGDD = NewOrder(xz)
                 f.ToolStripButton6.PerformClick()
@@ -132,7 +132,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub SearchingPurchaseOrdersByTypeShowsOnlyThatType()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim lx As String = "类型" & NewTag()
                 TestDb.Query("INSERT INTO CGDD (BH, DateOn, JHSJ, LX, Status, Price) VALUES (@p0, GETDATE(), GETDATE(), @p1, N'未审核', 1)", "CGDD" & NewTag(), lx)
                 Forms.frmMain.采购订单ToolStripMenuItem.PerformClick()
@@ -150,7 +150,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub PrintingPurchaseOrdersShowsThemInAPreview()
-        Run(Sub()
+        Ui.Run(Sub()
                 TestDb.Query("INSERT INTO CGDD (BH, DateOn, JHSJ, LX, Status, Price) VALUES (@p0, GETDATE(), GETDATE(), N'设备采购', N'未审核', 1)", "CGDD" & NewTag())
                 Forms.frmMain.采购订单ToolStripMenuItem.PerformClick()
                 Assert.Equal("采购订单明细表", Preview(Sub() Forms.frmCGDD.ToolStripButton3.PerformClick()))
@@ -159,7 +159,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub PurchaseOrderChecks()
-        Run(Sub()
+        Ui.Run(Sub()
                 Forms.frmMain.采购订单ToolStripMenuItem.PerformClick()
                 Dim f As frmCGDD = Forms.frmCGDD
                 f.ToolStripButton1.PerformClick()
@@ -192,7 +192,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub NewStockInNoteIsSavedAndTakesItsArrivalNote()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim dhd As String = NewArrivalNote()
                 Dim f As frmRKD = NewNote(dhd)
                 Assert.Equal({"记录已经成功添加"}, Ui.Messages)
@@ -207,7 +207,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub PickingAnArrivalNoteFillsTheNote()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim dhd As String = NewArrivalNote()
                 Dim taken As String = NewArrivalNote()
                 TestDb.Query("UPDATE DHD SET Status = N'入库' WHERE BH = @p0", taken)
@@ -231,7 +231,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub CancellingANewStockInNoteDropsItsLines()
-        Run(Sub()
+        Ui.Run(Sub()
                 Forms.frmMain.入库单ToolStripMenuItem.PerformClick()
                 Dim f As frmRKD = Forms.frmRKD
                 NewSecond()
@@ -247,7 +247,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub AddingALineShowsItInTheNote()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim f As frmRKD = NewNote(NewArrivalNote())
                 AddLine(f, "2", "300000")
                 Assert.Equal("记录已经成功添加", Ui.Messages.Last())
@@ -262,7 +262,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub EditingALineSavesIt()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim f As frmRKD = NewNote(NewArrivalNote())
                 AddLine(f, "2", "300000")
                 f.RKDNRDataGridView.CurrentCell = f.RKDNRDataGridView.Rows(0).Cells(1)
@@ -283,7 +283,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub DeletingALineRemovesIt()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim f As frmRKD = NewNote(NewArrivalNote())
                 AddLine(f, "2", "300000")
                 AddLine(f, "1", "300000")
@@ -299,7 +299,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub EditingAStockInNoteSavesIt()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim f As frmRKD = NewNote(NewArrivalNote())
                 f.ToolStripButton2.PerformClick()
                 f.LXComboBox.Text = "直接入库"
@@ -313,7 +313,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub DeletingAStockInNoteFreesItsArrivalNote()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim dhd As String = NewArrivalNote()
                 Dim f As frmRKD = NewNote(dhd)
                 Dim bh As String = f.BHTextBox.Text
@@ -327,7 +327,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub ApprovingAStockInNotePutsItsLinesInStock()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim f As frmRKD = NewNote(NewArrivalNote())
                 AddLine(f, "2", "300000")
                 f.ToolStripButton6.PerformClick()
@@ -345,7 +345,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub RevokingAStockInNoteTakesItsLinesOutOfStock()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim dhd As String = NewArrivalNote()
                 Dim f As frmRKD = NewNote(dhd)
                 AddLine(f, "2", "300000")
@@ -361,7 +361,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub SearchingStockInNotesByNumberShowsThatNote()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim bh As String = "RKD" & NewTag()
                 TestDb.Query("INSERT INTO RKD (BH, DateOn, LX, Status) VALUES (@p0, GETDATE(), N'直接入库', N'未审核')", bh)
                 Forms.frmMain.入库单ToolStripMenuItem.PerformClick()
@@ -378,7 +378,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub PrintingStockInNotesShowsThemInAPreview()
-        Run(Sub()
+        Ui.Run(Sub()
                 TestDb.Query("INSERT INTO RKD (BH, DateOn, LX, Status) VALUES (@p0, GETDATE(), N'直接入库', N'未审核')", "RKD" & NewTag())
                 Forms.frmMain.入库单ToolStripMenuItem.PerformClick()
                 Assert.Equal("入库单明细表", Preview(Sub() Forms.frmRKD.ToolStripButton3.PerformClick()))
@@ -387,7 +387,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub StockInNoteChecks()
-        Run(Sub()
+        Ui.Run(Sub()
                 Forms.frmMain.入库单ToolStripMenuItem.PerformClick()
                 Dim f As frmRKD = Forms.frmRKD
                 f.ToolStripButton1.PerformClick()
@@ -421,7 +421,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub ArrivalNotesShowTheirDataAndTheSaveItemSavesThem()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim dhd As String = NewArrivalNote()
                 Forms.frmMain.到货单ToolStripMenuItem.PerformClick()
                 Dim f As frmDHD = Forms.frmDHD
@@ -439,7 +439,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub PaymentNotesShowThePayablesAndTheNotes()
-        Run(Sub()
+        Ui.Run(Sub()
                 Dim tag As String = NewTag()
                 TestDb.Query("INSERT INTO YFD (BH, CGDH, DateOn, Price, GYS, Status) VALUES (@p0, @p1, GETDATE(), 5000, @p2, N'未付款')", "YFD" & tag, "CGDD" & tag, Supplier)
                 TestDb.Query("INSERT INTO FKD (BH, GLDD, DateOn, GYS, SFJE, Status) VALUES (@p0, @p1, GETDATE(), @p2, 5000, N'未审核')", "FKD" & tag, "CGDD" & tag, Supplier)
@@ -455,33 +455,6 @@ Public Class PurchaseTests
     End Sub
 
     ' ---- helpers ----
-
-    ''' <summary>
-    ''' Ui.Run; afterwards the forms are closed and the boxes hosted in their tool strips disposed: Mono 6.8
-    ''' finalizes a ToolStripTextBox / ToolStripComboBox at exit even when its form was disposed, and that
-    ''' finalizer disposes the box, which lays out the dead tool strip and fails the run (GDI+ InvalidParameter).
-    ''' </summary>
-    Private Shared Sub Run(ByVal body As Action)
-        Ui.Run(Sub()
-                   Try
-                       body()
-                   Finally
-                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                           f.Close()
-                       Next
-                       Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-                       For Each formField As FieldInfo In Forms.GetType().GetFields(flags)
-                           Dim f As Object = formField.GetValue(Forms)
-                           If TypeOf f Is Form Then
-                               For Each field As FieldInfo In f.GetType().GetFields(flags)
-                                   Dim host As ToolStripControlHost = TryCast(field.GetValue(f), ToolStripControlHost)
-                                   If host IsNot Nothing AndAlso host.Control IsNot Nothing Then host.Control.Dispose()
-                               Next
-                           End If
-                       Next
-                   End Try
-               End Sub)
-    End Sub
 
     Private Shared Function NewTag() As String
         Return Guid.NewGuid().ToString("N").Substring(0, 10)

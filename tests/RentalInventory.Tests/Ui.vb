@@ -82,10 +82,12 @@ Public Module Ui
                 ' Mono's message box keeps its text and its buttons in private fields.
                 Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
-                Dim buttons() As Button = f.GetType().GetField("buttons", flags).GetValue(f)
-                Dim wanted As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.None)
-                Dim button As Button = If(buttons.FirstOrDefault(Function(x) x IsNot Nothing AndAlso x.DialogResult = wanted), buttons(0))
-                button.PerformClick()
+                ' Its buttons answer through handlers named after the result (OkClick, YesClick, NoClick …).
+                If Answers.Count > 0 Then
+                    f.GetType().GetMethod(Answers.Dequeue().ToString() & "Click", flags).Invoke(f, {Nothing, EventArgs.Empty})
+                Else
+                    CType(f.GetType().GetField("buttons", flags).GetValue(f), Button())(0).PerformClick()
+                End If
                 Continue For
             End If
             Dim match = Dialogs.FirstOrDefault(Function(d) d.Key = f.Name OrElse d.Key = f.GetType().Name)
