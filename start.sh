@@ -11,6 +11,6 @@ mkdir -p data
 mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe "$port" data/drabeDex.db src/Database/drabeDex.sql > data/sqlserver.log 2>&1 &
 server=$!
 trap 'kill $server 2>/dev/null' EXIT
-until grep -q listening data/sqlserver.log; do kill -0 $server || { cat data/sqlserver.log; exit 1; }; sleep 0.2; done
+until grep -qs listening data/sqlserver.log; do kill -0 $server || { cat data/sqlserver.log; exit 1; }; sleep 0.2; done
 cd src/bin/Debug/net48
 MONO_IOMAP=all mono RentalInventory.exe
