@@ -556,7 +556,7 @@ Partial Class frmCGDD
         '
         Me.ToolStripComboBox1.BackColor = System.Drawing.SystemColors.ScrollBar
         Me.ToolStripComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ToolStripComboBox1.Items.AddRange(New Object() {"显示全部", "编号", "申请时间", "采购类型", "仓库", "经办人", "申请部门", "状态"})
+        Me.ToolStripComboBox1.Items.AddRange(New Object() {"显示全部", "采购订单号", "订购时间", "采购类型", "仓库", "经办人", "部门", "状态"})
         Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
         Me.ToolStripComboBox1.Size = New System.Drawing.Size(133, 51)
         '

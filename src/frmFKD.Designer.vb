@@ -1003,7 +1003,7 @@ Partial Class frmFKD
         '
         'DateOnDateTimePicker
         '
-        Me.DateOnDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKDBindingSource, "DateOn", True))
+        Me.DateOnDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FKDBindingSource, "DateOn", True))
         Me.DateOnDateTimePicker.Location = New System.Drawing.Point(113, 119)
         Me.DateOnDateTimePicker.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.DateOnDateTimePicker.Name = "DateOnDateTimePicker"

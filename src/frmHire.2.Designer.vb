@@ -462,7 +462,7 @@ Partial Class frmHire
         '
         Me.ToolStripComboBox1.BackColor = System.Drawing.SystemColors.ScrollBar
         Me.ToolStripComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ToolStripComboBox1.Items.AddRange(New Object() {"显示全部", "合同单编号", "客户编号", "客户名称", "联系人姓名", "联系人电话", "状态"})
+        Me.ToolStripComboBox1.Items.AddRange(New Object() {"显示全部", "合同单编号", "客户编号", "客户名称", "联系人", "联系电话", "状态"})
         Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
         Me.ToolStripComboBox1.Size = New System.Drawing.Size(101, 48)
         '

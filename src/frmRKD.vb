@@ -716,7 +716,7 @@ Public Class frmRKD
                 Me.RKDTableAdapter.Connection.Close()
             End If
         End If
-        If ToolStripComboBox1.Text = "部门" Then
+        If ToolStripComboBox1.Text = "申请部门" Then
             If ToolStripTextBox1.Text <> "" Then
                 Me.RKDTableAdapter.FillByBM(Me.DrabeDexDataSet3.RKD, ToolStripTextBox1.Text)
                 Me.RKDTableAdapter.Connection.Close()

@@ -133,8 +133,9 @@ Public Class PurchaseTests
     <Fact>
     Public Sub SearchingPurchaseOrdersByTypeShowsOnlyThatType()
         Ui.Run(Sub()
-                Dim lx As String = "类型" & NewTag()
-                TestDb.Query("INSERT INTO CGDD (BH, DateOn, JHSJ, LX, Status, Price) VALUES (@p0, GETDATE(), GETDATE(), @p1, N'未审核', 1)", "CGDD" & NewTag(), lx)
+                Dim lx As String = "类型" & NewTag(), bh As String = "CGDD" & NewTag()
+                TestDb.Query("INSERT INTO CGDD (BH, DateOn, JHSJ, LX, BM, Status, Price) VALUES (@p0, GETDATE(), GETDATE(), @p1, @p2, N'未审核', 1), " &
+                             "(@p3, GETDATE(), GETDATE(), N'设备采购', N'工程部', N'未审核', 1)", bh, lx, "采购部" & lx, "CGDD" & NewTag())
                 Forms.frmMain.采购订单ToolStripMenuItem.PerformClick()
                 Dim f As frmCGDD = Forms.frmCGDD
                 f.TabControl1.SelectedTab = f.TabPage2
@@ -145,6 +146,18 @@ Public Class PurchaseTests
                 Ui.Pump()
                 Assert.Equal(1, f.CGDDDataGridView.RowCount)
                 Assert.Equal(lx, f.CGDDDataGridView.Rows(0).Cells(2).Value)
+                Ui.Choose(f.ToolStripComboBox1, "采购订单号")
+                f.ToolStripTextBox1.Text = bh
+                f.ToolStripButton5.PerformClick()
+                Assert.Equal({bh}, Column(f.CGDDDataGridView, 0))
+                Ui.Choose(f.ToolStripComboBox1, "部门")
+                f.ToolStripTextBox1.Text = "采购部" & lx
+                f.ToolStripButton5.PerformClick()
+                Assert.Equal({bh}, Column(f.CGDDDataGridView, 0))
+                Ui.Choose(f.ToolStripComboBox1, "订购时间")
+                f.ToolStripTextBox1.Text = "昨天"
+                f.ToolStripButton5.PerformClick()
+                Assert.Equal({"时间格式错误 "}, Ui.Messages)
             End Sub)
     End Sub
 
@@ -362,8 +375,8 @@ Public Class PurchaseTests
     <Fact>
     Public Sub SearchingStockInNotesByNumberShowsThatNote()
         Ui.Run(Sub()
-                Dim bh As String = "RKD" & NewTag()
-                TestDb.Query("INSERT INTO RKD (BH, DateOn, LX, Status) VALUES (@p0, GETDATE(), N'直接入库', N'未审核')", bh)
+                Dim bh As String = "RKD" & NewTag(), other As String = "RKD" & NewTag(), bm As String = "部门" & NewTag()
+                TestDb.Query("INSERT INTO RKD (BH, DateOn, LX, BM, Status) VALUES (@p0, GETDATE(), N'直接入库', N'工程部', N'未审核'), (@p1, GETDATE(), N'直接入库', @p2, N'未审核')", bh, other, bm)
                 Forms.frmMain.入库单ToolStripMenuItem.PerformClick()
                 Dim f As frmRKD = Forms.frmRKD
                 f.TabControl1.SelectedTab = f.TabPage2
@@ -373,6 +386,10 @@ Public Class PurchaseTests
                 f.ToolStripButton5.PerformClick()
                 Assert.Equal(1, f.RKDDataGridView.RowCount)
                 Assert.Equal(bh, f.BHTextBox.Text)
+                Ui.Choose(f.ToolStripComboBox1, "申请部门")
+                f.ToolStripTextBox1.Text = bm
+                f.ToolStripButton5.PerformClick()
+                Assert.Equal({other}, Column(f.RKDDataGridView, 1))
             End Sub)
     End Sub
 
@@ -442,7 +459,8 @@ Public Class PurchaseTests
         Ui.Run(Sub()
                 Dim tag As String = NewTag()
                 TestDb.Query("INSERT INTO YFD (BH, CGDH, DateOn, Price, GYS, Status) VALUES (@p0, @p1, GETDATE(), 5000, @p2, N'未付款')", "YFD" & tag, "CGDD" & tag, Supplier)
-                TestDb.Query("INSERT INTO FKD (BH, GLDD, DateOn, GYS, SFJE, Status) VALUES (@p0, @p1, GETDATE(), @p2, 5000, N'未审核')", "FKD" & tag, "CGDD" & tag, Supplier)
+                TestDb.Query("INSERT INTO FKD (BH, GLDD, DateOn, GYS, SFJE, Status) VALUES (@p0, @p1, '2026-03-05', @p2, 5000, N'未审核'), " &
+                             "(@p3, @p1, '2026-04-06', N'上海恒通工程机械有限公司', 1200, N'审核')", "FKD" & tag, "CGDD" & tag, Supplier, "FKD2" & tag)
                 TestDb.Query("INSERT INTO FKDNR (BH, DYBH, Price, Status) VALUES (@p0, @p1, 5000, N'未审核')", "FKD" & tag, "YFD" & tag)
                 Forms.frmMain.付款单ToolStripMenuItem.PerformClick()
                 Dim f As frmFKD = Forms.frmFKD
@@ -451,6 +469,10 @@ Public Class PurchaseTests
                 Assert.Contains("FKD" & tag, Column(f.FKDDataGridView, 0))
                 Assert.Contains("YFD" & tag, Column(f.FKDNRDataGridView, 1))
                 Assert.Equal(CDec(TestDb.Scalar("SELECT SUM(SFJE) FROM FKD")), CDec(f.Expr1TextBox.Text))
+                f.TabControl1.SelectedTab = f.TabPage1
+                Assert.Equal({"FKD" & tag, Supplier, "未审核", "5000", "2026-03-05"}, {f.BHTextBox.Text, f.GYSComboBox.Text, f.StatusTextBox.Text, CDec(f.SFJETextBox.Text).ToString("0"), f.DateOnDateTimePicker.Value.ToString("yyyy-MM-dd")})
+                f.BindingNavigatorMoveNextItem.PerformClick()
+                Assert.Equal({"FKD2" & tag, "上海恒通工程机械有限公司", "审核", "1200", "2026-04-06"}, {f.BHTextBox.Text, f.GYSComboBox.Text, f.StatusTextBox.Text, CDec(f.SFJETextBox.Text).ToString("0"), f.DateOnDateTimePicker.Value.ToString("yyyy-MM-dd")})
             End Sub)
     End Sub
 

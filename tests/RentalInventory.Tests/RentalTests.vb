@@ -171,7 +171,8 @@ Public Class RentalTests
     Public Sub SearchListsTheContractsOfTheChosenField()
         Ui.Run(Sub()
                    AddContract("HT-T-FIND", "在租")
-                   TestDb.Query("UPDATE Hire SET KHBH = N'KH002' WHERE BH = @p0", "HT-T-FIND")
+                   AddContract("HT-T-FIND2", "在租")
+                   TestDb.Query("UPDATE Hire SET KHBH = N'KH002', JBR = N'联系人FIND', Phone = N'13900009999' WHERE BH = @p0", "HT-T-FIND")
                    Forms.frmMain.租赁ToolStripMenuItem.PerformClick()
                    Dim hire As frmHire = Forms.frmHire
                    hire.TabControl1.SelectedTab = hire.TabPage2
@@ -184,6 +185,15 @@ Public Class RentalTests
                    hire.ToolStripButton5.PerformClick()
                    Assert.Contains("HT-T-FIND", Values(hire.RKDDataGridView, 1))
                    Assert.All(Values(hire.RKDDataGridView, 2), Sub(c) Assert.Equal("KH002", c))
+                   Ui.Choose(hire.ToolStripComboBox1, "联系电话")
+                   hire.ToolStripTextBox1.Text = "13800138001"
+                   hire.ToolStripButton5.PerformClick()
+                   Assert.Contains("HT-T-FIND2", Values(hire.RKDDataGridView, 1))
+                   Assert.DoesNotContain("HT-T-FIND", Values(hire.RKDDataGridView, 1))
+                   Ui.Choose(hire.ToolStripComboBox1, "联系人")
+                   hire.ToolStripTextBox1.Text = "联系人FIND"
+                   hire.ToolStripButton5.PerformClick()
+                   Assert.Equal({"HT-T-FIND"}, Values(hire.RKDDataGridView, 1))
                    hire.ToolStripComboBox1.SelectedItem = "显示全部"
                    hire.ToolStripButton5.PerformClick()
                    Assert.Equal(TestDb.Scalar("SELECT COUNT(*) FROM Hire"), hire.RKDDataGridView.Rows.Count)
