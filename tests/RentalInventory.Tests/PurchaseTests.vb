@@ -133,9 +133,9 @@ Public Class PurchaseTests
     <Fact>
     Public Sub SearchingPurchaseOrdersByTypeShowsOnlyThatType()
         Ui.Run(Sub()
-                Dim lx As String = "类型" & NewTag(), bh As String = "CGDD" & NewTag()
+                Dim lx As String = "类型" & NewTag(), bh As String = "CGDD" & NewTag(), other As String = "CGDD" & NewTag()
                 TestDb.Query("INSERT INTO CGDD (BH, DateOn, JHSJ, LX, BM, Status, Price) VALUES (@p0, GETDATE(), GETDATE(), @p1, @p2, N'未审核', 1), " &
-                             "(@p3, GETDATE(), GETDATE(), N'设备采购', N'工程部', N'未审核', 1)", bh, lx, "采购部" & lx, "CGDD" & NewTag())
+                             "(@p3, GETDATE(), GETDATE(), N'设备采购', N'工程部', N'未审核', 1)", bh, lx, "采购部" & lx, other)
                 Forms.frmMain.采购订单ToolStripMenuItem.PerformClick()
                 Dim f As frmCGDD = Forms.frmCGDD
                 f.TabControl1.SelectedTab = f.TabPage2
@@ -147,9 +147,9 @@ Public Class PurchaseTests
                 Assert.Equal(1, f.CGDDDataGridView.RowCount)
                 Assert.Equal(lx, f.CGDDDataGridView.Rows(0).Cells(2).Value)
                 Ui.Choose(f.ToolStripComboBox1, "采购订单号")
-                f.ToolStripTextBox1.Text = bh
+                f.ToolStripTextBox1.Text = other
                 f.ToolStripButton5.PerformClick()
-                Assert.Equal({bh}, Column(f.CGDDDataGridView, 0))
+                Assert.Equal({other}, Column(f.CGDDDataGridView, 0))
                 Ui.Choose(f.ToolStripComboBox1, "部门")
                 f.ToolStripTextBox1.Text = "采购部" & lx
                 f.ToolStripButton5.PerformClick()

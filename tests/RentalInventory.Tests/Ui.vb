@@ -98,6 +98,7 @@ Public Module Ui
             End If
         Next
     End Sub
+
     ''' <summary>Picks an item of a drop-down list by the text the list offers (Mono takes any text set as SelectedItem).</summary>
     Public Sub Choose(ByVal box As ToolStripComboBox, ByVal item As String)
         Assert.Contains(item, box.Items.Cast(Of String)())
