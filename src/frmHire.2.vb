@@ -22,10 +22,9 @@ Partial Public Class frmHire
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim str6 As String
-        ' Builds the shared receivable code from the current time down to the minute. The parts
-        ' are not zero-padded, so its length varies, and every submit within the same minute
-        ' produces the same code.
-        str6 = "YSBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
+        ' Builds the shared receivable code from the current time down to the second, each part
+        ' zero-padded to its full width.
+        str6 = "YSBH" & Format(Now, "yyyyMMddHHmmss")
         Dim str7 As String
         ' The description is captured before any branch below overwrites DescriTextBox with
         ' schedule text, so the saved rows carry what the user typed.
@@ -109,10 +108,11 @@ Partial Public Class frmHire
                                                             ' "押金" and left as "待付".
                                                             YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, TextBox7.Text, TextBox7.Text, JBRComboBox.Text, DateOnDateTimePicker.Value, "押金", 0, "", Today, "待付", "", 1, 1, 0)
 
-                                                            ' The monthly plan only builds schedule text: no
-                                                            ' rent receivable or settlement row is inserted in
-                                                            ' this branch.
+                                                            ' The monthly plan, like the others, starts with a
+                                                            ' rent receivable dated today, then one receivable
+                                                            ' and one settlement row per later month.
                                                             If ComboBox1.Text = "月付" Then
+                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text), JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
                                                                 Dim str20 As String
                                                                 str20 = ""
 
@@ -139,15 +139,17 @@ Partial Public Class frmHire
                                                                     Data_GetMonth_Last_Day2 = Data_GetMonth_Last_Day(DDDD.AddMonths(cccc))
 
                                                                     str20 = str20.ToString & DDDD.AddMonths(cccc) & "需要付款：" & CSng(TextBox8.Text) & "元"
+                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text), JBRComboBox.Text, DDDD.AddMonths(cccc), str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                    JSDTableAdapter.InsertQuery(StrStr1, TextBox2.Text, BHTextBox.Text, Year(DDDD.AddMonths(cccc)), Month(DDDD.AddMonths(cccc)), Data_GetMonth_First_Day2, Data_GetMonth_Last_Day2, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
                                                                 Next
                                                                 DescriTextBox.Text = str20
                                                             End If
 
                                                             If ComboBox1.Text = "季付" Then
                                                                 ' An up-front rent receivable dated today, with
-                                                                ' TextBox8 as the amount and TextBox8×12 as the
-                                                                ' second amount, is added before the quarterly ones.
-                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                ' TextBox8 as the monthly rent and TextBox8×3 as the
+                                                                ' amount due, is added before the quarterly ones.
+                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 3, JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
 
                                                                 Dim str20 As String
                                                                 str20 = ""
@@ -157,11 +159,11 @@ Partial Public Class frmHire
                                                                 Dim StrStr1 As String
                                                                 Dim DDDD As New DateTime
 
-                                                                ' The month count divided by 4 is rounded to an
-                                                                ' Integer by VB's banker's rounding. 12 months gives
-                                                                ' 3 quarters (+3, +6, +9 months), and 14 months
-                                                                ' gives 3.5, which rounds to 4.
-                                                                bbbb = TextBox11.Text / 4
+                                                                ' Computed as months/3−1 and rounded to an Integer
+                                                                ' by VB's banker's rounding. 12 months gives 3
+                                                                ' quarters (+3, +6, +9 months) after the up-front
+                                                                ' one, and 24 months gives 7.
+                                                                bbbb = TextBox11.Text / 3 - 1
                                                                 aaaa = 1
                                                                 DDDD = DateOnDateTimePicker.Value
                                                                 For cccc = aaaa To bbbb
@@ -188,7 +190,7 @@ Partial Public Class frmHire
                                                                     ' One receivable per quarter, dated on that
                                                                     ' quarter's payment date and otherwise identical to
                                                                     ' the up-front row.
-                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, DDDD.AddMonths(cccc * 3), str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 3, JBRComboBox.Text, DDDD.AddMonths(cccc * 3), str7, 0, "", Today, "待付", "", 1, 1, 0)
 
                                                                     '计算场地租金
                                                                     JSDTableAdapter.InsertQuery(StrStr1, TextBox2.Text, BHTextBox.Text, Year(DDDD.AddMonths(cccc * 3)), Month(DDDD.AddMonths(cccc * 3)), Data_GetMonth_First_Day2, Data_GetMonth_Last_Day2, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
@@ -208,7 +210,7 @@ Partial Public Class frmHire
                                                                 ' As with quarterly, an up-front receivable dated
                                                                 ' today comes first. This branch inserts receivables
                                                                 ' only, with no settlement rows.
-                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 6, JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
 
 
                                                                 Data_GetMonth_First_Day = New DateTime(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
@@ -238,7 +240,7 @@ Partial Public Class frmHire
                                                                     ' rent.
                                                                     str20 = str20.ToString & DDDD.AddMonths(cccc * 6) & "需要付款：" & CSng(TextBox8.Text) * 6 & "元"
 
-                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, DDDD.AddMonths(cccc * 6), str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 6, JBRComboBox.Text, DDDD.AddMonths(cccc * 6), str7, 0, "", Today, "待付", "", 1, 1, 0)
                                                                 Next
                                                                 DescriTextBox.Text = str20
                                                             End If
@@ -285,14 +287,13 @@ Partial Public Class frmHire
                                                                     ' after the start.
                                                                     YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, DDDD.AddYears(eeee), str7, 0, "", Today, "待付", "", 1, 1, 0)
 
-                                                                    ' The settlement row's period is taken from the date
-                                                                    ' eeee months after the start, not eeee years, so
-                                                                    ' year 1's row covers the month right after the
-                                                                    ' start month.
-                                                                    Data_GetMonth_First_Day = New DateTime(DDDD.AddMonths(eeee).Year, DDDD.AddMonths(eeee).Month, 1)
-                                                                    MonthLastDay = Data_GetMonth_Last_Day(DDDD.AddMonths(eeee))
+                                                                    ' The settlement row's period is the month of the
+                                                                    ' date eeee years after the start, the receivable's
+                                                                    ' date.
+                                                                    Data_GetMonth_First_Day = New DateTime(DDDD.AddYears(eeee).Year, DDDD.AddYears(eeee).Month, 1)
+                                                                    MonthLastDay = Data_GetMonth_Last_Day(DDDD.AddYears(eeee))
 
-                                                                    JSDTableAdapter.InsertQuery(StrStr1, TextBox2.Text, BHTextBox.Text, Year(DDDD.AddMonths(eeee)), Month(DDDD.AddMonths(eeee)), Data_GetMonth_First_Day, MonthLastDay, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
+                                                                    JSDTableAdapter.InsertQuery(StrStr1, TextBox2.Text, BHTextBox.Text, Year(DDDD.AddYears(eeee)), Month(DDDD.AddYears(eeee)), Data_GetMonth_First_Day, MonthLastDay, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
                                                                 Next
                                                                 DescriTextBox.Text = str20
 
@@ -301,12 +302,14 @@ Partial Public Class frmHire
 
                                                         Catch ex As DBConcurrencyException
                                                             ' Any failure in the inserts or conversions above is
-                                                            ' reported here, and the method carries on to the
-                                                            ' lines after the Try. Rows already inserted before
+                                                            ' reported here and ends the save, with the submit
+                                                            ' buttons still shown. Rows already inserted before
                                                             ' the failure stay in place.
                                                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                                                            Exit Sub
                                                         Catch ex As Exception
                                                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                                                            Exit Sub
                                                         End Try
 
                                                         Dim str2 As String
@@ -349,6 +352,16 @@ Partial Public Class frmHire
     ''' counts as Button1_Click.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If Not IsNumeric(TextBox7.Text) Then
+            MsgBox("押金应为数字！", MsgBoxStyle.Exclamation, "提示 ")
+            Exit Sub
+        End If
+        If Not IsNumeric(TextBox8.Text) Then
+            MsgBox("租金应为数字！", MsgBoxStyle.Exclamation, "提示 ")
+            Exit Sub
+        End If
+        ' The month count follows the dates as the pickers' ValueChanged handlers set it.
+        TextBox11.Text = DateDiff("m", DateOnDateTimePicker.Value, DateTimePicker1.Value)
         Dim XZ As Single
         ' Whole calendar days between start and return, which can be negative if the return date
         ' is earlier. The day total is rent×days, for example 10 days at 50 gives 500.
@@ -374,8 +387,7 @@ Partial Public Class frmHire
             Dim DDDD As New DateTime
 
             ' Same count as the saving code: months−1 schedule lines from one month after the
-            ' start. An empty or non-numeric TextBox11 makes this conversion throw, and nothing
-            ' catches it in this handler.
+            ' start.
             bbbb = TextBox11.Text - 1
             aaaa = 1
             DDDD = DateOnDateTimePicker.Value
@@ -394,9 +406,9 @@ Partial Public Class frmHire
             Dim aaaa, bbbb, cccc As Integer
             Dim DDDD As New DateTime
 
-            ' Divided by 4 and rounded exactly as when saving, so the preview and the saved
+            ' months/3−1, rounded exactly as when saving, so the preview and the saved
             ' quarterly receivables list the same dates.
-            bbbb = TextBox11.Text / 4
+            bbbb = TextBox11.Text / 3 - 1
             aaaa = 1
             DDDD = DateOnDateTimePicker.Value
             For cccc = aaaa To bbbb

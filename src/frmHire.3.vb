@@ -19,8 +19,8 @@ Partial Public Class frmHire
     End Sub
     ''' <summary>
     ''' Runs for each cell being formatted, so besides striping rows it recomputes the column 8
-    ''' total over all rows every time. With rows holding 100, 50.5 and 0, TextBox8 becomes 150.5,
-    ''' and with no rows it becomes 0.
+    ''' total over all rows every time, in Decimal so that cents stay exact. With rows holding 100,
+    ''' 50.5 and 0, TextBox8 becomes 150.5, and with no rows it becomes 0.
     ''' </summary>
     Private Sub RKDNRDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKDNRDataGridView.CellFormatting
         If (e.RowIndex Mod 2 = 0) Then
@@ -28,13 +28,13 @@ Partial Public Class frmHire
         Else
             e.CellStyle.BackColor = Color.PowderBlue
         End If
-        ' CSng of an empty cell (Nothing) yields 0. A DBNull or non-numeric value throws, which
+        ' CDec of an empty cell (Nothing) yields 0. A DBNull or non-numeric value throws, which
         ' shows the message from inside formatting and leaves TextBox8 unchanged.
         Try
             Dim i As Integer = 0
-            Dim Num As Single = 0
+            Dim Num As Decimal = 0
             While i < RKDNRDataGridView.RowCount
-                Num += CSng(RKDNRDataGridView.Rows(i).Cells(8).Value)
+                Num += CDec(RKDNRDataGridView.Rows(i).Cells(8).Value)
                 i += 1
             End While
             ' Button3 validates TextBox8 and saves it as the rent, so the saved rent is this total
@@ -219,12 +219,14 @@ Partial Public Class frmHire
                 HireTableAdapter.UpdateQuery(BHTextBox.Text, TextBox1.Text, TextBox2.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox3.Text, CDate(DateOnDateTimePicker.Value), CDate(DateTimePicker1.Value), CDate("2069-1-1"), CKComboBox.Text, ts, "在租", CDec(TextBox7.Text), ComboBox1.Text, CDec(TextBox8.Text), CDec(TextBox10.Text))
             Catch ex As DBConcurrencyException
                 MsgBox(ex.Message, vbExclamation, "提示")
+                Exit Sub
             Catch ex As Exception
                 MsgBox(ex.Message, vbExclamation, "提示")
+                Exit Sub
             End Try
 
-            ' Both Catch branches only show the message and fall through, so the success message
-            ' and refill run whether or not UpdateQuery threw.
+            ' Both Catch branches show the message and leave, so the success message and refill
+            ' run only when UpdateQuery succeeded.
             Dim i As String
             i = "信息修改成功！"
             MsgBox(i, vbExclamation, "提示 ")
@@ -252,7 +254,7 @@ Partial Public Class frmHire
     ''' <summary>
     ''' Deletes an unapproved contract: first the Hire row by key, then the HireNR, YS and JSD rows
     ''' matched by BHTextBox.Text. All four calls share one Try, so a failure skips the later
-    ''' deletes while the earlier ones remain.
+    ''' deletes while the earlier ones remain, and shows the error instead of the success message.
     ''' </summary>
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
 
@@ -280,8 +282,10 @@ Partial Public Class frmHire
                 JSDTableAdapter.DeleteQueryHTBH(BHTextBox.Text)
             Catch ex As DBConcurrencyException
                 MsgBox(ex.Message, vbExclamation, "提示")
+                Exit Sub
             Catch ex As Exception
                 MsgBox(ex.Message, vbExclamation, "提示")
+                Exit Sub
             End Try
 
             Dim i As String

@@ -102,7 +102,7 @@ Partial Public Class frmHire
         Button5.Visible = True
         Call QK()
         '加载合同编号
-        BHTextBox.Text = "HT" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) & Hour(Now) & Minute(Now)
+        BHTextBox.Text = "HT" & Format(Now, "yyyyMMddHHmmss")
 
     End Sub
     ''' <summary>
@@ -116,7 +116,8 @@ Partial Public Class frmHire
 
         Try
 
-            Dim eCon As SqlConnection = New SqlConnection(myConnection)
+            ' Using closes the connection, and with it the reader, on success and on error.
+            Using eCon As SqlConnection = New SqlConnection(myConnection)
             eCon.Open()
             ' The customer number is passed as the named parameter @CustomerNumber.
             Dim eCmd As SqlCommand = New SqlCommand("SELECT CustomerName From Cus where CustomerNumber=@CustomerNumber", eCon)
@@ -134,6 +135,7 @@ Partial Public Class frmHire
 
 
             End While
+            End Using
 
         Catch ex As DBConcurrencyException
             ' A concurrency error and any other error, such as a failed open, both end in the same

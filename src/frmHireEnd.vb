@@ -120,6 +120,7 @@ Public Class frmHireEnd
     End Sub
 
     Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
+        If Me.DataGridView1.Rows.Count = 0 Then Exit Sub
         ' Cells(0) is HireID. The table is refilled afterwards so the grid shows the new status.
         Me.HireTableAdapter.SHENHE("完成", DataGridView1.CurrentRow.Cells(0).Value)
         Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
@@ -127,6 +128,7 @@ Public Class frmHireEnd
     End Sub
 
     Private Sub ToolStripButton7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
+        If Me.DataGridView1.Rows.Count = 0 Then Exit Sub
         Me.HireTableAdapter.SHENHE("审核", DataGridView1.CurrentRow.Cells(0).Value)
         Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
         Me.HireTableAdapter.Connection.Close()
@@ -143,6 +145,13 @@ Public Class frmHireEnd
             Exit Sub
         End If
 
+        ' A contract without items has no current item to return.
+        If DataGridView2.CurrentRow Is Nothing Then
+            Dim regmsg As String = "内容不能为空！"
+            MsgBox(regmsg, vbExclamation, "提示 ")
+            Exit Sub
+        End If
+
         ' Cells(6) is the item Status. An item already marked "归还" is not returned a second time.
         If DataGridView2.CurrentRow.Cells(6).Value.ToString = "归还" Then
             Dim regmsg As String = "该器材已经归还！"
@@ -150,9 +159,9 @@ Public Class frmHireEnd
             Exit Sub
         End If
 
-        frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
         ' Records the picker's date as the return time for the item whose HireNRID is in Cells(0).
         Me.HireNRTableAdapter.UpdateStatus("归还", DateOnDateTimePicker.Value, DataGridView2.CurrentRow.Cells(0).Value)
+        frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
         frmHire.HireNRTableAdapter.Connection.Close()
 
         ' Reloads the items so the returned one shows its new status. The button then stays off

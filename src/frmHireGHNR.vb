@@ -23,11 +23,11 @@ Public Class frmHireGHNR
             ' Non-numeric text fails conversion here and reaches the general Catch before any
             ' database call.
             HireSL = SLTextBox.Text
-            frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
-            frmHire.HireNRTableAdapter.Connection.Close()
 
             ' The key is cell 0 (HireNRID) of the item grid's current row, the line this form opened with.
             HireNRTableAdapter.UpdateStatus("归还", DateOnDateTimePicker.Value, frmHire.RKDNRDataGridView.CurrentRow.Cells(0).Value)
+            ' frmHire's item table is refilled after the update, so it holds the new status.
+            frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
             frmHire.HireNRTableAdapter.Connection.Close()
 
             MsgBox("归还完成！", MsgBoxStyle.Exclamation, "提示 ")

@@ -7,6 +7,7 @@ Public Class frmHireNR
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
     End Sub
 
@@ -37,8 +38,8 @@ Public Class frmHireNR
         Dim num1 As Decimal
         Dim num2 As Decimal
 
-        ' Column 3 is Status; only units showing "待租" can be added.
-        If DataGridView1.CurrentRow.Cells(3).Value <> "待租" Then
+        ' Column 3 is Status; only units showing "待租" can be added, and a product without units has none.
+        If DataGridView1.CurrentRow Is Nothing OrElse DataGridView1.CurrentRow.Cells(3).Value <> "待租" Then
             msg = "所选择器材当前不可租！"
             MsgBox(msg, MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
@@ -72,23 +73,25 @@ Public Class frmHireNR
             MsgBox("类型错误", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        ' TextBox8 on the order form holds its running total, and this price is added to it, e.g.
-        ' 100 + 25.5 gives 125.5.
-        num1 = CType(frmHire.TextBox8.Text, Single)
-        num2 = CType(PriceTextBox.Text, Single)
-        frmHire.TextBox8.Text = Convert.ToSingle(num2) + CType(frmHire.TextBox8.Text, Single)
+        ' TextBox8 on the order form holds its running total, and once the line is saved this price
+        ' is added to it in Decimal, e.g. 100 + 25.5 gives 125.5.
+        num1 = CType(frmHire.TextBox8.Text, Decimal)
+        num2 = CType(PriceTextBox.Text, Decimal)
         Try
             ' The order number from the order form ties the new line to that order.
             Me.HireNR2TableAdapter1.InsertQuery(BMTextBox.Text, TextBox1.Text, MCTextBox.Text, GuiGTextBox.Text, JLDWTextBox.Text, SLTextBox.Text, PriceTextBox.Text, PriceTextBox.Text, frmHire.BHTextBox.Text)
             frmHire.HireNR2TableAdapter.Fill(frmHire.DrabeDexDataSet2.HireNR2, frmHire.BHTextBox.Text)
             frmHire.HireNR2TableAdapter.Connection.Close()
             frmHire.HireTableAdapter.UpdateQueryZuJin(-PriceTextBox.Text, frmHire.BHTextBox.Text)
+            frmHire.TextBox8.Text = num2 + num1
             ' Column 0 is QCLBKID; marking the unit "租出" stops it passing the status check again.
             Me.DataTable1TableAdapter.UpdateStatus("租出", DataGridView1.CurrentRow.Cells(0).Value)
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
 

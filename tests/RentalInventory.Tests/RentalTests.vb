@@ -103,10 +103,18 @@ Public Class RentalTests
                        Dim row As DataRow = TestDb.Query("SELECT * FROM Hire WHERE BH = @p0", "HT-T-NEW-" & plan).Rows(0)
                        Assert.Equal({"KH001", "北京城建第一工程公司", "在租", plan, "月租"}, {row("KHBH"), row("KHMC"), row("Status"), row("FKFS"), row("JFFS")})
                        Assert.Equal({500D, 100D}, {CDec(row("YaJin")), CDec(row("Price"))})
-                       Dim deposit As DataRow = TestDb.Query("SELECT * FROM YS WHERE BH = @p0", "HT-T-NEW-" & plan).Rows.Cast(Of DataRow)().Single()
+                       Dim deposit As DataRow = TestDb.Query("SELECT * FROM YS WHERE BH = @p0 AND Descri = N'押金'", "HT-T-NEW-" & plan).Rows.Cast(Of DataRow)().Single()
                        Assert.Equal({"押金", "待付", "张伟"}, {deposit("Descri"), deposit("Status"), deposit("Employee")})
                        Assert.Equal(500D, CDec(deposit("SumFee")))
                    Next
+                   ' The monthly plan bills the first month's rent now and each later month on its date, with a settlement row for it.
+                   Dim rents As DataTable = TestDb.Query("SELECT SumFee, DateOn FROM YS WHERE BH = @p0 AND Descri <> N'押金' ORDER BY DateOn", "HT-T-NEW-月付")
+                   Assert.Equal({100D, 100D, 100D, 100D, 100D, 100D}, rents.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("SumFee"))))
+                   Assert.Equal({New Date(2024, 2, 1), New Date(2024, 3, 1), New Date(2024, 4, 1), New Date(2024, 5, 1), New Date(2024, 6, 1), Today},
+                                rents.Rows.Cast(Of DataRow)().Select(Function(r) CDate(r("DateOn")).Date))
+                   Assert.Equal({"2024-2", "2024-3", "2024-4", "2024-5", "2024-6"},
+                                TestDb.Query("SELECT ND, YD FROM JSD WHERE HTBH = @p0 ORDER BY YD", "HT-T-NEW-月付").Rows.Cast(Of DataRow)().Select(Function(r) r("ND") & "-" & r("YD")))
+                   Assert.Equal(0, TestDb.Scalar("SELECT COUNT(*) FROM YS WHERE BH = @p0 AND Descri <> N'押金'", "HT-T-NEW-短租"))
                    Assert.Equal({"您是否确定要提交该项记录", "信息添加成功！", "您是否确定要提交该项记录", "信息添加成功！"}, Ui.Messages)
                    hire.TabControl1.SelectedTab = hire.TabPage2
                    Assert.Contains("HT-T-NEW-月付", Values(hire.RKDDataGridView, 1))
@@ -131,6 +139,9 @@ Public Class RentalTests
                    Assert.Equal("9100", hire.TextBox12.Text)
                    Assert.Equal(New Date(2024, 2, 1) & "需要付款：3000元" & New Date(2024, 3, 1) & "需要付款：3000元", hire.DescriTextBox.Text)
                    Assert.Equal(0, TestDb.Scalar("SELECT COUNT(*) FROM Hire WHERE BH = @p0", hire.BHTextBox.Text))
+                   hire.TextBox8.Text = ""
+                   hire.Button6.PerformClick()
+                   Assert.Equal({"租金应为数字！"}, Ui.Messages)
                    hire.Button2.PerformClick()
                End Sub)
     End Sub
@@ -450,8 +461,15 @@ Public Class RentalTests
                                                  f.Button2.PerformClick()
                                              End Sub)
                    hire.ToolStripButton4.PerformClick()
+                   TestDb.Query("INSERT INTO HWXX (BH, CPLX, CPMC, GuiG, JLDW, Price) VALUES (N'KB-T-NONE', N'空压机', N'移动空压机', N'10m3', N'台', 50)")
+                   Ui.WhenShown("frmHireNR", Sub(f As frmHireNR)
+                                                 ClickRow(f.HWXX1DataGridView, 0, "KB-T-NONE")
+                                                 f.Button1.PerformClick()
+                                                 f.Button2.PerformClick()
+                                             End Sub)
+                   hire.ToolStripButton4.PerformClick()
                    Assert.Equal({"客户编号不能为空！", "押金应为数字！", "租赁时间不能晚于归还时间！", "该单已经审核。", "该单已经审核，无法修改。",
-                                 "该单已经审核，无法删除。", "该合同已经审核，不能直接删除，请点击归还！", "所选择器材当前不可租！"}, Ui.Messages)
+                                 "该单已经审核，无法删除。", "该合同已经审核，不能直接删除，请点击归还！", "所选择器材当前不可租！", "所选择器材当前不可租！"}, Ui.Messages)
                    Assert.Equal({"审核", 1}, TestDb.Query("SELECT Status, (SELECT COUNT(*) FROM HireNR WHERE BH = @p0) FROM Hire WHERE BH = @p0", "HT-T-ERR").Rows(0).ItemArray)
                    Assert.Equal(0, TestDb.Scalar("SELECT COUNT(*) FROM KCZ WHERE BH = @p0", "HT-T-ERR"))
                End Sub)
@@ -461,15 +479,18 @@ Public Class RentalTests
     Public Sub HireEndRefusesWhatItsChecksForbid()
         Ui.Run(Sub()
                    AddContract("HT-T-END-ERR", "审核", "9951")
+                   AddContract("HT-T-END-EMPTY", "审核")
                    TestDb.Query("UPDATE HireNR SET Status = N'归还' WHERE BH = @p0", "HT-T-END-ERR")
                    Forms.frmMain.归还ToolStripMenuItem.PerformClick()
                    Dim hireEnd As frmHireEnd = Forms.frmHireEnd
+                   hireEnd.Button1.PerformClick()
+                   ClickRow(hireEnd.DataGridView1, 1, "HT-T-END-EMPTY")
                    hireEnd.Button1.PerformClick()
                    ClickRow(hireEnd.DataGridView1, 1, "HT-T-END-ERR")
                    ClickRow(hireEnd.DataGridView2, 4, "9951")
                    hireEnd.Button1.PerformClick()
                    hireEnd.TextBox5.Text = "一"
-                   Assert.Equal({"合同编号不能为空！", "该器材已经归还！", "数量应为数字！"}, Ui.Messages)
+                   Assert.Equal({"合同编号不能为空！", "内容不能为空！", "该器材已经归还！", "数量应为数字！"}, Ui.Messages)
                    Assert.Equal("0", hireEnd.TextBox5.Text)
                End Sub)
     End Sub
