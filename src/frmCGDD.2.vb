@@ -226,8 +226,10 @@ Partial Public Class frmCGDD
             Me.CGDDTableAdapter.Connection.Close()
         Catch ex1 As Data.DBConcurrencyException
             MsgBox(ex1.Message, MsgBoxStyle.Exclamation, "提示")
+            Return
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Return
         End Try
 
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
@@ -405,8 +407,10 @@ Partial Public Class frmCGDD
 
         Catch ex1 As Data.DBConcurrencyException
             MsgBox(ex1.Message, MsgBoxStyle.Exclamation, "提示")
+            Return
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Return
         End Try
 
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")

@@ -159,11 +159,12 @@ Partial Public Class frmCGDD
         Button4.Visible = False
         Button5.Visible = True
 
-        ' Each date part is appended as its plain number, with no padding or separator, so the
-        ' length of the order number changes with the time of day. The CGDD prefix marks order
+        ' The clock is read once and written with fixed widths (yyyyMMddHHmmss), so both numbers
+        ' carry the same time and no two times give the same digits. The CGDD prefix marks order
         ' numbers and the YFD prefix marks freight numbers.
-        BHTextBox.Text = "CGDD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
-        YFDHTextBox.Text = "YFD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        Dim sj As String = Format(Date.Now, "yyyyMMddHHmmss")
+        BHTextBox.Text = "CGDD" & sj
+        YFDHTextBox.Text = "YFD" & sj
         ' Today carries a time of midnight, so the picker gets the date only.
         DateOnDateTimePicker.Value = Today
 

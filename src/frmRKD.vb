@@ -98,10 +98,10 @@ Public Class frmRKD
         Button5.Visible = True
 
         DateOnDateTimePicker.Value = Today
-        ' The parts are joined without zero padding, so the number's length varies: month 3 and
-        ' day 5 add "35", while month 11 and day 12 add "1112". Setting the text fires
-        ' BHTextBox_TextChanged, which reloads RKDNR for the new number.
-        BHTextBox.Text = "RKD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        ' The time is written with fixed widths (yyyyMMddHHmmss), so no two times give the same
+        ' number. Setting the text fires BHTextBox_TextChanged, which reloads RKDNR for the new
+        ' number.
+        BHTextBox.Text = "RKD" & Format(Date.Now, "yyyyMMddHHmmss")
 
     End Sub
 
@@ -291,16 +291,16 @@ Public Class frmRKD
                 ' SL, Price, GuiG, JLDW, Descri (indexes 0 to 8). So FBH holds BM, FBM holds MC,
                 ' FMC holds SL, FSL holds Price, FPRice holds GuiG, FGuig holds JLDW and FJLDW
                 ' holds Descri. Reordering the columns in the designer changes what gets written.
-                FBH = RKDNRDataGridView.Rows(j).Cells(2).Value
-                FBM = RKDNRDataGridView.Rows(j).Cells(3).Value
+                FBH = RKDNRDataGridView.Rows(j).Cells(2).Value.ToString
+                FBM = RKDNRDataGridView.Rows(j).Cells(3).Value.ToString
                 FMC = RKDNRDataGridView.Rows(j).Cells(4).Value
                 ' FSL and FMC are Strings, so FSL * FMC converts both to Double at run time. For
                 ' example, a row with SL 10 and Price 2.5 passes 25. Text that does not parse as a
                 ' number throws InvalidCastException.
                 FSL = RKDNRDataGridView.Rows(j).Cells(5).Value
-                FPRice = RKDNRDataGridView.Rows(j).Cells(6).Value
-                FGuig = RKDNRDataGridView.Rows(j).Cells(7).Value
-                FJLDW = RKDNRDataGridView.Rows(j).Cells(8).Value
+                FPRice = RKDNRDataGridView.Rows(j).Cells(6).Value.ToString
+                FGuig = RKDNRDataGridView.Rows(j).Cells(7).Value.ToString
+                FJLDW = RKDNRDataGridView.Rows(j).Cells(8).Value.ToString
                 '生成库存账
                 Me.DQKCTableAdapter.InsertQuery(Me.BHTextBox.Text, FBH, FSL, FMC, FSL * FMC, Today, CKComboBox.Text)
 
@@ -511,19 +511,19 @@ Public Class frmRKD
         End If
 
         Try
-            ' The FH call runs before InsertQuery, so if the insert fails the arrival note keeps
-            ' that change. It goes through frmDHD's default instance adapter, not this form's
+            Me.RKDTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, LXComboBox.Text, CKComboBox.Text, GYSComboBox.Text, JBRComboBox.Text, BMComboBox.Text, DescriTextBox.Text, DHDTextBox.Text)
+            ' The FH call runs after InsertQuery, so if the insert fails the arrival note stays
+            ' free. It goes through frmDHD's default instance adapter, not this form's
             ' DHDTableAdapter.
             frmDHD.DHDTableAdapter.FH("入库", DHDTextBox.Text)
-            Me.RKDTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, LXComboBox.Text, CKComboBox.Text, GYSComboBox.Text, JBRComboBox.Text, BMComboBox.Text, DescriTextBox.Text, DHDTextBox.Text)
             Me.RKDTableAdapter.FillByBH(Me.DrabeDexDataSet3.RKD, BHTextBox.Text)
             Me.RKDTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示") : Exit Sub
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示") : Exit Sub
         End Try
-        ' Runs whether or not the Try caught an exception.
+        ' Runs only when the Try caught no exception.
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
         Button1.Visible = False
         Button2.Visible = False
@@ -561,9 +561,9 @@ Public Class frmRKD
             Me.RKDTableAdapter.FillByBH(DrabeDexDataSet3.RKD, BHTextBox.Text)
             Me.RKDTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示") : Exit Sub
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示") : Exit Sub
         End Try
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
         Button3.Visible = False

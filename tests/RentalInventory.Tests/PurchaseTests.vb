@@ -201,6 +201,51 @@ Public Class PurchaseTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AnOrderTheDatabaseRefusesIsNotShownAsSaved()
+        Ui.Run(Sub()
+                Forms.frmMain.采购订单ToolStripMenuItem.PerformClick()
+                Dim f As frmCGDD = Forms.frmCGDD
+                NewSecond()
+                f.ToolStripButton1.PerformClick()
+                f.LXComboBox.Text = "设备采购"
+                f.GYSComboBox.Text = Supplier
+                f.EmployeeComboBox.Text = "张伟"
+                f.BMComboBox.Text = "采购部"
+                f.PriceTextBox.Text = "660000"
+                TestDb.WithoutTable("CGDD", Sub() f.Button1.PerformClick())
+                Assert.Equal(1, Ui.Messages.Count)
+                Assert.True(f.Button1.Visible)
+                f.Button1.PerformClick()
+                f.ToolStripButton2.PerformClick()
+                f.PriceTextBox.Text = "650000"
+                TestDb.WithoutTable("CGDD", Sub() f.Button4.PerformClick())
+                Assert.Equal("记录已经成功添加", Ui.Messages(1))
+                Assert.Equal(3, Ui.Messages.Count)
+                Assert.True(f.Button4.Visible)
+                Assert.Equal(660000D, CDec(TestDb.Scalar("SELECT Price FROM CGDD WHERE BH = @p0", f.BHTextBox.Text)))
+            End Sub)
+    End Sub
+
+    ''' <summary>In the small hours (05:mm:ss) the hour has one digit: the numbers still read as yyyyMMddHHmmss.</summary>
+    <Fact>
+    Public Sub NewOrderAndNoteNumbersAreTheTimeToTheSecond()
+        Ui.Run(Sub()
+                AtFiveInTheMorning(Sub()
+                                       Forms.frmMain.采购订单ToolStripMenuItem.PerformClick()
+                                       Forms.frmMain.入库单ToolStripMenuItem.PerformClick()
+                                       Dim before As Date = Now.AddSeconds(-1)
+                                       Forms.frmCGDD.ToolStripButton1.PerformClick()
+                                       Forms.frmRKD.ToolStripButton1.PerformClick()
+                                       Dim bh As String = Forms.frmCGDD.BHTextBox.Text
+                                       Assert.Equal("YFD" & bh.Substring(4), Forms.frmCGDD.YFDHTextBox.Text)
+                                       For Each number In {bh.Substring(4), Forms.frmRKD.BHTextBox.Text.Substring(3)}
+                                           Assert.InRange(Date.ParseExact(number, "yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture), before, Now)
+                                       Next
+                                   End Sub)
+            End Sub)
+    End Sub
+
     ' ---- stock-in notes (入库单) ----
 
     <Fact>
@@ -434,6 +479,51 @@ Public Class PurchaseTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ANoteTheDatabaseRefusesIsNotShownAsSavedAndLeavesItsArrivalNoteFree()
+        Ui.Run(Sub()
+                Dim dhd As String = NewArrivalNote()
+                Forms.frmMain.入库单ToolStripMenuItem.PerformClick()
+                Dim f As frmRKD = Forms.frmRKD
+                NewSecond()
+                f.ToolStripButton1.PerformClick()
+                Ui.WhenShown("frmDHDXZ", Sub(x As frmDHDXZ)
+                                             SelectRow(x.DHDDataGridView, dhd)
+                                             x.Button1.PerformClick()
+                                         End Sub)
+                f.Button5.PerformClick()
+                f.LXComboBox.Text = "采购入库"
+                f.JBRComboBox.Text = "李娜"
+                f.BMComboBox.Text = "仓储部"
+                TestDb.WithoutTable("RKD", Sub() f.Button1.PerformClick())
+                Assert.Equal(1, Ui.Messages.Count)
+                Assert.True(f.Button1.Visible)
+                Assert.Equal("审核", TestDb.Scalar("SELECT Status FROM DHD WHERE BH = @p0", dhd))
+                f.Button1.PerformClick()
+                f.ToolStripButton2.PerformClick()
+                f.LXComboBox.Text = "直接入库"
+                TestDb.WithoutTable("RKD", Sub() f.Button3.PerformClick())
+                Assert.Equal("记录已经成功添加", Ui.Messages(1))
+                Assert.Equal(3, Ui.Messages.Count)
+                Assert.True(f.Button3.Visible)
+                Assert.Equal("采购入库", TestDb.Scalar("SELECT LX FROM RKD WHERE BH = @p0", f.BHTextBox.Text))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ApprovingANoteWhoseLineHasNoSpecUnitOrRemark()
+        Ui.Run(Sub()
+                Dim f As frmRKD = NewNote(NewArrivalNote())
+                AddLine(f, "2", "300000")
+                TestDb.Query("UPDATE RKDNR SET GuiG = NULL, JLDW = NULL, Descri = NULL WHERE BH = @p0", f.BHTextBox.Text)
+                f.Button5.Focus()
+                Ui.Pump()
+                f.ToolStripButton6.PerformClick()
+                Assert.Equal("审核", TestDb.Scalar("SELECT Status FROM RKD WHERE BH = @p0", f.BHTextBox.Text))
+                Assert.Equal(2D, CDec(TestDb.Scalar("SELECT SL FROM KCZNR WHERE BH = @p0", f.BHTextBox.Text)))
+            End Sub)
+    End Sub
+
     ' ---- arrival notes (到货单) and payment notes (付款单) ----
 
     <Fact>
@@ -488,6 +578,21 @@ Public Class PurchaseTests
         While Now.Second = second
             Ui.Pump(20)
         End While
+    End Sub
+
+    ''' <summary>Runs action with the clock's time zone set so that the local time is between 05:00 and 06:00.</summary>
+    Private Shared Sub AtFiveInTheMorning(ByVal action As Action)
+        Dim zone As String = Environment.GetEnvironmentVariable("TZ")
+        Dim offset As Integer = (29 - Date.UtcNow.Hour) Mod 24
+        If offset > 14 Then offset -= 24
+        Environment.SetEnvironmentVariable("TZ", "Etc/GMT" & If(offset > 0, "-", "+") & Math.Abs(offset))
+        TimeZoneInfo.ClearCachedData()
+        Try
+            action()
+        Finally
+            Environment.SetEnvironmentVariable("TZ", zone)
+            TimeZoneInfo.ClearCachedData()
+        End Try
     End Sub
 
     ''' <summary>A new approved supplier selection with two lines not yet ordered; returns its number.</summary>

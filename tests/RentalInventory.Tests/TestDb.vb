@@ -55,6 +55,16 @@ Public Module TestDb
         Return table
     End Function
 
+    ''' <summary>Runs action with the table renamed away, so that the program's statements on it fail as on a database error.</summary>
+    Public Sub WithoutTable(ByVal table As String, ByVal action As Action)
+        Query("ALTER TABLE " & table & " RENAME TO " & table & "_away")
+        Try
+            action()
+        Finally
+            Query("ALTER TABLE " & table & "_away RENAME TO " & table)
+        End Try
+    End Sub
+
     Public Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
         Dim table As DataTable = Query(sql, values)
         If table.Rows.Count = 0 Then Return Nothing
