@@ -17,12 +17,13 @@ Public Class InventoryWarningForm
         ' designer's width so the search text can be typed.
         Me.ToolStripTextBox1.TextBox.MinimumSize = New Size(60, 0)
         Try
-            ' Any exception here is caught and dropped, so a failed load leaves the grid with no
-            ' rows and shows no message.
+            ' A failed load shows its error, so an empty grid is not taken for no stock.
             Me.HWXXTableAdapter1.Fill(Me.DrabeDexDataSet121.HWXX)
             Me.HWXXTableAdapter1.Connection.Close()
         Catch ex1 As Data.DBConcurrencyException
+            MsgBox(ex1.Message, MsgBoxStyle.Exclamation, "提示")
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
 
     End Sub

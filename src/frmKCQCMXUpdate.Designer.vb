@@ -223,6 +223,7 @@ Partial Class frmKCQCMXUpdate
         '
         'ComboBox1
         '
+        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataTable1BindingSource, "Status", True))
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Items.AddRange(New Object() {"待租", "租出", "维修"})
         Me.ComboBox1.Location = New System.Drawing.Point(362, 61)

@@ -42,8 +42,7 @@ Public Class frmKCQCMXUpdate
         End If
         Try
             ' The key is reread from the main grid's current row, so that selection must stay on
-            ' this record. Status comes from the unbound ComboBox1, which starts at "待租" on every
-            ' opening.
+            ' this record. Status comes from ComboBox1, which is bound to the record's status.
             Me.DataTable1TableAdapter.UpdateQuery(TextBox4.Text, TextBox1.Text, ComboBox1.Text, ComboBox2.Text, TextBox6.Text, CDec(StockDetailForm.DataGridView1.CurrentRow.Cells(0).Value))
             StockDetailForm.DataTable1TableAdapter.Fill(StockDetailForm.DrabeDexDataSet11.DataTable1)
             MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")

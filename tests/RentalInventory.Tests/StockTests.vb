@@ -118,6 +118,25 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub EditingAUnitKeepsTheStatusItHas()
+        Ui.Run(Sub()
+                   TestDb.Query("INSERT INTO QCLBK (BH, SerialNumber, CK, Status, Descri) VALUES (N'WJ001', N'7501', N'一号仓库', N'维修', N''), (N'FD001', N'7502', N'一号仓库', N'租出', N'')")
+                   Dim f As StockDetailForm = Nothing
+                   For Each unit In {({"7501", "维修"}), ({"7502", "租出"})}
+                       Dim id As Object = TestDb.Scalar("SELECT QCLBKID FROM QCLBK WHERE SerialNumber = @p0", unit(0))
+                       If f Is Nothing Then f = OpenStockDetail(id) Else f.DataGridView1.CurrentCell = RowOf(f.DataGridView1, 0, id).Cells(1)
+                       Ui.WhenShown("frmKCQCMXUpdate", Sub(u As frmKCQCMXUpdate)
+                                                           u.TextBox6.Text = "已检查"
+                                                           u.Button2.PerformClick()
+                                                           u.Close()
+                                                       End Sub)
+                       f.ToolStripButton2.PerformClick()
+                       Assert.Equal({unit(1), "已检查"}, Texts(TestDb.Query("SELECT Status, Descri FROM QCLBK WHERE QCLBKID = @p0", id).Rows(0)))
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DeletingAUnitAsksThenRemovesIt()
         Ui.Run(Sub()
                    TestDb.Query("INSERT INTO QCLBK (BH, SerialNumber, CK, Status, Descri) VALUES (N'JS001', N'7201', N'二号仓库', N'待租', N'')")
@@ -182,6 +201,14 @@ Public Class StockTests
                    f.ToolStripComboBox1.Text = "显示全部"
                    f.ToolStripButton5.PerformClick()
                    Assert.True(f.HWXXDataGridView.Rows.Count >= 4)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StockWarningShowsWhyItCannotLoad()
+        Ui.Run(Sub()
+                   TestDb.WithoutTable("HWXX", Sub() Forms.frmMain.库存警告ToolStripMenuItem.PerformClick())
+                   Assert.Contains("HWXX", Ui.Messages.Single())
                End Sub)
     End Sub
 
