@@ -179,6 +179,43 @@ Public Class RentalTests
     End Sub
 
     <Fact>
+    Public Sub ChangesTheDatabaseRefusesAreNotShownAsDone()
+        Ui.Run(Sub()
+                   AddContract("HT-T-REFUSED", "在租")
+                   Dim hire As frmHire = OpenContract("HT-T-REFUSED")
+                   hire.ToolStripButton2.PerformClick()
+                   hire.TextBox4.Text = "周杰"
+                   TestDb.WithoutTable("Hire", Sub() hire.Button3.PerformClick())
+                   Assert.True(hire.Button3.Visible)
+                   TestDb.WithoutTable("Hire", Sub() hire.ToolStripButton8.PerformClick())
+                   Dim stillOpen As Boolean = False
+                   Ui.WhenShown("frmHireNR", Sub(f As frmHireNR)
+                                                 ClickRow(f.HWXX1DataGridView, 0, "FD001")
+                                                 ClickRow(f.DataGridView1, 1, "2002")
+                                                 TestDb.WithoutTable("HireNR", Sub() f.Button1.PerformClick())
+                                                 stillOpen = f.Visible
+                                                 f.Button2.PerformClick()
+                                             End Sub)
+                   hire.ToolStripButton4.PerformClick()
+                   Assert.True(stillOpen)
+                   Assert.Equal(0D, CDec(hire.TextBox8.Text))
+                   hire.ToolStripButton1.PerformClick()
+                   hire.TextBox1.Text = "KH001"
+                   hire.TextBox2.Text = "北京城建第一工程公司"
+                   hire.TextBox4.Text = "刘明"
+                   hire.TextBox6.Text = "13800138001"
+                   hire.CKComboBox.SelectedItem = "月租"
+                   hire.ComboBox1.SelectedItem = "月付"
+                   TestDb.WithoutTable("YS", Sub() hire.Button1.PerformClick())
+                   Assert.True(hire.Button1.Visible)
+                   Assert.Equal(7, Ui.Messages.Count)
+                   Assert.Empty(Ui.Messages.Intersect({"信息修改成功！", "信息删除成功！", "记录已经成功添加", "信息添加成功！"}))
+                   Assert.Equal({"刘明", 0}, TestDb.Query("SELECT JBR, (SELECT COUNT(*) FROM HireNR WHERE BH = @p0) FROM Hire WHERE BH = @p0", "HT-T-REFUSED").Rows(0).ItemArray)
+                   Assert.Equal("待租", TestDb.Scalar("SELECT Status FROM QCLBK WHERE SerialNumber = '2002'"))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SearchListsTheContractsOfTheChosenField()
         Ui.Run(Sub()
                    AddContract("HT-T-FIND", "在租")
