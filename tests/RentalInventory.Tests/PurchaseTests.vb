@@ -483,19 +483,7 @@ Public Class PurchaseTests
     Public Sub ANoteTheDatabaseRefusesIsNotShownAsSavedAndLeavesItsArrivalNoteFree()
         Ui.Run(Sub()
                 Dim dhd As String = NewArrivalNote()
-                Forms.frmMain.入库单ToolStripMenuItem.PerformClick()
-                Dim f As frmRKD = Forms.frmRKD
-                NewSecond()
-                f.ToolStripButton1.PerformClick()
-                Ui.WhenShown("frmDHDXZ", Sub(x As frmDHDXZ)
-                                             SelectRow(x.DHDDataGridView, dhd)
-                                             x.Button1.PerformClick()
-                                         End Sub)
-                f.Button5.PerformClick()
-                f.LXComboBox.Text = "采购入库"
-                f.JBRComboBox.Text = "李娜"
-                f.BMComboBox.Text = "仓储部"
-                TestDb.WithoutTable("RKD", Sub() f.Button1.PerformClick())
+                Dim f As frmRKD = NewNote(dhd, "RKD")
                 Assert.Equal(1, Ui.Messages.Count)
                 Assert.True(f.Button1.Visible)
                 Assert.Equal("审核", TestDb.Scalar("SELECT Status FROM DHD WHERE BH = @p0", dhd))
@@ -643,8 +631,9 @@ Public Class PurchaseTests
         Return dhd
     End Function
 
-    ''' <summary>Opens 入库单 from the main menu and saves a new note of arrival note dhd (picked with 选择).</summary>
-    Private Shared Function NewNote(ByVal dhd As String) As frmRKD
+    ''' <summary>Opens 入库单 from the main menu and saves a new note of arrival note dhd (picked with 选择),
+    ''' with the table refusedBy, when given, renamed away while it saves.</summary>
+    Private Shared Function NewNote(ByVal dhd As String, Optional ByVal refusedBy As String = Nothing) As frmRKD
         Forms.frmMain.入库单ToolStripMenuItem.PerformClick()
         Dim f As frmRKD = Forms.frmRKD
         NewSecond()
@@ -657,7 +646,11 @@ Public Class PurchaseTests
         f.LXComboBox.Text = "采购入库"
         f.JBRComboBox.Text = "李娜"
         f.BMComboBox.Text = "仓储部"
-        f.Button1.PerformClick()
+        If refusedBy Is Nothing Then
+            f.Button1.PerformClick()
+        Else
+            TestDb.WithoutTable(refusedBy, Sub() f.Button1.PerformClick())
+        End If
         Return f
     End Function
 

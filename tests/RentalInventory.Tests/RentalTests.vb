@@ -40,6 +40,17 @@ Public Class RentalTests
         Return hire
     End Function
 
+    ''' <summary>Starts a new contract (新建) of customer KH001 with its contact and the payment plan.</summary>
+    Private Sub NewContract(ByVal hire As frmHire, ByVal plan As String)
+        hire.ToolStripButton1.PerformClick()
+        hire.TextBox1.Text = "KH001"
+        hire.TextBox2.Text = "北京城建第一工程公司"
+        hire.TextBox4.Text = "刘明"
+        hire.TextBox6.Text = "13800138001"
+        hire.CKComboBox.SelectedItem = "月租"
+        hire.ComboBox1.SelectedItem = plan
+    End Sub
+
     Private Function Values(ByVal grid As DataGridView, ByVal index As Integer) As String()
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).FormattedValue)).ToArray()
     End Function
@@ -86,14 +97,8 @@ Public Class RentalTests
                    Forms.frmMain.租赁ToolStripMenuItem.PerformClick()
                    Dim hire As frmHire = Forms.frmHire
                    For Each plan As String In {"月付", "短租"}
-                       hire.ToolStripButton1.PerformClick()
+                       NewContract(hire, plan)
                        hire.BHTextBox.Text = "HT-T-NEW-" & plan
-                       hire.TextBox1.Text = "KH001"
-                       hire.TextBox2.Text = "北京城建第一工程公司"
-                       hire.TextBox4.Text = "刘明"
-                       hire.TextBox6.Text = "13800138001"
-                       hire.CKComboBox.SelectedItem = "月租"
-                       hire.ComboBox1.SelectedItem = plan
                        hire.TextBox7.Text = "500"
                        hire.TextBox8.Text = "100"
                        hire.DateOnDateTimePicker.Value = New Date(2024, 1, 1)
@@ -199,13 +204,7 @@ Public Class RentalTests
                    hire.ToolStripButton4.PerformClick()
                    Assert.True(stillOpen)
                    Assert.Equal(0D, CDec(hire.TextBox8.Text))
-                   hire.ToolStripButton1.PerformClick()
-                   hire.TextBox1.Text = "KH001"
-                   hire.TextBox2.Text = "北京城建第一工程公司"
-                   hire.TextBox4.Text = "刘明"
-                   hire.TextBox6.Text = "13800138001"
-                   hire.CKComboBox.SelectedItem = "月租"
-                   hire.ComboBox1.SelectedItem = "月付"
+                   NewContract(hire, "月付")
                    TestDb.WithoutTable("YS", Sub() hire.Button1.PerformClick())
                    Assert.True(hire.Button1.Visible)
                    Assert.Equal(7, Ui.Messages.Count)
