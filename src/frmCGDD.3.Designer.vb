@@ -1,4 +1,0 @@
-Partial Class frmCGDD
-    Inherits System.Windows.Forms.Form
-
-End Class
