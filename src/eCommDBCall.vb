@@ -54,10 +54,6 @@ Public Class eCommDBCall
         Return Query("SELECT MC FROM ZFFS ORDER BY ZFFSID", Function(dr) New ZFFS With {.MC = Text(dr, "MC")})
     End Function
 
-    ''' <summary>Every Show… method closes its own connection, so nothing is left to release here.</summary>
-    Public Sub Class_Terminate_Renamed()
-    End Sub
-
     Private Function ReadHWXX(ByVal dr As SqlDataReader) As Object
         Return New HWXX With {.ID = CInt(dr("HWXXID")), .BH = Text(dr, "BH"), .CPLX = Text(dr, "CPLX"), .CPMC = Text(dr, "CPMC"),
             .GuiG = Text(dr, "GuiG"), .TXM = Text(dr, "TXM"), .PP = Text(dr, "PP"), .JLDW = Text(dr, "JLDW"), .JHJ = Number(dr, "JHJ"),

@@ -15,14 +15,13 @@ Partial Public Class frmHire
         For Each objEmployee In objReturn
             JBRComboBox.Items.Add(objEmployee.EmployeeName)
         Next
-        objAdoDbCall.Class_Terminate_Renamed()
     End Sub
     ''' <summary>
     ''' Runs for each cell being formatted, so besides striping rows it recomputes the column 8
     ''' total over all rows every time, in Decimal so that cents stay exact. With rows holding 100,
     ''' 50.5 and 0, TextBox8 becomes 150.5, and with no rows it becomes 0.
     ''' </summary>
-    Private Sub RKDNRDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKDNRDataGridView.CellFormatting
+    Private Sub HireNRDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles HireNRDataGridView.CellFormatting
         If (e.RowIndex Mod 2 = 0) Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -33,8 +32,8 @@ Partial Public Class frmHire
         Try
             Dim i As Integer = 0
             Dim Num As Decimal = 0
-            While i < RKDNRDataGridView.RowCount
-                Num += CDec(RKDNRDataGridView.Rows(i).Cells(8).Value)
+            While i < HireNRDataGridView.RowCount
+                Num += CDec(HireNRDataGridView.Rows(i).Cells(8).Value)
                 i += 1
             End While
             ' Button3 validates TextBox8 and saves it as the rent, so the saved rent is this total
@@ -62,45 +61,37 @@ Partial Public Class frmHire
     ''' </summary>
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
         If TextBox10.Text = "" Then
-            Dim i As String
-            i = "内容为空！审核无法进行。"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("内容为空！审核无法进行。", vbExclamation, "提示 ")
             Exit Sub
         End If
         If StatusTextBox.Text = "审核" Then
-            Dim i As String
-            i = "该单已经审核。"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("该单已经审核。", vbExclamation, "提示 ")
             Exit Sub
         End If
         If ComboBox2.Text = "" Then
-            Dim i As String
-            i = "仓库不能为空。"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("仓库不能为空。", vbExclamation, "提示 ")
             Exit Sub
         End If
-        Dim x
         ' vbDefaultButton2 makes No the default, so pressing Enter cancels.
-        x = MsgBox("您是否确定要审核该项记录", vbYesNo + vbCritical + vbDefaultButton2, "提示")
-        If x = vbYes Then
-            KCZTableAdapter.InsertQuery(BHTextBox.Text, CDate(DateOnDateTimePicker.Value), "租赁出库", ComboBox2.Text, "", JBRComboBox.Text, "", "")
+        If MsgBox("您是否确定要审核该项记录", vbYesNo + vbCritical + vbDefaultButton2, "提示") = vbYes Then
+            KCZTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, "租赁出库", ComboBox2.Text, "", JBRComboBox.Text, "", "")
             Dim i As Integer = 0
-            Dim x1, x2, x3, x4, x5, x6, x7 As String
-            While i < RKDNRDataGridView.RowCount
-                x1 = RKDNRDataGridView.Rows(i).Cells(1).Value
-                x2 = RKDNRDataGridView.Rows(i).Cells(3).Value
-                ' Quantity is the same -1 for every line here. DQKC receives x4 * x3, with both
+            Dim bm, mc, sl, price, guig, jldw, descri As String
+            While i < HireNRDataGridView.RowCount
+                bm = HireNRDataGridView.Rows(i).Cells(1).Value
+                mc = HireNRDataGridView.Rows(i).Cells(3).Value
+                ' Quantity is the same -1 for every line here. DQKC receives price * sl, with both
                 ' strings converted by late binding, so a cell 7 of 120 yields -120.
-                x3 = CStr(-1)
-                x4 = RKDNRDataGridView.Rows(i).Cells(7).Value
-                x5 = RKDNRDataGridView.Rows(i).Cells(4).Value
-                x6 = RKDNRDataGridView.Rows(i).Cells(5).Value
-                x7 = ""
+                sl = "-1"
+                price = HireNRDataGridView.Rows(i).Cells(7).Value
+                guig = HireNRDataGridView.Rows(i).Cells(4).Value
+                jldw = HireNRDataGridView.Rows(i).Cells(5).Value
+                descri = ""
                 ' The stock row is dated Today, not the lease date. No transaction or Try wraps
                 ' these inserts, so an exception on one line leaves the rows written before it in
                 ' place.
-                DQKCTableAdapter.InsertQuery(BHTextBox.Text, x1, x4, x3, x4 * x3, CDate(Today), ComboBox2.Text)
-                KCZNRTableAdapter.InsertQuery(BHTextBox.Text, x1, x2, x3, x4, x5, x6, x7)
+                DQKCTableAdapter.InsertQuery(BHTextBox.Text, bm, price, sl, price * sl, Today, ComboBox2.Text)
+                KCZNRTableAdapter.InsertQuery(BHTextBox.Text, bm, mc, sl, price, guig, jldw, descri)
                 i += 1
             End While
             ' The status is set only after all lines are written. The refill then lets the list
@@ -108,8 +99,6 @@ Partial Public Class frmHire
             HireTableAdapter.SHENHE("审核", CDec(TextBox10.Text))
             HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
             HireTableAdapter.Connection.Close()
-        Else
-
         End If
     End Sub
 
@@ -124,99 +113,71 @@ Partial Public Class frmHire
     ''' key, and a status other than "审核".
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim ts As String
-        ts = DescriTextBox.Text
+        Dim descri As String
+        descri = DescriTextBox.Text
         If TextBox1.Text = "" Then
-            Dim i As String
-            i = "客户编号不能为空！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("客户编号不能为空！", vbExclamation, "提示 ")
             Exit Sub
         End If
         If TextBox2.Text = "" Then
-            Dim i As String
-            i = "客户名称不能为空！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("客户名称不能为空！", vbExclamation, "提示 ")
             Exit Sub
         End If
         If BHTextBox.Text = "" Then
-            Dim i As String
-            i = "合同编号不能为空！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("合同编号不能为空！", vbExclamation, "提示 ")
             Exit Sub
         End If
         If TextBox4.Text = "" Then
-            Dim i As String
-            i = "联系人不能为空！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("联系人不能为空！", vbExclamation, "提示 ")
             Exit Sub
         End If
         If TextBox6.Text = "" Then
-            Dim i As String
-            i = "联系人电话不能为空！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("联系人电话不能为空！", vbExclamation, "提示 ")
             Exit Sub
         End If
         If CKComboBox.Text = "" Then
-            Dim i As String
-            i = "计费方式不能为空！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("计费方式不能为空！", vbExclamation, "提示 ")
             Exit Sub
         End If
         If ComboBox1.Text = "" Then
-            Dim i As String
-            i = "付款方式不能为空！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("付款方式不能为空！", vbExclamation, "提示 ")
             Exit Sub
         End If
         If Not IsNumeric(TextBox7.Text) Then
-            Dim i As String
-            i = "押金应为数字！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("押金应为数字！", vbExclamation, "提示 ")
             Exit Sub
         End If
         If Not IsNumeric(TextBox8.Text) Then
-            Dim i As String
-            i = "租金应为数字！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("租金应为数字！", vbExclamation, "提示 ")
             Exit Sub
         End If
         If Not IsNumeric(TextBox9.Text) Then
-            Dim i As String
-            i = "本次付款应为数字！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("本次付款应为数字！", vbExclamation, "提示 ")
             Exit Sub
         End If
 
         ' Compares full DateTime values, time of day included. Equal values pass, and only a
         ' strictly later start is rejected.
         If DateOnDateTimePicker.Value > DateTimePicker1.Value Then
-            Dim i As String
-            i = "租赁时间不能晚于归还时间！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("租赁时间不能晚于归还时间！", vbExclamation, "提示 ")
             Exit Sub
         End If
         If TextBox10.Text = "" Then
-            Dim i As String
-            i = "内容为空！修改无法进行。"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("内容为空！修改无法进行。", vbExclamation, "提示 ")
             Exit Sub
         End If
         If StatusTextBox.Text = "审核" Then
-            Dim i As String
-            i = "该单已经审核，无法修改。"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("该单已经审核，无法修改。", vbExclamation, "提示 ")
             Exit Sub
         End If
 
-        Dim x
-        x = MsgBox("您是否确定要提交该项记录", vbYesNo + vbCritical + vbDefaultButton2, "提示")
-        If x = vbYes Then
+        If MsgBox("您是否确定要提交该项记录", vbYesNo + vbCritical + vbDefaultButton2, "提示") = vbYes Then
 
             Try
                 ' Writes all header fields keyed by CDec(TextBox10.Text). The status argument is
                 ' always "在租", and a fixed date literal is passed in the slot after the return
                 ' date.
-                HireTableAdapter.UpdateQuery(BHTextBox.Text, TextBox1.Text, TextBox2.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox3.Text, CDate(DateOnDateTimePicker.Value), CDate(DateTimePicker1.Value), CDate("2069-1-1"), CKComboBox.Text, ts, "在租", CDec(TextBox7.Text), ComboBox1.Text, CDec(TextBox8.Text), CDec(TextBox10.Text))
+                HireTableAdapter.UpdateQuery(BHTextBox.Text, TextBox1.Text, TextBox2.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox3.Text, DateOnDateTimePicker.Value, DateTimePicker1.Value, CDate("2069-1-1"), CKComboBox.Text, descri, "在租", CDec(TextBox7.Text), ComboBox1.Text, CDec(TextBox8.Text), CDec(TextBox10.Text))
             Catch ex As DBConcurrencyException
                 MsgBox(ex.Message, vbExclamation, "提示")
                 Exit Sub
@@ -227,9 +188,7 @@ Partial Public Class frmHire
 
             ' Both Catch branches show the message and leave, so the success message and refill
             ' run only when UpdateQuery succeeded.
-            Dim i As String
-            i = "信息修改成功！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("信息修改成功！", vbExclamation, "提示 ")
             Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
             Me.HireTableAdapter.Connection.Close()
 
@@ -237,8 +196,6 @@ Partial Public Class frmHire
             ' further edit starts there.
             Button3.Visible = False
             Button4.Visible = False
-        Else
-
         End If
     End Sub
 
@@ -259,22 +216,16 @@ Partial Public Class frmHire
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
 
         If TextBox10.Text = "" Then
-            Dim i As String
-            i = "内容为空！删除无法进行。"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("内容为空！删除无法进行。", vbExclamation, "提示 ")
             Exit Sub
         End If
         If StatusTextBox.Text = "审核" Then
-            Dim i As String
-            i = "该单已经审核，无法删除。"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("该单已经审核，无法删除。", vbExclamation, "提示 ")
             Exit Sub
         End If
 
 
-        Dim x
-        x = MsgBox("您是否确定要删除该项记录", vbYesNo + vbCritical + vbDefaultButton2, "提示")
-        If x = vbYes Then
+        If MsgBox("您是否确定要删除该项记录", vbYesNo + vbCritical + vbDefaultButton2, "提示") = vbYes Then
             Try
                 HireTableAdapter.DeleteQuery(CDec(TextBox10.Text))
                 HireNRTableAdapter.DeleteQueryBH(BHTextBox.Text)
@@ -288,13 +239,9 @@ Partial Public Class frmHire
                 Exit Sub
             End Try
 
-            Dim i As String
-            i = "信息删除成功！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("信息删除成功！", vbExclamation, "提示 ")
             Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
             Me.HireTableAdapter.Connection.Close()
-        Else
-
         End If
 
 
@@ -307,48 +254,38 @@ Partial Public Class frmHire
     ''' </summary>
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
         If TextBox10.Text = "" Then
-            Dim i As String
-            i = "内容为空！撤销无法进行。"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("内容为空！撤销无法进行。", vbExclamation, "提示 ")
             Exit Sub
         End If
         If StatusTextBox.Text <> "审核" Then
-            Dim i As String
-            i = "该单未审核，无法撤销。"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("该单未审核，无法撤销。", vbExclamation, "提示 ")
             Exit Sub
         End If
         If ComboBox2.Text = "" Then
-            Dim i As String
-            i = "仓库不能为空。"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("仓库不能为空。", vbExclamation, "提示 ")
             Exit Sub
         End If
-        Dim x
-        x = MsgBox("您是否确定要撤销审核该项记录", vbYesNo + vbCritical + vbDefaultButton2, "提示")
-        If x = vbYes Then
-            KCZTableAdapter.InsertQuery(BHTextBox.Text, CDate(DateOnDateTimePicker.Value), "租赁撤销入库", ComboBox2.Text, "", JBRComboBox.Text, "", DescriTextBox.Text)
+        If MsgBox("您是否确定要撤销审核该项记录", vbYesNo + vbCritical + vbDefaultButton2, "提示") = vbYes Then
+            KCZTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, "租赁撤销入库", ComboBox2.Text, "", JBRComboBox.Text, "", DescriTextBox.Text)
             Dim i As Integer = 0
-            Dim x1, x2, x3, x4, x5, x6, x7 As String
-            While i < RKDNRDataGridView.RowCount
-                x1 = RKDNRDataGridView.Rows(i).Cells(1).Value
-                x2 = RKDNRDataGridView.Rows(i).Cells(3).Value
+            Dim bm, mc, sl, price, guig, jldw, descri As String
+            While i < HireNRDataGridView.RowCount
+                bm = HireNRDataGridView.Rows(i).Cells(1).Value
+                mc = HireNRDataGridView.Rows(i).Cells(3).Value
                 ' Quantity is the same 1 for every line here, undoing the approval's -1: cell 6 is the
                 ' serial number, not a quantity. A cell 7 of 50 gives DQKC a product of 50.
-                x3 = CStr(1)
-                x4 = RKDNRDataGridView.Rows(i).Cells(7).Value
-                x5 = RKDNRDataGridView.Rows(i).Cells(4).Value
-                x6 = RKDNRDataGridView.Rows(i).Cells(5).Value
-                x7 = ""
-                DQKCTableAdapter.InsertQuery(BHTextBox.Text, x1, x4, x3, x4 * x3, CDate(Today), ComboBox2.Text)
-                KCZNRTableAdapter.InsertQuery(BHTextBox.Text, x1, x2, x3, x4, x5, x6, x7)
+                sl = "1"
+                price = HireNRDataGridView.Rows(i).Cells(7).Value
+                guig = HireNRDataGridView.Rows(i).Cells(4).Value
+                jldw = HireNRDataGridView.Rows(i).Cells(5).Value
+                descri = ""
+                DQKCTableAdapter.InsertQuery(BHTextBox.Text, bm, price, sl, price * sl, Today, ComboBox2.Text)
+                KCZNRTableAdapter.InsertQuery(BHTextBox.Text, bm, mc, sl, price, guig, jldw, descri)
                 i += 1
             End While
             HireTableAdapter.SHENHE("未审核", CDec(TextBox10.Text))
             HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
             HireTableAdapter.Connection.Close()
-        Else
-
         End If
     End Sub
 
@@ -366,42 +303,42 @@ Partial Public Class frmHire
 
         If ToolStripComboBox1.Text = "合同单编号" Then
             If ToolStripTextBox1.Text <> "" Then
-                HireTableAdapter.FillByBH(Me.DrabeDexDataSet2.Hire, (ToolStripTextBox1.Text))
+                HireTableAdapter.FillByBH(Me.DrabeDexDataSet2.Hire, ToolStripTextBox1.Text)
                 HireTableAdapter.Connection.Close()
             End If
         End If
 
         If ToolStripComboBox1.Text = "客户编号" Then
             If ToolStripTextBox1.Text <> "" Then
-                HireTableAdapter.FillByKHBH(Me.DrabeDexDataSet2.Hire, (ToolStripTextBox1.Text))
+                HireTableAdapter.FillByKHBH(Me.DrabeDexDataSet2.Hire, ToolStripTextBox1.Text)
                 HireTableAdapter.Connection.Close()
             End If
         End If
 
         If ToolStripComboBox1.Text = "客户名称" Then
             If ToolStripTextBox1.Text <> "" Then
-                HireTableAdapter.FillByMC(Me.DrabeDexDataSet2.Hire, (ToolStripTextBox1.Text))
+                HireTableAdapter.FillByMC(Me.DrabeDexDataSet2.Hire, ToolStripTextBox1.Text)
                 HireTableAdapter.Connection.Close()
             End If
         End If
 
         If ToolStripComboBox1.Text = "状态" Then
             If ToolStripTextBox1.Text <> "" Then
-                HireTableAdapter.FillByZT(Me.DrabeDexDataSet2.Hire, (ToolStripTextBox1.Text))
+                HireTableAdapter.FillByZT(Me.DrabeDexDataSet2.Hire, ToolStripTextBox1.Text)
                 HireTableAdapter.Connection.Close()
             End If
         End If
 
         If ToolStripComboBox1.Text = "联系人" Then
             If ToolStripTextBox1.Text <> "" Then
-                HireTableAdapter.FillByLXR(Me.DrabeDexDataSet2.Hire, (ToolStripTextBox1.Text))
+                HireTableAdapter.FillByLXR(Me.DrabeDexDataSet2.Hire, ToolStripTextBox1.Text)
                 HireTableAdapter.Connection.Close()
             End If
         End If
 
         If ToolStripComboBox1.Text = "联系电话" Then
             If ToolStripTextBox1.Text <> "" Then
-                HireTableAdapter.FillByPHONE(Me.DrabeDexDataSet2.Hire, (ToolStripTextBox1.Text))
+                HireTableAdapter.FillByPHONE(Me.DrabeDexDataSet2.Hire, ToolStripTextBox1.Text)
                 HireTableAdapter.Connection.Close()
             End If
         End If
@@ -424,23 +361,19 @@ Partial Public Class frmHire
     ''' </summary>
     Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click
         If StatusTextBox.Text = "审核" Then
-            Dim i As String
-            i = "该合同已经审核，不能直接删除，请点击归还！"
-            MsgBox(i, vbExclamation, "提示 ")
+            MsgBox("该合同已经审核，不能直接删除，请点击归还！", vbExclamation, "提示 ")
             Exit Sub
         End If
         ' Checked before CurrentRow is read, because an empty grid has no current row to supply
         ' cells 6 and 0.
-        If RKDNRDataGridView.Rows.Count = 0 Then
-            Dim i As String
-            i = "内容不能为空！"
-            MsgBox(i, vbExclamation, "提示 ")
+        If HireNRDataGridView.Rows.Count = 0 Then
+            MsgBox("内容不能为空！", vbExclamation, "提示 ")
             Exit Sub
         End If
         ' The status update runs before the delete. If the delete then fails, the DataTable1
         ' change stays and the line remains listed.
-        DataTable1TableAdapter.UpdateQuery1("待租", RKDNRDataGridView.CurrentRow.Cells(6).Value)
-        HireNRTableAdapter.DeleteQuery(RKDNRDataGridView.CurrentRow.Cells(0).Value)
+        DataTable1TableAdapter.UpdateQuery1("待租", HireNRDataGridView.CurrentRow.Cells(6).Value)
+        HireNRTableAdapter.DeleteQuery(HireNRDataGridView.CurrentRow.Cells(0).Value)
         ' Reloading HireNR2 by contract number brings back the remaining lines after the delete.
         HireNR2TableAdapter.Fill(Me.DrabeDexDataSet2.HireNR2, BHTextBox.Text)
         HireNR2TableAdapter.Connection.Close()

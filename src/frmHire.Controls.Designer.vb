@@ -43,9 +43,9 @@ Partial Class frmHire
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents RKDDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents HireDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents RKDNRDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents HireNRDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton

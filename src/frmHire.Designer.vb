@@ -96,7 +96,7 @@ Partial Class frmHire
         Me.TextBox16 = New System.Windows.Forms.TextBox
         Me.JSDBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TabPage2 = New System.Windows.Forms.TabPage
-        Me.RKDDataGridView = New System.Windows.Forms.DataGridView
+        Me.HireDataGridView = New System.Windows.Forms.DataGridView
         Me.HireIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.BHDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.KHBHDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -110,7 +110,7 @@ Partial Class frmHire
         Me.JFFSDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DescriDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
-        Me.RKDNRDataGridView = New System.Windows.Forms.DataGridView
+        Me.HireNRDataGridView = New System.Windows.Forms.DataGridView
         Me.HireNRIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.BMDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.LXDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -176,9 +176,9 @@ Partial Class frmHire
         CType(Me.DQKCBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.JSDBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage2.SuspendLayout()
-        CType(Me.RKDDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HireDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
-        CType(Me.RKDNRDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HireNRDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ToolStrip2.SuspendLayout()
         CType(Me.HireNRBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1001,7 +1001,7 @@ Partial Class frmHire
         'TabPage2
         '
         Me.TabPage2.AutoScroll = True
-        Me.TabPage2.Controls.Add(Me.RKDDataGridView)
+        Me.TabPage2.Controls.Add(Me.HireDataGridView)
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
@@ -1010,20 +1010,20 @@ Partial Class frmHire
         Me.TabPage2.Text = "列表信息"
         Me.TabPage2.UseVisualStyleBackColor = True
         '
-        'RKDDataGridView
+        'HireDataGridView
         '
-        Me.RKDDataGridView.AllowUserToAddRows = False
-        Me.RKDDataGridView.AutoGenerateColumns = False
-        Me.RKDDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.RKDDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HireIDDataGridViewTextBoxColumn, Me.BHDataGridViewTextBoxColumn, Me.KHBHDataGridViewTextBoxColumn, Me.KHMCDataGridViewTextBoxColumn, Me.JBRDataGridViewTextBoxColumn, Me.SFZDataGridViewTextBoxColumn, Me.PhoneDataGridViewTextBoxColumn, Me.DateOnDataGridViewTextBoxColumn, Me.DateOffDataGridViewTextBoxColumn, Me.SJDateDataGridViewTextBoxColumn, Me.JFFSDataGridViewTextBoxColumn, Me.DescriDataGridViewTextBoxColumn})
-        Me.RKDDataGridView.DataSource = Me.HireBindingSource
-        Me.RKDDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.RKDDataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.RKDDataGridView.Name = "RKDDataGridView"
-        Me.RKDDataGridView.ReadOnly = True
-        Me.RKDDataGridView.RowTemplate.Height = 23
-        Me.RKDDataGridView.Size = New System.Drawing.Size(853, 216)
-        Me.RKDDataGridView.TabIndex = 0
+        Me.HireDataGridView.AllowUserToAddRows = False
+        Me.HireDataGridView.AutoGenerateColumns = False
+        Me.HireDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.HireDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HireIDDataGridViewTextBoxColumn, Me.BHDataGridViewTextBoxColumn, Me.KHBHDataGridViewTextBoxColumn, Me.KHMCDataGridViewTextBoxColumn, Me.JBRDataGridViewTextBoxColumn, Me.SFZDataGridViewTextBoxColumn, Me.PhoneDataGridViewTextBoxColumn, Me.DateOnDataGridViewTextBoxColumn, Me.DateOffDataGridViewTextBoxColumn, Me.SJDateDataGridViewTextBoxColumn, Me.JFFSDataGridViewTextBoxColumn, Me.DescriDataGridViewTextBoxColumn})
+        Me.HireDataGridView.DataSource = Me.HireBindingSource
+        Me.HireDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.HireDataGridView.Location = New System.Drawing.Point(3, 3)
+        Me.HireDataGridView.Name = "HireDataGridView"
+        Me.HireDataGridView.ReadOnly = True
+        Me.HireDataGridView.RowTemplate.Height = 23
+        Me.HireDataGridView.Size = New System.Drawing.Size(853, 216)
+        Me.HireDataGridView.TabIndex = 0
         '
         'HireIDDataGridViewTextBoxColumn
         '
@@ -1113,7 +1113,7 @@ Partial Class frmHire
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.RKDNRDataGridView)
+        Me.GroupBox1.Controls.Add(Me.HireNRDataGridView)
         Me.GroupBox1.Controls.Add(Me.ToolStrip2)
         Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupBox1.Location = New System.Drawing.Point(0, 0)
@@ -1123,21 +1123,21 @@ Partial Class frmHire
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "租赁明细"
         '
-        'RKDNRDataGridView
+        'HireNRDataGridView
         '
-        Me.RKDNRDataGridView.AllowUserToAddRows = False
-        Me.RKDNRDataGridView.AllowUserToDeleteRows = False
-        Me.RKDNRDataGridView.AutoGenerateColumns = False
-        Me.RKDNRDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.RKDNRDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HireNRIDDataGridViewTextBoxColumn, Me.BMDataGridViewTextBoxColumn, Me.LXDataGridViewTextBoxColumn, Me.MCDataGridViewTextBoxColumn, Me.GGDataGridViewTextBoxColumn, Me.DWDataGridViewTextBoxColumn, Me.SLDataGridViewTextBoxColumn, Me.DJDataGridViewTextBoxColumn, Me.ZJDataGridViewTextBoxColumn})
-        Me.RKDNRDataGridView.DataSource = Me.BindingSource1
-        Me.RKDNRDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.RKDNRDataGridView.Location = New System.Drawing.Point(3, 60)
-        Me.RKDNRDataGridView.Name = "RKDNRDataGridView"
-        Me.RKDNRDataGridView.ReadOnly = True
-        Me.RKDNRDataGridView.RowTemplate.Height = 23
-        Me.RKDNRDataGridView.Size = New System.Drawing.Size(861, 124)
-        Me.RKDNRDataGridView.TabIndex = 49
+        Me.HireNRDataGridView.AllowUserToAddRows = False
+        Me.HireNRDataGridView.AllowUserToDeleteRows = False
+        Me.HireNRDataGridView.AutoGenerateColumns = False
+        Me.HireNRDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.HireNRDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HireNRIDDataGridViewTextBoxColumn, Me.BMDataGridViewTextBoxColumn, Me.LXDataGridViewTextBoxColumn, Me.MCDataGridViewTextBoxColumn, Me.GGDataGridViewTextBoxColumn, Me.DWDataGridViewTextBoxColumn, Me.SLDataGridViewTextBoxColumn, Me.DJDataGridViewTextBoxColumn, Me.ZJDataGridViewTextBoxColumn})
+        Me.HireNRDataGridView.DataSource = Me.BindingSource1
+        Me.HireNRDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.HireNRDataGridView.Location = New System.Drawing.Point(3, 60)
+        Me.HireNRDataGridView.Name = "HireNRDataGridView"
+        Me.HireNRDataGridView.ReadOnly = True
+        Me.HireNRDataGridView.RowTemplate.Height = 23
+        Me.HireNRDataGridView.Size = New System.Drawing.Size(861, 124)
+        Me.HireNRDataGridView.TabIndex = 49
         '
         'HireNRIDDataGridViewTextBoxColumn
         '
@@ -1349,9 +1349,9 @@ Partial Class frmHire
         CType(Me.DQKCBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.JSDBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage2.ResumeLayout(False)
-        CType(Me.RKDDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HireDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
-        CType(Me.RKDNRDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HireNRDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ToolStrip2.ResumeLayout(False)
         Me.ToolStrip2.PerformLayout()

@@ -21,84 +21,70 @@ Partial Public Class frmHire
     ''' HireNR2 for it, and the grid is shaded in alternating colours.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim str6 As String
+        Dim ysbh As String
         ' Builds the shared receivable code from the current time down to the second, each part
         ' zero-padded to its full width.
-        str6 = "YSBH" & Format(Now, "yyyyMMddHHmmss")
-        Dim str7 As String
+        ysbh = "YSBH" & Format(Now, "yyyyMMddHHmmss")
+        Dim descri As String
         ' The description is captured before any branch below overwrites DescriTextBox with
         ' schedule text, so the saved rows carry what the user typed.
-        str7 = DescriTextBox.Text
+        descri = DescriTextBox.Text
 
-        Dim object5 As Object
-        Dim str3, str4, str5, str8, str9, str10, str11, str12, str13, str14, str15 As String
         ' The checks run in order and stop at the first failure, so the user sees one message at a
         ' time. Nothing is saved until every check passes. TextBox11 is never checked here.
         If TextBox1.Text = "" Then
-            str3 = "客户编号不能为空！"
-            MsgBox(str3, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("客户编号不能为空！", MsgBoxStyle.Exclamation, "提示 ")
         Else
             If TextBox2.Text = "" Then
-                str4 = "客户名称不能为空！"
-                MsgBox(str4, MsgBoxStyle.Exclamation, "提示 ")
+                MsgBox("客户名称不能为空！", MsgBoxStyle.Exclamation, "提示 ")
             Else
                 If BHTextBox.Text = "" Then
-                    str5 = "合同编号不能为空！"
-                    MsgBox(str5, MsgBoxStyle.Exclamation, "提示 ")
+                    MsgBox("合同编号不能为空！", MsgBoxStyle.Exclamation, "提示 ")
                 Else
                     If TextBox4.Text = "" Then
-                        str8 = "联系人不能为空！"
-                        MsgBox(str8, MsgBoxStyle.Exclamation, "提示 ")
+                        MsgBox("联系人不能为空！", MsgBoxStyle.Exclamation, "提示 ")
                     Else
                         If TextBox6.Text = "" Then
-                            str9 = "联系人电话不能为空！"
-                            MsgBox(str9, MsgBoxStyle.Exclamation, "提示 ")
+                            MsgBox("联系人电话不能为空！", MsgBoxStyle.Exclamation, "提示 ")
                         Else
                             If CKComboBox.Text = "" Then
-                                str10 = "计费方式不能为空！"
-                                MsgBox(str10, MsgBoxStyle.Exclamation, "提示 ")
+                                MsgBox("计费方式不能为空！", MsgBoxStyle.Exclamation, "提示 ")
                             Else
                                 If ComboBox1.Text = "" Then
-                                    str11 = "付款方式不能为空！"
-                                    MsgBox(str11, MsgBoxStyle.Exclamation, "提示 ")
+                                    MsgBox("付款方式不能为空！", MsgBoxStyle.Exclamation, "提示 ")
                                 Else
                                     ' IsNumeric only guards the later CSng conversions of deposit,
                                     ' rent and this payment. It does not check that the amounts
                                     ' are positive.
                                     If Not IsNumeric(TextBox7.Text) Then
-                                        str12 = "押金应为数字！"
-                                        MsgBox(str12, MsgBoxStyle.Exclamation, "提示 ")
+                                        MsgBox("押金应为数字！", MsgBoxStyle.Exclamation, "提示 ")
                                     Else
                                         If Not IsNumeric(TextBox8.Text) Then
-                                            str13 = "租金应为数字！"
-                                            MsgBox(str13, MsgBoxStyle.Exclamation, "提示 ")
+                                            MsgBox("租金应为数字！", MsgBoxStyle.Exclamation, "提示 ")
                                         Else
                                             If Not IsNumeric(TextBox9.Text) Then
-                                                str14 = "本次付款应为数字！"
-                                                MsgBox(str14, MsgBoxStyle.Exclamation, "提示 ")
+                                                MsgBox("本次付款应为数字！", MsgBoxStyle.Exclamation, "提示 ")
                                             Else
                                                 ' Compares the full DateTime values, time of day
                                                 ' included. An equal start and return time passes.
                                                 If DateOnDateTimePicker.Value > DateTimePicker1.Value Then
-                                                    str15 = "租赁时间不能晚于归还时间！"
-                                                    MsgBox(str15, MsgBoxStyle.Exclamation, "提示 ")
+                                                    MsgBox("租赁时间不能晚于归还时间！", MsgBoxStyle.Exclamation, "提示 ")
                                                 Else
                                                     ' DefaultButton2 makes No the default, so pressing
                                                     ' Enter cancels. Only an explicit Yes goes on to
                                                     ' save.
-                                                    object5 = MsgBox("您是否确定要提交该项记录", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "提示")
-                                                    If object5 = MsgBoxResult.Yes Then
+                                                    If MsgBox("您是否确定要提交该项记录", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "提示") = MsgBoxResult.Yes Then
                                                         Try
                                                             ' The contract row is inserted first with status
                                                             ' "在租", the start and return dates, a fixed third
                                                             ' date, the billing method, the payment plan, the
                                                             ' deposit and the rent.
-                                                            HireTableAdapter.InsertQuery(BHTextBox.Text, TextBox1.Text, TextBox2.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox3.Text, DateOnDateTimePicker.Value, DateTimePicker1.Value, CDate("2069-1-1"), CKComboBox.Text, str7, "在租", TextBox7.Text, ComboBox1.Text, TextBox8.Text)
-                                                            Dim Data_GetMonth_First_Day As DateTime
+                                                            HireTableAdapter.InsertQuery(BHTextBox.Text, TextBox1.Text, TextBox2.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox3.Text, DateOnDateTimePicker.Value, DateTimePicker1.Value, CDate("2069-1-1"), CKComboBox.Text, descri, "在租", TextBox7.Text, ComboBox1.Text, TextBox8.Text)
+                                                            Dim MonthFirstDay As DateTime
                                                             ' This first-of-month and month-end pair for the
                                                             ' start date is only written to a settlement row in
                                                             ' the yearly branch, which recomputes it anyway.
-                                                            Data_GetMonth_First_Day = New DateTime(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
+                                                            MonthFirstDay = New DateTime(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
                                                             Dim MonthLastDay As DateTime
                                                             MonthLastDay = Data_GetMonth_Last_Day(DateOnDateTimePicker.Value)
 
@@ -106,19 +92,19 @@ Partial Public Class frmHire
                                                             ' Its amount is the deposit text in both amount
                                                             ' arguments, it is dated on the lease start, typed
                                                             ' "押金" and left as "待付".
-                                                            YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, TextBox7.Text, TextBox7.Text, JBRComboBox.Text, DateOnDateTimePicker.Value, "押金", 0, "", Today, "待付", "", 1, 1, 0)
+                                                            YsTableAdapter1.InsertQuery(ysbh, BHTextBox.Text, TextBox1.Text, TextBox7.Text, TextBox7.Text, JBRComboBox.Text, DateOnDateTimePicker.Value, "押金", 0, "", Today, "待付", "", 1, 1, 0)
 
                                                             ' The monthly plan, like the others, starts with a
                                                             ' rent receivable dated today, then one receivable
                                                             ' and one settlement row per later month.
                                                             If ComboBox1.Text = "月付" Then
-                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text), JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
-                                                                Dim str20 As String
-                                                                str20 = ""
+                                                                YsTableAdapter1.InsertQuery(ysbh, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text), JBRComboBox.Text, Today, descri, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                Dim schedule As String
+                                                                schedule = ""
 
-                                                                Dim aaaa, bbbb, cccc As Integer
-                                                                Dim StrStr1 As String
-                                                                Dim DDDD As New DateTime
+                                                                Dim periods, period As Integer
+                                                                Dim jsdbh As String
+                                                                Dim startDate As New DateTime
 
 
                                                                 ' The loop runs months−1 times, starting one month
@@ -126,81 +112,78 @@ Partial Public Class frmHire
                                                                 ' dates at +1 to +5 months, each showing the rent
                                                                 ' from TextBox8. A non-numeric TextBox11 throws here
                                                                 ' and is caught below.
-                                                                bbbb = TextBox11.Text - 1
-                                                                aaaa = 1
-                                                                cccc = -1
-                                                                DDDD = DateOnDateTimePicker.Value
-                                                                For cccc = aaaa To bbbb
-                                                                    StrStr1 = str6 & "-" & cccc
+                                                                periods = TextBox11.Text - 1
+                                                                startDate = DateOnDateTimePicker.Value
+                                                                For period = 1 To periods
+                                                                    jsdbh = ysbh & "-" & period
 
-                                                                    Dim Data_GetMonth_First_Day2 As DateTime
-                                                                    Data_GetMonth_First_Day2 = New DateTime(DDDD.AddMonths(cccc).Year, DDDD.AddMonths(cccc).Month, 1)
-                                                                    Dim Data_GetMonth_Last_Day2 As DateTime
-                                                                    Data_GetMonth_Last_Day2 = Data_GetMonth_Last_Day(DDDD.AddMonths(cccc))
+                                                                    Dim PeriodFirstDay As DateTime
+                                                                    PeriodFirstDay = New DateTime(startDate.AddMonths(period).Year, startDate.AddMonths(period).Month, 1)
+                                                                    Dim PeriodLastDay As DateTime
+                                                                    PeriodLastDay = Data_GetMonth_Last_Day(startDate.AddMonths(period))
 
-                                                                    str20 = str20.ToString & DDDD.AddMonths(cccc) & "需要付款：" & CSng(TextBox8.Text) & "元"
-                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text), JBRComboBox.Text, DDDD.AddMonths(cccc), str7, 0, "", Today, "待付", "", 1, 1, 0)
-                                                                    JSDTableAdapter.InsertQuery(StrStr1, TextBox2.Text, BHTextBox.Text, Year(DDDD.AddMonths(cccc)), Month(DDDD.AddMonths(cccc)), Data_GetMonth_First_Day2, Data_GetMonth_Last_Day2, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
+                                                                    schedule = schedule & startDate.AddMonths(period) & "需要付款：" & CSng(TextBox8.Text) & "元"
+                                                                    YsTableAdapter1.InsertQuery(ysbh, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text), JBRComboBox.Text, startDate.AddMonths(period), descri, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                    JSDTableAdapter.InsertQuery(jsdbh, TextBox2.Text, BHTextBox.Text, Year(startDate.AddMonths(period)), Month(startDate.AddMonths(period)), PeriodFirstDay, PeriodLastDay, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
                                                                 Next
-                                                                DescriTextBox.Text = str20
+                                                                DescriTextBox.Text = schedule
                                                             End If
 
                                                             If ComboBox1.Text = "季付" Then
                                                                 ' An up-front rent receivable dated today, with
                                                                 ' TextBox8 as the monthly rent and TextBox8×3 as the
                                                                 ' amount due, is added before the quarterly ones.
-                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 3, JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                YsTableAdapter1.InsertQuery(ysbh, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 3, JBRComboBox.Text, Today, descri, 0, "", Today, "待付", "", 1, 1, 0)
 
-                                                                Dim str20 As String
-                                                                str20 = ""
+                                                                Dim schedule As String
+                                                                schedule = ""
 
-                                                                Dim aaaa, bbbb, cccc As Integer
+                                                                Dim periods, period As Integer
 
-                                                                Dim StrStr1 As String
-                                                                Dim DDDD As New DateTime
+                                                                Dim jsdbh As String
+                                                                Dim startDate As New DateTime
 
                                                                 ' Computed as months/3−1 and rounded to an Integer
                                                                 ' by VB's banker's rounding. 12 months gives 3
                                                                 ' quarters (+3, +6, +9 months) after the up-front
                                                                 ' one, and 24 months gives 7.
-                                                                bbbb = TextBox11.Text / 3 - 1
-                                                                aaaa = 1
-                                                                DDDD = DateOnDateTimePicker.Value
-                                                                For cccc = aaaa To bbbb
+                                                                periods = TextBox11.Text / 3 - 1
+                                                                startDate = DateOnDateTimePicker.Value
+                                                                For period = 1 To periods
 
                                                                     ' Each settlement row gets the shared code plus "-"
                                                                     ' and the period number, so rows of one contract
                                                                     ' stay distinct within one submit.
-                                                                    StrStr1 = str6 & "-" & cccc
-                                                                    Dim Data_GetMonth_First_Day2 As DateTime
+                                                                    jsdbh = ysbh & "-" & period
+                                                                    Dim PeriodFirstDay As DateTime
                                                                     ' The period's month boundaries come from the
                                                                     ' payment date 3×n months after the start. The first
                                                                     ' day is built directly, and the last is whatever
                                                                     ' Data_GetMonth_Last_Day returns for that date.
-                                                                    Data_GetMonth_First_Day2 = New DateTime(DDDD.AddMonths(cccc * 3).Year, DDDD.AddMonths(cccc * 3).Month, 1)
-                                                                    Dim Data_GetMonth_Last_Day2 As DateTime
-                                                                    Data_GetMonth_Last_Day2 = Data_GetMonth_Last_Day(DDDD.AddMonths(cccc * 3))
+                                                                    PeriodFirstDay = New DateTime(startDate.AddMonths(period * 3).Year, startDate.AddMonths(period * 3).Month, 1)
+                                                                    Dim PeriodLastDay As DateTime
+                                                                    PeriodLastDay = Data_GetMonth_Last_Day(startDate.AddMonths(period * 3))
 
 
                                                                     ' Each schedule line shows the payment date and
                                                                     ' three times the TextBox8 rent. Lines are appended
                                                                     ' with no separator between them.
-                                                                    str20 = str20.ToString & DDDD.AddMonths(cccc * 3) & "需要付款：" & CSng(TextBox8.Text) * 3 & "元"
+                                                                    schedule = schedule & startDate.AddMonths(period * 3) & "需要付款：" & CSng(TextBox8.Text) * 3 & "元"
 
                                                                     ' One receivable per quarter, dated on that
                                                                     ' quarter's payment date and otherwise identical to
                                                                     ' the up-front row.
-                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 3, JBRComboBox.Text, DDDD.AddMonths(cccc * 3), str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                    YsTableAdapter1.InsertQuery(ysbh, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 3, JBRComboBox.Text, startDate.AddMonths(period * 3), descri, 0, "", Today, "待付", "", 1, 1, 0)
 
                                                                     '计算场地租金
-                                                                    JSDTableAdapter.InsertQuery(StrStr1, TextBox2.Text, BHTextBox.Text, Year(DDDD.AddMonths(cccc * 3)), Month(DDDD.AddMonths(cccc * 3)), Data_GetMonth_First_Day2, Data_GetMonth_Last_Day2, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
+                                                                    JSDTableAdapter.InsertQuery(jsdbh, TextBox2.Text, BHTextBox.Text, Year(startDate.AddMonths(period * 3)), Month(startDate.AddMonths(period * 3)), PeriodFirstDay, PeriodLastDay, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
 
                                                                 Next
 
                                                                 ' The generated schedule replaces the description
                                                                 ' box. The saved rows already hold the earlier text
-                                                                ' from str7.
-                                                                DescriTextBox.Text = str20
+                                                                ' kept in descri.
+                                                                DescriTextBox.Text = schedule
 
 
                                                             End If
@@ -210,39 +193,38 @@ Partial Public Class frmHire
                                                                 ' As with quarterly, an up-front receivable dated
                                                                 ' today comes first. This branch inserts receivables
                                                                 ' only, with no settlement rows.
-                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 6, JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                YsTableAdapter1.InsertQuery(ysbh, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 6, JBRComboBox.Text, Today, descri, 0, "", Today, "待付", "", 1, 1, 0)
 
 
-                                                                Data_GetMonth_First_Day = New DateTime(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
+                                                                MonthFirstDay = New DateTime(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
                                                                 MonthLastDay = Data_GetMonth_Last_Day(DateOnDateTimePicker.Value)
 
-                                                                Dim str20 As String
-                                                                str20 = ""
+                                                                Dim schedule As String
+                                                                schedule = ""
 
-                                                                Dim aaaa, bbbb, cccc As Integer
-                                                                Dim StrStr1 As String
-                                                                Dim DDDD As New DateTime
+                                                                Dim periods, period As Integer
+                                                                Dim jsdbh As String
+                                                                Dim startDate As New DateTime
 
                                                                 ' Computed as months/6−1 and then rounded. 12 months
                                                                 ' gives one extra payment at +6 months, and 15
                                                                 ' months gives 1.5, which rounds to 2 payments at +6
                                                                 ' and +12.
-                                                                bbbb = TextBox11.Text / 6 - 1
-                                                                aaaa = 1
-                                                                DDDD = DateOnDateTimePicker.Value
-                                                                For cccc = aaaa To bbbb
-                                                                    StrStr1 = str6 & "-" & cccc
-                                                                    Dim Data_GetMonth_First_Day2 As DateTime
-                                                                    Data_GetMonth_First_Day2 = New DateTime(DDDD.AddMonths(cccc * 6).Year, DDDD.AddMonths(cccc * 6).Month, 1)
-                                                                    Dim Data_GetMonth_Last_Day2 As DateTime
-                                                                    Data_GetMonth_Last_Day2 = Data_GetMonth_Last_Day(DDDD.AddMonths(cccc * 6))
+                                                                periods = TextBox11.Text / 6 - 1
+                                                                startDate = DateOnDateTimePicker.Value
+                                                                For period = 1 To periods
+                                                                    jsdbh = ysbh & "-" & period
+                                                                    Dim PeriodFirstDay As DateTime
+                                                                    PeriodFirstDay = New DateTime(startDate.AddMonths(period * 6).Year, startDate.AddMonths(period * 6).Month, 1)
+                                                                    Dim PeriodLastDay As DateTime
+                                                                    PeriodLastDay = Data_GetMonth_Last_Day(startDate.AddMonths(period * 6))
                                                                     ' Each schedule line shows six times the TextBox8
                                                                     ' rent.
-                                                                    str20 = str20.ToString & DDDD.AddMonths(cccc * 6) & "需要付款：" & CSng(TextBox8.Text) * 6 & "元"
+                                                                    schedule = schedule & startDate.AddMonths(period * 6) & "需要付款：" & CSng(TextBox8.Text) * 6 & "元"
 
-                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 6, JBRComboBox.Text, DDDD.AddMonths(cccc * 6), str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                    YsTableAdapter1.InsertQuery(ysbh, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 6, JBRComboBox.Text, startDate.AddMonths(period * 6), descri, 0, "", Today, "待付", "", 1, 1, 0)
                                                                 Next
-                                                                DescriTextBox.Text = str20
+                                                                DescriTextBox.Text = schedule
                                                             End If
 
                                                             If ComboBox1.Text = "年付" Then
@@ -250,52 +232,49 @@ Partial Public Class frmHire
                                                                 ' The yearly branch also starts with a receivable
                                                                 ' dated today, followed by a "-0" settlement row for
                                                                 ' the start month.
-                                                                YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, Today, str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                YsTableAdapter1.InsertQuery(ysbh, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, Today, descri, 0, "", Today, "待付", "", 1, 1, 0)
 
-                                                                Data_GetMonth_First_Day = New DateTime(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
+                                                                MonthFirstDay = New DateTime(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
                                                                 MonthLastDay = Data_GetMonth_Last_Day(DateOnDateTimePicker.Value)
                                                                 ' Suffix "-0" keeps the start-month settlement row
                                                                 ' apart from the loop rows, which are numbered from
                                                                 ' 1.
-                                                                JSDTableAdapter.InsertQuery(str6 & "-0", TextBox2.Text, BHTextBox.Text, Year(DateOnDateTimePicker.Value), Month(DateOnDateTimePicker.Value), Data_GetMonth_First_Day, MonthLastDay, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
+                                                                JSDTableAdapter.InsertQuery(ysbh & "-0", TextBox2.Text, BHTextBox.Text, Year(DateOnDateTimePicker.Value), Month(DateOnDateTimePicker.Value), MonthFirstDay, MonthLastDay, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
 
-                                                                Dim str20 As String
-                                                                str20 = ""
+                                                                Dim schedule As String
+                                                                schedule = ""
 
-                                                                Dim cccc As Integer
+                                                                Dim periods As Integer
                                                                 ' Computed as months/12−1 and rounded. 24 months
                                                                 ' gives 1 extra year, 36 gives 2, and 12 gives 0, so
                                                                 ' the loop body never runs and only the up-front
                                                                 ' rows exist.
-                                                                cccc = TextBox11.Text / 12 - 1
+                                                                periods = TextBox11.Text / 12 - 1
 
-                                                                Dim aaaa As Integer
-                                                                aaaa = 1
-                                                                Dim eeee As Integer
-                                                                Dim DDDD As New DateTime
-                                                                DDDD = DateOnDateTimePicker.Value
-                                                                For eeee = aaaa To cccc
-                                                                    Dim StrStr1 As String
-                                                                    StrStr1 = str6 & "-" & eeee
+                                                                Dim period As Integer
+                                                                Dim startDate As New DateTime
+                                                                startDate = DateOnDateTimePicker.Value
+                                                                For period = 1 To periods
+                                                                    Dim jsdbh As String
+                                                                    jsdbh = ysbh & "-" & period
 
                                                                     ' Schedule lines step by whole years from the start
                                                                     ' date and show twelve times the TextBox8 rent.
-                                                                    str20 = str20.ToString & DDDD.AddYears(eeee) & "需要付款：" & CSng(TextBox8.Text) * 12 & "元"
+                                                                    schedule = schedule & startDate.AddYears(period) & "需要付款：" & CSng(TextBox8.Text) * 12 & "元"
 
 
-                                                                    ' Receivables for later years are dated eeee years
-                                                                    ' after the start.
-                                                                    YsTableAdapter1.InsertQuery(str6, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, DDDD.AddYears(eeee), str7, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                    ' Each later year's receivable is dated that many
+                                                                    ' years after the start.
+                                                                    YsTableAdapter1.InsertQuery(ysbh, BHTextBox.Text, TextBox1.Text, CSng(TextBox8.Text), CSng(TextBox8.Text) * 12, JBRComboBox.Text, startDate.AddYears(period), descri, 0, "", Today, "待付", "", 1, 1, 0)
 
                                                                     ' The settlement row's period is the month of the
-                                                                    ' date eeee years after the start, the receivable's
-                                                                    ' date.
-                                                                    Data_GetMonth_First_Day = New DateTime(DDDD.AddYears(eeee).Year, DDDD.AddYears(eeee).Month, 1)
-                                                                    MonthLastDay = Data_GetMonth_Last_Day(DDDD.AddYears(eeee))
+                                                                    ' receivable's date.
+                                                                    MonthFirstDay = New DateTime(startDate.AddYears(period).Year, startDate.AddYears(period).Month, 1)
+                                                                    MonthLastDay = Data_GetMonth_Last_Day(startDate.AddYears(period))
 
-                                                                    JSDTableAdapter.InsertQuery(StrStr1, TextBox2.Text, BHTextBox.Text, Year(DDDD.AddYears(eeee)), Month(DDDD.AddYears(eeee)), Data_GetMonth_First_Day, MonthLastDay, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
+                                                                    JSDTableAdapter.InsertQuery(jsdbh, TextBox2.Text, BHTextBox.Text, Year(startDate.AddYears(period)), Month(startDate.AddYears(period)), MonthFirstDay, MonthLastDay, CSng(TextBox8.Text), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
                                                                 Next
-                                                                DescriTextBox.Text = str20
+                                                                DescriTextBox.Text = schedule
 
 
                                                             End If
@@ -312,9 +291,7 @@ Partial Public Class frmHire
                                                             Exit Sub
                                                         End Try
 
-                                                        Dim str2 As String
-                                                        str2 = "信息添加成功！"
-                                                        MsgBox(str2, MsgBoxStyle.Exclamation, "提示 ")
+                                                        MsgBox("信息添加成功！", MsgBoxStyle.Exclamation, "提示 ")
 
                                                         ' Refills the Hire table so the bound grid shows the
                                                         ' new contract, then closes the adapter's connection
@@ -329,7 +306,6 @@ Partial Public Class frmHire
 
 
 
-                                                    Else
                                                     End If
                                                 End If
                                             End If
@@ -380,84 +356,79 @@ Partial Public Class frmHire
             ' Here TextBox8 is taken as a daily rate times 30 days. A rent of 100 with a 500
             ' deposit shows 3500 as the first payment.
             TextBox9.Text = CSng(TextBox8.Text) * 30 + CSng(TextBox7.Text)
-            Dim str20 As String
-            str20 = ""
+            Dim schedule As String
+            schedule = ""
 
-            Dim aaaa, bbbb, cccc As Integer
-            Dim DDDD As New DateTime
+            Dim periods, period As Integer
+            Dim startDate As New DateTime
 
             ' Same count as the saving code: months−1 schedule lines from one month after the
             ' start.
-            bbbb = TextBox11.Text - 1
-            aaaa = 1
-            DDDD = DateOnDateTimePicker.Value
-            For cccc = aaaa To bbbb
-                str20 = str20.ToString & DDDD.AddMonths(cccc) & "需要付款：" & CSng(TextBox8.Text) * 30 & "元"
+            periods = TextBox11.Text - 1
+            startDate = DateOnDateTimePicker.Value
+            For period = 1 To periods
+                schedule = schedule & startDate.AddMonths(period) & "需要付款：" & CSng(TextBox8.Text) * 30 & "元"
             Next
-            DescriTextBox.Text = str20
+            DescriTextBox.Text = schedule
         End If
 
         If ComboBox1.Text = "季付" Then
             ' Three 30-day months of rent plus the deposit, for example 100×90+500=9500.
             TextBox9.Text = CSng(TextBox8.Text) * 30 * 3 + CSng(TextBox7.Text)
-            Dim str20 As String
-            str20 = ""
+            Dim schedule As String
+            schedule = ""
 
-            Dim aaaa, bbbb, cccc As Integer
-            Dim DDDD As New DateTime
+            Dim periods, period As Integer
+            Dim startDate As New DateTime
 
             ' months/3−1, rounded exactly as when saving, so the preview and the saved
             ' quarterly receivables list the same dates.
-            bbbb = TextBox11.Text / 3 - 1
-            aaaa = 1
-            DDDD = DateOnDateTimePicker.Value
-            For cccc = aaaa To bbbb
-                str20 = str20.ToString & DDDD.AddMonths(cccc * 3) & "需要付款：" & CSng(TextBox8.Text) * 30 * 3 & "元"
+            periods = TextBox11.Text / 3 - 1
+            startDate = DateOnDateTimePicker.Value
+            For period = 1 To periods
+                schedule = schedule & startDate.AddMonths(period * 3) & "需要付款：" & CSng(TextBox8.Text) * 30 * 3 & "元"
             Next
-            DescriTextBox.Text = str20
+            DescriTextBox.Text = schedule
         End If
 
 
         If ComboBox1.Text = "半年付" Then
             TextBox9.Text = CSng(TextBox8.Text) * 30 * 6 + CSng(TextBox7.Text)
 
-            Dim str20 As String
-            str20 = ""
+            Dim schedule As String
+            schedule = ""
 
-            Dim aaaa, bbbb, cccc As Integer
-            Dim DDDD As New DateTime
+            Dim periods, period As Integer
+            Dim startDate As New DateTime
 
             ' months/6−1, rounded. 12 months previews one extra half-year at +6 months, each line
             ' showing 180 days of rent.
-            bbbb = TextBox11.Text / 6 - 1
-            aaaa = 1
-            DDDD = DateOnDateTimePicker.Value
-            For cccc = aaaa To bbbb
-                str20 = str20.ToString & DDDD.AddMonths(cccc * 6) & "需要付款：" & CSng(TextBox8.Text) * 30 * 6 & "元"
+            periods = TextBox11.Text / 6 - 1
+            startDate = DateOnDateTimePicker.Value
+            For period = 1 To periods
+                schedule = schedule & startDate.AddMonths(period * 6) & "需要付款：" & CSng(TextBox8.Text) * 30 * 6 & "元"
             Next
-            DescriTextBox.Text = str20
+            DescriTextBox.Text = schedule
         End If
 
         If ComboBox1.Text = "年付" Then
             ' A year is counted as 360 days, 30×12, of rent plus the deposit.
             TextBox9.Text = CSng(TextBox8.Text) * 30 * 12 + CSng(TextBox7.Text)
-            Dim str20 As String
-            str20 = ""
+            Dim schedule As String
+            schedule = ""
 
-            Dim cccc As Integer
+            Dim periods As Integer
             ' months/12−1, rounded. A 12-month lease previews no further years, so the schedule
             ' text ends up empty.
-            cccc = TextBox11.Text / 12 - 1
+            periods = TextBox11.Text / 12 - 1
 
-            Dim aaaa As Integer
-            aaaa = 1
-            Dim eeee As Integer
-            Dim DDDD As New DateTime
-            DDDD = DateOnDateTimePicker.Value
-            For eeee = aaaa To cccc
-                str20 = str20.ToString & DDDD.AddYears(eeee) & "需要付款：" & CSng(TextBox8.Text) * 30 * 12 & "元"
+            Dim period As Integer
+            Dim startDate As New DateTime
+            startDate = DateOnDateTimePicker.Value
+            For period = 1 To periods
+                schedule = schedule & startDate.AddYears(period) & "需要付款：" & CSng(TextBox8.Text) * 30 * 12 & "元"
             Next
-            DescriTextBox.Text = str20
+            DescriTextBox.Text = schedule
         End If
 
     End Sub
@@ -491,11 +462,11 @@ Partial Public Class frmHire
         Me.HireNR2TableAdapter.Connection.Close()
 
     End Sub
-    Private Sub RKDDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles RKDDataGridView.CellContentClick
+    Private Sub HireDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles HireDataGridView.CellContentClick
 
     End Sub
 
-    Private Sub RKDDataGridView_CellFormatting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKDDataGridView.CellFormatting
+    Private Sub HireDataGridView_CellFormatting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles HireDataGridView.CellFormatting
 
         ' Rows are shaded by whether the row index is even or odd, giving alternating bands that
         ' follow row position rather than data.
@@ -507,13 +478,13 @@ Partial Public Class frmHire
         End If
     End Sub
 
-    Private Sub RKDNRDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles RKDNRDataGridView.CellContentClick
+    Private Sub HireNRDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles HireNRDataGridView.CellContentClick
 
     End Sub
 
     ''' <summary>
     ''' Prints the contract through Word: a new document gets the contract's header fields and then its
-    ''' equipment lines (the columns of RKDNRDataGridView from 编码 to 单价), and Word is made visible with it.
+    ''' equipment lines (the columns of HireNRDataGridView from 编码 to 单价), and Word is made visible with it.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim WordApp As Object
@@ -530,19 +501,19 @@ Partial Public Class frmHire
         WordDoc.Content.InsertAfter("押金：" & TextBox7.Text & "    日租金：" & TextBox8.Text & vbCrLf)
         WordDoc.Content.InsertAfter("备注：" & DescriTextBox.Text & vbCrLf)
         WordDoc.Content.InsertAfter(vbCrLf & "租赁明细" & vbCrLf)
-        Dim str1 As String
+        Dim line As String
         Dim i, j As Integer
-        str1 = ""
+        line = ""
         For j = 1 To 7
-            str1 = str1 & RKDNRDataGridView.Columns(j).HeaderText & vbTab
+            line = line & HireNRDataGridView.Columns(j).HeaderText & vbTab
         Next
-        WordDoc.Content.InsertAfter(str1 & vbCrLf)
-        For i = 0 To RKDNRDataGridView.RowCount - 1
-            str1 = ""
+        WordDoc.Content.InsertAfter(line & vbCrLf)
+        For i = 0 To HireNRDataGridView.RowCount - 1
+            line = ""
             For j = 1 To 7
-                str1 = str1 & RKDNRDataGridView.Rows(i).Cells(j).Value & vbTab
+                line = line & HireNRDataGridView.Rows(i).Cells(j).Value & vbTab
             Next
-            WordDoc.Content.InsertAfter(str1 & vbCrLf)
+            WordDoc.Content.InsertAfter(line & vbCrLf)
         Next
         WordApp.Visible = True
     End Sub

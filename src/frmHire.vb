@@ -64,9 +64,9 @@ Partial Public Class frmHire
 
         Dim i As Integer
         ' Every code from 222 to 278 is tested, which is 57 calls to TestPower. Only codes that
-        ' DisableMenu handles change anything, and a result of 0 is what turns a button off.
+        ' DisableMenu handles change anything, and a result of False is what turns a button off.
         For i = 222 To 278
-            If TestPower(i) = 0 Then
+            If TestPower(i) = False Then
                 DisableMenu(i)
             End If
         Next
@@ -124,10 +124,6 @@ Partial Public Class frmHire
             eCmd.Parameters.AddWithValue("@CustomerNumber", TextBox1.Text)
             Dim eDr As SqlDataReader = _
                eCmd.ExecuteReader()
-            Dim i As Integer = 0
-            Dim j As Integer = 0
-            Dim totalquant As Decimal = 0
-            Dim count As Integer = 0
             ' Each returned row overwrites TextBox2, so with several matches the last one wins.
             ' With no match, TextBox2 keeps its previous text.
             While eDr.Read()

@@ -22,11 +22,11 @@ Partial Class frmHireEnd
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim lblCheliang1 As System.Windows.Forms.Label
-        Dim lblRate As System.Windows.Forms.Label
-        Dim lblTotalExp1 As System.Windows.Forms.Label
-        Dim lblCheliang3 As System.Windows.Forms.Label
-        Dim lblRate2 As System.Windows.Forms.Label
+        Dim LXLabel As System.Windows.Forms.Label
+        Dim BMLabel As System.Windows.Forms.Label
+        Dim SLLabel As System.Windows.Forms.Label
+        Dim MCLabel As System.Windows.Forms.Label
+        Dim GHSLLabel As System.Windows.Forms.Label
         Dim DateOnLabel As System.Windows.Forms.Label
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
         Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton
@@ -86,11 +86,11 @@ Partial Class frmHireEnd
         Me.HireTableAdapter = New RentalInventory.drabeDexDataSet2TableAdapters.HireTableAdapter
         Me.HireNRTableAdapter = New RentalInventory.drabeDexDataSet2TableAdapters.HireNRTableAdapter
         Me.HireNR2TableAdapter = New RentalInventory.drabeDexDataSet2TableAdapters.HireNR2TableAdapter
-        lblCheliang1 = New System.Windows.Forms.Label
-        lblRate = New System.Windows.Forms.Label
-        lblTotalExp1 = New System.Windows.Forms.Label
-        lblCheliang3 = New System.Windows.Forms.Label
-        lblRate2 = New System.Windows.Forms.Label
+        LXLabel = New System.Windows.Forms.Label
+        BMLabel = New System.Windows.Forms.Label
+        SLLabel = New System.Windows.Forms.Label
+        MCLabel = New System.Windows.Forms.Label
+        GHSLLabel = New System.Windows.Forms.Label
         DateOnLabel = New System.Windows.Forms.Label
         Me.ToolStrip1.SuspendLayout()
         Me.SplitContainer1.Panel1.SuspendLayout()
@@ -109,56 +109,56 @@ Partial Class frmHireEnd
         CType(Me.DrabeDexDataSet6, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'lblCheliang1
+        'LXLabel
         '
-        lblCheliang1.AutoSize = True
-        lblCheliang1.Location = New System.Drawing.Point(45, 88)
-        lblCheliang1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        lblCheliang1.Name = "Label3"
-        lblCheliang1.Size = New System.Drawing.Size(37, 15)
-        lblCheliang1.TabIndex = 256
-        lblCheliang1.Text = "类型"
+        LXLabel.AutoSize = True
+        LXLabel.Location = New System.Drawing.Point(45, 88)
+        LXLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        LXLabel.Name = "LXLabel"
+        LXLabel.Size = New System.Drawing.Size(37, 15)
+        LXLabel.TabIndex = 256
+        LXLabel.Text = "类型"
         '
-        'lblRate
+        'BMLabel
         '
-        lblRate.AutoSize = True
-        lblRate.Location = New System.Drawing.Point(45, 54)
-        lblRate.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        lblRate.Name = "BMLabel"
-        lblRate.Size = New System.Drawing.Size(37, 15)
-        lblRate.TabIndex = 252
-        lblRate.Text = "编码"
+        BMLabel.AutoSize = True
+        BMLabel.Location = New System.Drawing.Point(45, 54)
+        BMLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        BMLabel.Name = "BMLabel"
+        BMLabel.Size = New System.Drawing.Size(37, 15)
+        BMLabel.TabIndex = 252
+        BMLabel.Text = "编码"
         '
-        'lblTotalExp1
+        'SLLabel
         '
-        lblTotalExp1.AutoSize = True
-        lblTotalExp1.Location = New System.Drawing.Point(31, 121)
-        lblTotalExp1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        lblTotalExp1.Name = "SLLabel"
-        lblTotalExp1.Size = New System.Drawing.Size(52, 15)
-        lblTotalExp1.TabIndex = 253
-        lblTotalExp1.Text = "序列号"
+        SLLabel.AutoSize = True
+        SLLabel.Location = New System.Drawing.Point(31, 121)
+        SLLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        SLLabel.Name = "SLLabel"
+        SLLabel.Size = New System.Drawing.Size(52, 15)
+        SLLabel.TabIndex = 253
+        SLLabel.Text = "序列号"
         '
-        'lblCheliang3
+        'MCLabel
         '
-        lblCheliang3.AutoSize = True
-        lblCheliang3.Location = New System.Drawing.Point(304, 88)
-        lblCheliang3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        lblCheliang3.Name = "MCLabel"
-        lblCheliang3.Size = New System.Drawing.Size(37, 15)
-        lblCheliang3.TabIndex = 250
-        lblCheliang3.Text = "名称"
+        MCLabel.AutoSize = True
+        MCLabel.Location = New System.Drawing.Point(304, 88)
+        MCLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        MCLabel.Name = "MCLabel"
+        MCLabel.Size = New System.Drawing.Size(37, 15)
+        MCLabel.TabIndex = 250
+        MCLabel.Text = "名称"
         '
-        'lblRate2
+        'GHSLLabel
         '
-        lblRate2.AutoSize = True
-        lblRate2.Location = New System.Drawing.Point(251, 275)
-        lblRate2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        lblRate2.Name = "Label5"
-        lblRate2.Size = New System.Drawing.Size(67, 15)
-        lblRate2.TabIndex = 243
-        lblRate2.Text = "归还数量"
-        lblRate2.Visible = False
+        GHSLLabel.AutoSize = True
+        GHSLLabel.Location = New System.Drawing.Point(251, 275)
+        GHSLLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        GHSLLabel.Name = "GHSLLabel"
+        GHSLLabel.Size = New System.Drawing.Size(67, 15)
+        GHSLLabel.TabIndex = 243
+        GHSLLabel.Text = "归还数量"
+        GHSLLabel.Visible = False
         '
         'DateOnLabel
         '
@@ -460,13 +460,13 @@ Partial Class frmHireEnd
         Me.SplitContainer2.Panel2.Controls.Add(Me.Button1)
         Me.SplitContainer2.Panel2.Controls.Add(Me.Label2)
         Me.SplitContainer2.Panel2.Controls.Add(Me.TextBox5)
-        Me.SplitContainer2.Panel2.Controls.Add(lblCheliang1)
+        Me.SplitContainer2.Panel2.Controls.Add(LXLabel)
         Me.SplitContainer2.Panel2.Controls.Add(Me.TextBox2)
-        Me.SplitContainer2.Panel2.Controls.Add(lblRate)
-        Me.SplitContainer2.Panel2.Controls.Add(lblTotalExp1)
-        Me.SplitContainer2.Panel2.Controls.Add(lblCheliang3)
+        Me.SplitContainer2.Panel2.Controls.Add(BMLabel)
+        Me.SplitContainer2.Panel2.Controls.Add(SLLabel)
+        Me.SplitContainer2.Panel2.Controls.Add(MCLabel)
         Me.SplitContainer2.Panel2.Controls.Add(Me.MCTextBox)
-        Me.SplitContainer2.Panel2.Controls.Add(lblRate2)
+        Me.SplitContainer2.Panel2.Controls.Add(GHSLLabel)
         Me.SplitContainer2.Panel2.Controls.Add(Me.DateOnDateTimePicker)
         Me.SplitContainer2.Panel2.Controls.Add(Me.TextBox6)
         Me.SplitContainer2.Panel2.Controls.Add(DateOnLabel)

@@ -100,11 +100,8 @@ Public Class frmHireEnd
 
     Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
         If IsNumeric(TextBox5.Text) = False Then
-            Dim regmsg As String = "数量应为数字！"
-            MsgBox(regmsg, vbExclamation, "提示 ")
+            MsgBox("数量应为数字！", vbExclamation, "提示 ")
             TextBox5.Text = 0
-        Else
-
         End If
     End Sub
 
@@ -140,22 +137,19 @@ Public Class frmHireEnd
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Me.Label1.Text = "" Then
-            Dim regmsg As String = "合同编号不能为空！"
-            MsgBox(regmsg, vbExclamation, "提示 ")
+            MsgBox("合同编号不能为空！", vbExclamation, "提示 ")
             Exit Sub
         End If
 
         ' A contract without items has no current item to return.
         If DataGridView2.CurrentRow Is Nothing Then
-            Dim regmsg As String = "内容不能为空！"
-            MsgBox(regmsg, vbExclamation, "提示 ")
+            MsgBox("内容不能为空！", vbExclamation, "提示 ")
             Exit Sub
         End If
 
         ' Cells(6) is the item Status. An item already marked "归还" is not returned a second time.
         If DataGridView2.CurrentRow.Cells(6).Value.ToString = "归还" Then
-            Dim regmsg As String = "该器材已经归还！"
-            MsgBox(regmsg, vbExclamation, "提示 ")
+            MsgBox("该器材已经归还！", vbExclamation, "提示 ")
             Exit Sub
         End If
 

@@ -1,17 +1,17 @@
 Public Class frmHireGHNR
     Private Sub frmHireGHNR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Reads frmHire's selected row. If RKDNRDataGridView has no current row, CurrentRow is
+        ' Reads frmHire's selected row. If HireNRDataGridView has no current row, CurrentRow is
         ' Nothing and loading fails. Cells 0–7 must match that grid's column order.
         DescriTextBox.Text = frmHire.BHTextBox.Text
-        TextBox2.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(0).Value
-        BMTextBox.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(1).Value
-        TextBox1.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(2).Value
-        MCTextBox.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(3).Value
-        GuiGTextBox.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(4).Value
-        JLDWTextBox.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(5).Value
-        SLTextBox.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(6).Value
-        TextBox6.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(7).Value
+        TextBox2.Text = frmHire.HireNRDataGridView.CurrentRow.Cells(0).Value
+        BMTextBox.Text = frmHire.HireNRDataGridView.CurrentRow.Cells(1).Value
+        TextBox1.Text = frmHire.HireNRDataGridView.CurrentRow.Cells(2).Value
+        MCTextBox.Text = frmHire.HireNRDataGridView.CurrentRow.Cells(3).Value
+        GuiGTextBox.Text = frmHire.HireNRDataGridView.CurrentRow.Cells(4).Value
+        JLDWTextBox.Text = frmHire.HireNRDataGridView.CurrentRow.Cells(5).Value
+        SLTextBox.Text = frmHire.HireNRDataGridView.CurrentRow.Cells(6).Value
+        TextBox6.Text = frmHire.HireNRDataGridView.CurrentRow.Cells(7).Value
 
 
     End Sub
@@ -25,7 +25,7 @@ Public Class frmHireGHNR
             HireSL = SLTextBox.Text
 
             ' The key is cell 0 (HireNRID) of the item grid's current row, the line this form opened with.
-            HireNRTableAdapter.UpdateStatus("归还", DateOnDateTimePicker.Value, frmHire.RKDNRDataGridView.CurrentRow.Cells(0).Value)
+            HireNRTableAdapter.UpdateStatus("归还", DateOnDateTimePicker.Value, frmHire.HireNRDataGridView.CurrentRow.Cells(0).Value)
             ' frmHire's item table is refilled after the update, so it holds the new status.
             frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
             frmHire.HireNRTableAdapter.Connection.Close()

@@ -34,26 +34,22 @@ Public Class frmHireNR
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim msg As String
-        Dim num1 As Decimal
-        Dim num2 As Decimal
+        Dim rent As Decimal
+        Dim price As Decimal
 
         ' Column 3 is Status; only units showing "待租" can be added, and a product without units has none.
         If DataGridView1.CurrentRow Is Nothing OrElse DataGridView1.CurrentRow.Cells(3).Value <> "待租" Then
-            msg = "所选择器材当前不可租！"
-            MsgBox(msg, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("所选择器材当前不可租！", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
 
         If BMTextBox.Text = "" Then
-            msg = "编码不能为空！"
-            MsgBox(msg, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("编码不能为空！", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
 
         If MCTextBox.Text = "" Then
-            msg = "名称不能为空！"
-            MsgBox(msg, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("名称不能为空！", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
 
@@ -75,15 +71,15 @@ Public Class frmHireNR
         End If
         ' TextBox8 on the order form holds its running total, and once the line is saved this price
         ' is added to it in Decimal, e.g. 100 + 25.5 gives 125.5.
-        num1 = CType(frmHire.TextBox8.Text, Decimal)
-        num2 = CType(PriceTextBox.Text, Decimal)
+        rent = CType(frmHire.TextBox8.Text, Decimal)
+        price = CType(PriceTextBox.Text, Decimal)
         Try
             ' The order number from the order form ties the new line to that order.
             Me.HireNR2TableAdapter1.InsertQuery(BMTextBox.Text, TextBox1.Text, MCTextBox.Text, GuiGTextBox.Text, JLDWTextBox.Text, SLTextBox.Text, PriceTextBox.Text, PriceTextBox.Text, frmHire.BHTextBox.Text)
             frmHire.HireNR2TableAdapter.Fill(frmHire.DrabeDexDataSet2.HireNR2, frmHire.BHTextBox.Text)
             frmHire.HireNR2TableAdapter.Connection.Close()
             frmHire.HireTableAdapter.UpdateQueryZuJin(-PriceTextBox.Text, frmHire.BHTextBox.Text)
-            frmHire.TextBox8.Text = num2 + num1
+            frmHire.TextBox8.Text = price + rent
             ' Column 0 is QCLBKID; marking the unit "租出" stops it passing the status check again.
             Me.DataTable1TableAdapter.UpdateStatus("租出", DataGridView1.CurrentRow.Cells(0).Value)
         Catch ex As System.Data.DBConcurrencyException

@@ -35,7 +35,7 @@ Public Class RentalTests
         Forms.frmMain.租赁ToolStripMenuItem.PerformClick()
         Dim hire As frmHire = Forms.frmHire
         hire.TabControl1.SelectedTab = hire.TabPage2
-        ClickRow(hire.RKDDataGridView, 1, bh)
+        ClickRow(hire.HireDataGridView, 1, bh)
         hire.TabControl1.SelectedTab = hire.TabPage1
         Return hire
     End Function
@@ -122,8 +122,8 @@ Public Class RentalTests
                    Assert.Equal(0, TestDb.Scalar("SELECT COUNT(*) FROM YS WHERE BH = @p0 AND Descri <> N'押金'", "HT-T-NEW-短租"))
                    Assert.Equal({"您是否确定要提交该项记录", "信息添加成功！", "您是否确定要提交该项记录", "信息添加成功！"}, Ui.Messages)
                    hire.TabControl1.SelectedTab = hire.TabPage2
-                   Assert.Contains("HT-T-NEW-月付", Values(hire.RKDDataGridView, 1))
-                   Assert.Contains("HT-T-NEW-短租", Values(hire.RKDDataGridView, 1))
+                   Assert.Contains("HT-T-NEW-月付", Values(hire.HireDataGridView, 1))
+                   Assert.Contains("HT-T-NEW-短租", Values(hire.HireDataGridView, 1))
                End Sub)
     End Sub
 
@@ -179,7 +179,7 @@ Public Class RentalTests
                    Assert.Equal(0, TestDb.Scalar("SELECT (SELECT COUNT(*) FROM Hire WHERE BH = @p0) + (SELECT COUNT(*) FROM HireNR WHERE BH = @p0) + " &
                                                  "(SELECT COUNT(*) FROM YS WHERE BH = @p0) + (SELECT COUNT(*) FROM JSD WHERE HTBH = @p0)", "HT-T-DEL"))
                    hire.TabControl1.SelectedTab = hire.TabPage2
-                   Assert.DoesNotContain("HT-T-DEL", Values(hire.RKDDataGridView, 1))
+                   Assert.DoesNotContain("HT-T-DEL", Values(hire.HireDataGridView, 1))
                End Sub)
     End Sub
 
@@ -226,24 +226,24 @@ Public Class RentalTests
                    hire.ToolStripComboBox1.SelectedItem = "合同单编号"
                    hire.ToolStripTextBox1.Text = "HT-T-FIND"
                    hire.ToolStripButton5.PerformClick()
-                   Assert.Equal({"HT-T-FIND"}, Values(hire.RKDDataGridView, 1))
+                   Assert.Equal({"HT-T-FIND"}, Values(hire.HireDataGridView, 1))
                    hire.ToolStripComboBox1.SelectedItem = "客户编号"
                    hire.ToolStripTextBox1.Text = "KH002"
                    hire.ToolStripButton5.PerformClick()
-                   Assert.Contains("HT-T-FIND", Values(hire.RKDDataGridView, 1))
-                   Assert.All(Values(hire.RKDDataGridView, 2), Sub(c) Assert.Equal("KH002", c))
+                   Assert.Contains("HT-T-FIND", Values(hire.HireDataGridView, 1))
+                   Assert.All(Values(hire.HireDataGridView, 2), Sub(c) Assert.Equal("KH002", c))
                    Ui.Choose(hire.ToolStripComboBox1, "联系电话")
                    hire.ToolStripTextBox1.Text = "13800138001"
                    hire.ToolStripButton5.PerformClick()
-                   Assert.Contains("HT-T-FIND2", Values(hire.RKDDataGridView, 1))
-                   Assert.DoesNotContain("HT-T-FIND", Values(hire.RKDDataGridView, 1))
+                   Assert.Contains("HT-T-FIND2", Values(hire.HireDataGridView, 1))
+                   Assert.DoesNotContain("HT-T-FIND", Values(hire.HireDataGridView, 1))
                    Ui.Choose(hire.ToolStripComboBox1, "联系人")
                    hire.ToolStripTextBox1.Text = "联系人FIND"
                    hire.ToolStripButton5.PerformClick()
-                   Assert.Equal({"HT-T-FIND"}, Values(hire.RKDDataGridView, 1))
+                   Assert.Equal({"HT-T-FIND"}, Values(hire.HireDataGridView, 1))
                    hire.ToolStripComboBox1.SelectedItem = "显示全部"
                    hire.ToolStripButton5.PerformClick()
-                   Assert.Equal(TestDb.Scalar("SELECT COUNT(*) FROM Hire"), hire.RKDDataGridView.Rows.Count)
+                   Assert.Equal(TestDb.Scalar("SELECT COUNT(*) FROM Hire"), hire.HireDataGridView.Rows.Count)
                End Sub)
     End Sub
 
@@ -259,8 +259,8 @@ Public Class RentalTests
                                              End Sub)
                    hire.ToolStripButton4.PerformClick()
                    Assert.Equal({"记录已经成功添加"}, Ui.Messages)
-                   Assert.Equal({"FD001"}, Values(hire.RKDNRDataGridView, 1))
-                   Assert.Equal({"2001"}, Values(hire.RKDNRDataGridView, 6))
+                   Assert.Equal({"FD001"}, Values(hire.HireNRDataGridView, 1))
+                   Assert.Equal({"2001"}, Values(hire.HireNRDataGridView, 6))
                    Assert.Equal(300D, CDec(TestDb.Scalar("SELECT Price FROM Hire WHERE BH = @p0", "HT-T-ADD")))
                    Assert.Equal("租出", TestDb.Scalar("SELECT Status FROM QCLBK WHERE SerialNumber = '2001'"))
                    Assert.Equal(300D, CDec(hire.TextBox8.Text))
@@ -275,7 +275,7 @@ Public Class RentalTests
                    Dim hire As frmHire = OpenContract("HT-T-REMOVE")
                    hire.ToolStripButton14.PerformClick()
                    Assert.Empty(Ui.Messages)
-                   Assert.Equal(0, hire.RKDNRDataGridView.Rows.Count)
+                   Assert.Equal(0, hire.HireNRDataGridView.Rows.Count)
                    Assert.Equal(0, TestDb.Scalar("SELECT COUNT(*) FROM HireNR WHERE BH = @p0", "HT-T-REMOVE"))
                    Assert.Equal("待租", TestDb.Scalar("SELECT Status FROM QCLBK WHERE SerialNumber = '9251'"))
                End Sub)
@@ -319,7 +319,7 @@ Public Class RentalTests
         Ui.Run(Sub()
                    AddContract("HT-T-RETURN", "审核", "9501", "9502")
                    Dim hire As frmHire = OpenContract("HT-T-RETURN")
-                   hire.RKDNRDataGridView.CurrentCell = hire.RKDNRDataGridView.Rows(1).Cells(1)
+                   hire.HireNRDataGridView.CurrentCell = hire.HireNRDataGridView.Rows(1).Cells(1)
                    Dim serial As String = Nothing
                    Ui.WhenShown("frmHireGHNR", Sub(f As frmHireGHNR)
                                                    serial = f.SLTextBox.Text
