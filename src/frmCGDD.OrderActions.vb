@@ -241,9 +241,7 @@ Partial Public Class frmCGDD
 
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
         If Me.CGDDIDTextBox.Text = "" Then
-            Dim L1 As String
-            L1 = "内容为空！删除无法进行。"
-            MsgBox(L1, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("内容为空！删除无法进行。", MsgBoxStyle.Exclamation, "提示 ")
         Else
             '防止已审核订单删除
             If Trim(StatusTextBox.Text) = "审核" Then
@@ -257,14 +255,12 @@ Partial Public Class frmCGDD
             End If
 
 
-            Dim jg1 As Object
             ' DefaultButton2 makes "No" the default, so pressing Enter by reflex cancels the
             ' delete.
-            jg1 = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "提示")
             ' The grid loop must run before DeleteQueryBH: it reads each line's supplier-selection
             ' key from column 8 of CGDDNRDataGridView, which still holds this order's lines only
             ' while BHTextBox keeps them loaded.
-            If jg1 = vbYes Then
+            If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "提示") = vbYes Then
                 '修改供与选择中供应商寻单的信息
                 For i = 0 To CGDDNRDataGridView.RowCount - 1
                     GYSXZTableAdapter.XDFH(CGDDNRDataGridView.Rows(i).Cells(8).Value)
@@ -290,9 +286,7 @@ Partial Public Class frmCGDD
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
         ' An empty CGDDIDTextBox means no order is loaded, so there is no row to approve.
         If Me.CGDDIDTextBox.Text = "" Then
-            Dim L1 As String
-            L1 = "内容为空！审核无法进行。"
-            MsgBox(L1, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("内容为空！审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
         Else
             '防止重复审核订单
             If Trim(StatusTextBox.Text) = "审核" Then
@@ -306,12 +300,10 @@ Partial Public Class frmCGDD
             End If
 
 
-            Dim jg1 As Object
-            jg1 = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "提示")
             ' Approval writes to three tables in turn: supplier selection becomes "已下单", the order
             ' status becomes "审核", and an arrival record is copied from the header fields. None of
             ' these calls is inside a Try.
-            If jg1 = vbYes Then
+            If MsgBox("您是否确定要审核该项记录", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "提示") = vbYes Then
                 '修改供与选择中表的信息
                 GYSXZTableAdapter.UpdateQuery1("已下单", DYSQDBHTextBox.Text)
                 '将采购订单状态设为审核
@@ -330,9 +322,7 @@ Partial Public Class frmCGDD
 
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
         If Me.CGDDIDTextBox.Text = "" Then
-            Dim L1 As String
-            L1 = "内容为空！撤销审核无法进行。"
-            MsgBox(L1, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("内容为空！撤销审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
         Else
             ' Only "未审核" and "到货" are refused, so any other status, including "审核" itself, goes on
             ' to withdrawal.
@@ -347,11 +337,9 @@ Partial Public Class frmCGDD
                 Return
             End If
 
-            Dim jg1 As Object
-            jg1 = MsgBox("您是否确定要撤销审核该项记录", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "提示")
             ' Undoes approval in reverse: supplier selection back to "审核", status to "未审核", then
             ' the arrival record is deleted by YFDHTextBox.
-            If jg1 = vbYes Then
+            If MsgBox("您是否确定要撤销审核该项记录", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "提示") = vbYes Then
                 GYSXZTableAdapter.UpdateQuery1("审核", DYSQDBHTextBox.Text)
                 CGDDTableAdapter.SH("未审核", Me.CGDDIDTextBox.Text)
                 CGDDTableAdapter.FillBy(Me.DrabeDexDataSet3.CGDD, BHTextBox.Text)

@@ -22,17 +22,14 @@ Partial Public Class frmCGDD
         If ToolStripComboBox1.Text = "经办人" Then If ToolStripTextBox1.Text <> "" Then Me.CGDDTableAdapter.FillByJBR(Me.DrabeDexDataSet3.CGDD, Me.ToolStripTextBox1.Text) : Me.CGDDTableAdapter.Connection.Close()
         If ToolStripComboBox1.Text = "部门" Then If ToolStripTextBox1.Text <> "" Then Me.CGDDTableAdapter.FillByBM(Me.DrabeDexDataSet3.CGDD, Me.ToolStripTextBox1.Text) : Me.CGDDTableAdapter.Connection.Close()
         If ToolStripComboBox1.Text = "订购时间" Then
-            Dim T As Date
+            Dim parsedDate As Date
             ' A typed date that cannot be parsed shows a message and returns focus to the text box
             ' so it can be corrected.
-            If Date.TryParse(ToolStripTextBox1.Text, T) = True Then
-            Else
+            If Not Date.TryParse(ToolStripTextBox1.Text, parsedDate) Then
                 MessageBox.Show("时间格式错误 ")
                 ToolStripTextBox1.Focus()
                 Exit Sub
             End If
-        Else
-
         End If
     End Sub
 

@@ -70,10 +70,10 @@ Partial Public Class frmCGDD
     ''' </summary>
     Sub CK()
         CKComboBox.Items.Clear()
-        Dim InvCollP As New eCommDBCall
-        Dim CKCollP As Collection = InvCollP.ShowCK
-        For Each in1 As WarehouseRecord In CKCollP
-            CKComboBox.Items.Add(in1.MC)
+        Dim eCommdb As New eCommDBCall
+        Dim CKcoll As Collection = eCommdb.ShowCK
+        For Each CK1 As WarehouseRecord In CKcoll
+            CKComboBox.Items.Add(CK1.MC)
         Next
     End Sub
 
@@ -88,9 +88,9 @@ Partial Public Class frmCGDD
 
     Sub Em()
         EmployeeComboBox.Items.Clear()
-        Dim EmpColl As New eCommDBCall
-        Dim EmpCol As Collection = EmpColl.ShowEmployee
-        For Each Emp As Employee In EmpCol
+        Dim eCommdb As New eCommDBCall
+        Dim EmpColl As Collection = eCommdb.ShowEmployee
+        For Each Emp As Employee In EmpColl
             EmployeeComboBox.Items.Add(Emp.EmployeeName)
         Next
     End Sub

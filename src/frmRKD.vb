@@ -235,15 +235,11 @@ Public Class frmRKD
             Exit Sub
         End If
         If RKDIDTextBox.Text = "" Then
-            Dim Myerror
-            Myerror = "内容为空！删除无法进行。"
-            MsgBox(Myerror, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("内容为空！删除无法进行。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim myRes
         ' DefaultButton2 makes No the default answer, so pressing Enter does not delete.
-        myRes = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示")
-        If myRes = MsgBoxResult.Yes Then
+        If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示") = MsgBoxResult.Yes Then
             '将到货单改为未使用
             Me.DHDTableAdapter.FH("审核", DHDTextBox.Text)
 
@@ -264,48 +260,43 @@ Public Class frmRKD
 
     Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
         If RKDIDTextBox.Text = "" Then
-            Dim Myerror
-            Myerror = "内容为空！审核无法进行。"
-            MsgBox(Myerror, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("内容为空！审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         If Trim(StatusTextBox.Text) = "审核" Then
             MsgBox("该单已经审核。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim myRes
-        myRes = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示")
-        If myRes = MsgBoxResult.Yes Then
+        If MsgBox("您是否确定要审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示") = MsgBoxResult.Yes Then
             ' Approval runs in this order: the KCZ header, then DQKC and KCZNR for each row, then
             ' the FH call on the arrival note, then SH on this note. None of it is inside a Try,
             ' so an exception part way through leaves the rows already inserted and the status
             ' unchanged.
             Me.KCZTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, LXComboBox.Text, CKComboBox.Text, "", JBRComboBox.Text, BMComboBox.Text, DescriTextBox.Text)
 
-            Dim FBH, FMC, FBM, FSL, FPRice, FGuig, FJLDW As String
+            Dim FBM, FSL, FMC, FPrice, FGuiG, FJLDW, FDescri As String
             Dim j As Integer
             ' AllowUserToAddRows is False, so RowCount counts only data rows. With no rows the
             ' loop is skipped and only the KCZ header row from the line above is written.
             For j = 0 To RKDNRDataGridView.RowCount - 1
                 ' Cells are read by position, and the grid's column order is RKDNRID, BH, BM, MC,
-                ' SL, Price, GuiG, JLDW, Descri (indexes 0 to 8). So FBH holds BM, FBM holds MC,
-                ' FMC holds SL, FSL holds Price, FPRice holds GuiG, FGuig holds JLDW and FJLDW
-                ' holds Descri. Reordering the columns in the designer changes what gets written.
-                FBH = RKDNRDataGridView.Rows(j).Cells(2).Value.ToString
-                FBM = RKDNRDataGridView.Rows(j).Cells(3).Value.ToString
-                FMC = RKDNRDataGridView.Rows(j).Cells(4).Value
-                ' FSL and FMC are Strings, so FSL * FMC converts both to Double at run time. For
-                ' example, a row with SL 10 and Price 2.5 passes 25. Text that does not parse as a
-                ' number throws InvalidCastException.
-                FSL = RKDNRDataGridView.Rows(j).Cells(5).Value
-                FPRice = RKDNRDataGridView.Rows(j).Cells(6).Value.ToString
-                FGuig = RKDNRDataGridView.Rows(j).Cells(7).Value.ToString
-                FJLDW = RKDNRDataGridView.Rows(j).Cells(8).Value.ToString
+                ' SL, Price, GuiG, JLDW, Descri (indexes 0 to 8). Reordering the columns in the
+                ' designer changes what gets written.
+                FBM = RKDNRDataGridView.Rows(j).Cells(2).Value.ToString
+                FMC = RKDNRDataGridView.Rows(j).Cells(3).Value.ToString
+                FSL = RKDNRDataGridView.Rows(j).Cells(4).Value
+                ' FPrice and FSL are Strings, so FPrice * FSL converts both to Double at run time.
+                ' For example, a row with SL 10 and Price 2.5 passes 25. Text that does not parse
+                ' as a number throws InvalidCastException.
+                FPrice = RKDNRDataGridView.Rows(j).Cells(5).Value
+                FGuiG = RKDNRDataGridView.Rows(j).Cells(6).Value.ToString
+                FJLDW = RKDNRDataGridView.Rows(j).Cells(7).Value.ToString
+                FDescri = RKDNRDataGridView.Rows(j).Cells(8).Value.ToString
                 '生成库存账
-                Me.DQKCTableAdapter.InsertQuery(Me.BHTextBox.Text, FBH, FSL, FMC, FSL * FMC, Today, CKComboBox.Text)
+                Me.DQKCTableAdapter.InsertQuery(Me.BHTextBox.Text, FBM, FPrice, FSL, FPrice * FSL, Today, CKComboBox.Text)
 
                 '生成库存账内容
-                Me.KCZNRTableAdapter.InsertQuery(BHTextBox.Text, FBH, FBM, FMC, FSL, FPRice, FGuig, FJLDW)
+                Me.KCZNRTableAdapter.InsertQuery(BHTextBox.Text, FBM, FMC, FSL, FPrice, FGuiG, FJLDW, FDescri)
 
             Next
 
@@ -325,9 +316,7 @@ Public Class frmRKD
 
     Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
         If RKDIDTextBox.Text = "" Then
-            Dim Myerror
-            Myerror = "内容为空！撤销审核无法进行。"
-            MsgBox(Myerror, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("内容为空！撤销审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         ' Only the exact text "未审核" is refused; any other status goes on to revoke.
@@ -335,11 +324,9 @@ Public Class frmRKD
             MsgBox("该单未审核。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim myRes
-        myRes = MsgBox("您是否确定要撤销审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示")
         ' Removes the DQKC, KCZ and KCZNR rows written at approval but keeps the RKDNR line items,
         ' so the note can be approved again with the same items.
-        If myRes = MsgBoxResult.Yes Then
+        If MsgBox("您是否确定要撤销审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示") = MsgBoxResult.Yes Then
             Me.DHDTableAdapter.FH("审核", DHDTextBox.Text)
             Me.RKDTableAdapter.SH("未审核", RKDIDTextBox.Text, RKDIDTextBox.Text)
             Me.DQKCTableAdapter.DeleteQuery(BHTextBox.Text)
@@ -430,18 +417,14 @@ Public Class frmRKD
 
     Private Sub ToolStripButton14_Click(sender As Object, e As EventArgs)
         If RKDNRDataGridView.CurrentCell.Value.ToString = "" Then
-            Dim Myerror
-            Myerror = "内容为空！删除无法进行。"
-            MsgBox(Myerror, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("内容为空！删除无法进行。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         If Trim(StatusTextBox.Text) = "审核" Then
             MsgBox("该单已经审核，如需修改请先撤销审核。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim myRes
-        myRes = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示")
-        If myRes = MsgBoxResult.Yes Then
+        If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示") = MsgBoxResult.Yes Then
             Me.RKDNRTableAdapter.DeleteQuery(CInt(RKDNRDataGridView.CurrentCell.Value.ToString))
             Me.RKDNRTableAdapter.FillBy(Me.DrabeDexDataSet3.RKDNR, CInt(BHTextBox.Text))
             Me.RKDNRTableAdapter.Connection.Close()
@@ -652,14 +635,10 @@ Public Class frmRKD
             Exit Sub
         End If
         If RKDNRDataGridView.RowCount = 0 Then
-            Dim Myerror
-            Myerror = "内容为空！删除无法进行。"
-            MsgBox(Myerror, MsgBoxStyle.Exclamation, "提示 ")
+            MsgBox("内容为空！删除无法进行。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim myRes
-        myRes = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示")
-        If myRes = MsgBoxResult.Yes Then
+        If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示") = MsgBoxResult.Yes Then
             ' Cells(0) is the RKDNRID column in the designer order.
             Me.RKDNRTableAdapter.DeleteQuery(RKDNRDataGridView.CurrentRow.Cells(0).Value.ToString)
             Me.RKDNRTableAdapter.FillByBH(Me.DrabeDexDataSet3.RKDNR, BHTextBox.Text)
@@ -723,11 +702,10 @@ Public Class frmRKD
             End If
         End If
         If ToolStripComboBox1.Text = "入库时间" Then
-            Dim intDateout As DateTime
+            Dim parsedDate As DateTime
             ' TryParse runs before the empty check, so empty text shows the format error. The text
-            ' itself, not intDateout, is passed to the queries.
-            If DateTime.TryParse(ToolStripTextBox1.Text, intDateout) Then
-            Else
+            ' itself, not parsedDate, is passed to the queries.
+            If Not DateTime.TryParse(ToolStripTextBox1.Text, parsedDate) Then
                 MessageBox.Show("时间格式错误 ")
                 Me.ToolStripTextBox1.Focus()
                 Exit Sub
