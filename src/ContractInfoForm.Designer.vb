@@ -1205,7 +1205,7 @@ Partial Class ContractInfoForm
         Me.Controls.Add(Me.SplitContainer1)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.Name = "frmLXZHT"
+        Me.Name = "ContractInfoForm"
         Me.Text = "合同信息"
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()

@@ -17,7 +17,7 @@ Public Class EquipmentAddForm
     ''' </summary>
     Private Sub EquipmentAddForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CPLXShow()
-        HPSerach()
+        HPSearch()
         CKShow()
     End Sub
     Sub CPLXShow()
@@ -85,7 +85,7 @@ Public Class EquipmentAddForm
         End If
 
     End Sub
-    Sub HPSerach()
+    Sub HPSearch()
         Dim iCount As Integer
         Dim Hp As HWXX
         Dim sHp As New eCommDBCall
@@ -95,33 +95,31 @@ Public Class EquipmentAddForm
         colSHP = sHp.ShowHWXX()
         For Each Hp In colSHP
             ItemListView.Items.Add(toKey(Hp.ID), Hp.BH, "")
-            With ItemListView.Items(toKey(Hp.ID))
-                ' Insert positions 1 to 11 follow the order of the list's twelve column headers.
-                ' Column 0 holds the code, set when the item is added. Reordering these lines or
-                ' the headers puts values under the wrong titles.
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(1, New ListViewItem.ListViewSubItem(Nothing, Hp.CPLX))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(2, New ListViewItem.ListViewSubItem(Nothing, Hp.CPMC))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(3, New ListViewItem.ListViewSubItem(Nothing, Hp.GuiG))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(4, New ListViewItem.ListViewSubItem(Nothing, Hp.TXM))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(5, New ListViewItem.ListViewSubItem(Nothing, Hp.PP))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(6, New ListViewItem.ListViewSubItem(Nothing, Hp.JLDW))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(7, New ListViewItem.ListViewSubItem(Nothing, Hp.JHJ))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(8, New ListViewItem.ListViewSubItem(Nothing, Hp.Price))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(9, New ListViewItem.ListViewSubItem(Nothing, Hp.DKC))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(10, New ListViewItem.ListViewSubItem(Nothing, Hp.GKC))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(11, New ListViewItem.ListViewSubItem(Nothing, Hp.Descri))
-                ' Colours alternate by the order rows come back from the query. The list itself
-                ' sorts descending by code, so rows on screen need not alternate.
-                If iCount Mod 2 = 1 Then
-                    ItemListView.Items(toKey(Hp.ID)).BackColor = Color.AntiqueWhite   '设定背景色
-                Else
-                    ItemListView.Items(toKey(Hp.ID)).BackColor = Color.PowderBlue             '设定背景色
-                End If
-            End With
+            ' Insert positions 1 to 11 follow the order of the list's twelve column headers.
+            ' Column 0 holds the code, set when the item is added. Reordering these lines or
+            ' the headers puts values under the wrong titles.
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(1, New ListViewItem.ListViewSubItem(Nothing, Hp.CPLX))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(2, New ListViewItem.ListViewSubItem(Nothing, Hp.CPMC))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(3, New ListViewItem.ListViewSubItem(Nothing, Hp.GuiG))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(4, New ListViewItem.ListViewSubItem(Nothing, Hp.TXM))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(5, New ListViewItem.ListViewSubItem(Nothing, Hp.PP))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(6, New ListViewItem.ListViewSubItem(Nothing, Hp.JLDW))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(7, New ListViewItem.ListViewSubItem(Nothing, Hp.JHJ))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(8, New ListViewItem.ListViewSubItem(Nothing, Hp.Price))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(9, New ListViewItem.ListViewSubItem(Nothing, Hp.DKC))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(10, New ListViewItem.ListViewSubItem(Nothing, Hp.GKC))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(11, New ListViewItem.ListViewSubItem(Nothing, Hp.Descri))
+            ' Colours alternate by the order rows come back from the query. The list itself
+            ' sorts descending by code, so rows on screen need not alternate.
+            If iCount Mod 2 = 1 Then
+                ItemListView.Items(toKey(Hp.ID)).BackColor = Color.AntiqueWhite   '设定背景色
+            Else
+                ItemListView.Items(toKey(Hp.ID)).BackColor = Color.PowderBlue             '设定背景色
+            End If
             iCount = iCount + 1
         Next
     End Sub
-    Sub HPSerachWN(ByVal sStr As String)
+    Sub HPSearchWN(ByVal sStr As String)
         Dim iCount As Integer
         Dim Hp As HWXX
         Dim sHp As New eCommDBCall
@@ -131,26 +129,24 @@ Public Class EquipmentAddForm
         colSHP = sHp.ShowHWXXByWN(sStr)
         For Each Hp In colSHP
             ItemListView.Items.Add(toKey(Hp.ID), Hp.BH, "")
-            With ItemListView.Items(toKey(Hp.ID))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(1, New ListViewItem.ListViewSubItem(Nothing, Hp.CPLX))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(2, New ListViewItem.ListViewSubItem(Nothing, Hp.CPMC))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(3, New ListViewItem.ListViewSubItem(Nothing, Hp.GuiG))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(4, New ListViewItem.ListViewSubItem(Nothing, Hp.TXM))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(5, New ListViewItem.ListViewSubItem(Nothing, Hp.PP))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(6, New ListViewItem.ListViewSubItem(Nothing, Hp.JLDW))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(7, New ListViewItem.ListViewSubItem(Nothing, Hp.JHJ))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(8, New ListViewItem.ListViewSubItem(Nothing, Hp.Price))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(9, New ListViewItem.ListViewSubItem(Nothing, Hp.DKC))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(10, New ListViewItem.ListViewSubItem(Nothing, Hp.GKC))
-                ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(11, New ListViewItem.ListViewSubItem(Nothing, Hp.Descri))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(1, New ListViewItem.ListViewSubItem(Nothing, Hp.CPLX))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(2, New ListViewItem.ListViewSubItem(Nothing, Hp.CPMC))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(3, New ListViewItem.ListViewSubItem(Nothing, Hp.GuiG))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(4, New ListViewItem.ListViewSubItem(Nothing, Hp.TXM))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(5, New ListViewItem.ListViewSubItem(Nothing, Hp.PP))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(6, New ListViewItem.ListViewSubItem(Nothing, Hp.JLDW))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(7, New ListViewItem.ListViewSubItem(Nothing, Hp.JHJ))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(8, New ListViewItem.ListViewSubItem(Nothing, Hp.Price))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(9, New ListViewItem.ListViewSubItem(Nothing, Hp.DKC))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(10, New ListViewItem.ListViewSubItem(Nothing, Hp.GKC))
+            ItemListView.Items(toKey(Hp.ID)).SubItems.Insert(11, New ListViewItem.ListViewSubItem(Nothing, Hp.Descri))
 
-                If iCount Mod 2 = 1 Then
-                    ItemListView.Items(toKey(Hp.ID)).BackColor = Color.AntiqueWhite   '设定背景色
-                Else
-                    ItemListView.Items(toKey(Hp.ID)).BackColor = Color.PowderBlue             '设定背景色
-                End If
+            If iCount Mod 2 = 1 Then
+                ItemListView.Items(toKey(Hp.ID)).BackColor = Color.AntiqueWhite   '设定背景色
+            Else
+                ItemListView.Items(toKey(Hp.ID)).BackColor = Color.PowderBlue             '设定背景色
+            End If
 
-            End With
 
             iCount = iCount + 1
         Next
@@ -158,12 +154,10 @@ Public Class EquipmentAddForm
     ''' <summary>
     ''' The last matching row wins. With no match, the type and name boxes keep their previous text.
     ''' </summary>
-    Sub HPSerachBH(ByVal sStr As String)
-        Dim iCount As Integer
+    Sub HPSearchBH(ByVal sStr As String)
         Dim Hp As HWXX
         Dim sHp As New eCommDBCall
         Dim colSHP As Collection
-        iCount = 0
         colSHP = sHp.ShowHWXXByWN(sStr)
         For Each Hp In colSHP
             TextBox2.Text = Hp.CPLX
@@ -181,7 +175,7 @@ Public Class EquipmentAddForm
             ' Quotes are doubled to keep the text one SQL literal, e.g. O'Neil becomes 'O''Neil'.
             sStr = sStr + "'" & Replace(Combo1.Text, "'", "''") & "'"
         End If
-        HPSerachWN(sStr)
+        HPSearchWN(sStr)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -190,7 +184,7 @@ Public Class EquipmentAddForm
         ComboBox1.Text = ""
         Combo1.Text = ""
         BHTextBox.Text = ""
-        HPSerach()
+        HPSearch()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -203,7 +197,7 @@ Public Class EquipmentAddForm
             sStr = sStr & " and cpmc="
             sStr = sStr + "'" & Replace(ComboBox1.Text, "'", "''") & "'"
         End If
-        HPSerachWN(sStr)
+        HPSearchWN(sStr)
     End Sub
 
     Private Sub BHTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BHTextBox.TextChanged
@@ -212,7 +206,7 @@ Public Class EquipmentAddForm
             sStr = sStr & " and bh="
             sStr = sStr + "'" & Replace(BHTextBox.Text, "'", "''") & "'"
         End If
-        HPSerachWN(sStr)
+        HPSearchWN(sStr)
     End Sub
 
     Private Sub ItemListView_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemListView.SelectedIndexChanged
@@ -236,7 +230,7 @@ Public Class EquipmentAddForm
             sStr = sStr + "'" & Replace(TextBox1.Text, "'", "''") & "'"
         End If
 
-        HPSerachBH(sStr)
+        HPSearchBH(sStr)
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -12,7 +12,7 @@ Public Class InventoryWarningForm
         Me.Close()
     End Sub
 
-    Private Sub frmKCJG_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub InventoryWarningForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Mono sizes a tool strip text box to its text, which leaves an empty one 0 wide; keep the
         ' designer's width so the search text can be typed.
         Me.ToolStripTextBox1.TextBox.MinimumSize = New Size(60, 0)

@@ -891,7 +891,7 @@ Partial Class ReturnInventoryForm
         Me.ClientSize = New System.Drawing.Size(1188, 562)
         Me.Controls.Add(Me.SplitContainer1)
         Me.Controls.Add(Me.ToolStrip1)
-        Me.Name = "frmGHQD"
+        Me.Name = "ReturnInventoryForm"
         Me.Text = "归还清点"
         CType(Me.DrabeDexDataSet2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HireBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

@@ -38,7 +38,7 @@ Public Class ReturnInventoryForm
             Case 249
         End Select
     End Sub
-    Private Sub frmGHQD_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReturnInventoryForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Each adapter's connection is closed straight after its Fill, so no connection stays open
         ' while the form is idle.
         Me.DQKCTableAdapter.Fill(Me.DrabeDexDataSet3.DQKC)
@@ -66,10 +66,10 @@ Public Class ReturnInventoryForm
         ' list, a typed name that is not in the list is also accepted.
         Me.CKComboBox.Items.Clear()
         Dim objeComm As New eCommDBCall
-        Dim myEmp As Collection = objeComm.ShowCK
-        Dim FuZ As WarehouseRecord
-        For Each FuZ In myEmp
-            Me.CKComboBox.Items.Add(FuZ.WarehouseName)
+        Dim myCK As Collection = objeComm.ShowCK
+        Dim CK As WarehouseRecord
+        For Each CK In myCK
+            Me.CKComboBox.Items.Add(CK.MC)
         Next
     End Sub
     Public Sub LoadEmployees()
@@ -78,9 +78,9 @@ Public Class ReturnInventoryForm
         Me.JBRComboBox.Items.Clear()
         Dim objeComm As New eCommDBCall
         Dim myEmp As Collection = objeComm.ShowEmployee
-        Dim FuZ As Employee
-        For Each FuZ In myEmp
-            Me.JBRComboBox.Items.Add(FuZ.EmployeeName)
+        Dim Emp As Employee
+        For Each Emp In myEmp
+            Me.JBRComboBox.Items.Add(Emp.EmployeeName)
         Next
 
     End Sub

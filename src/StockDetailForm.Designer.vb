@@ -400,7 +400,7 @@ Partial Class StockDetailForm
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.BindingNavigator1)
         Me.Controls.Add(Me.ToolStrip1)
-        Me.Name = "frmKCQCMX"
+        Me.Name = "StockDetailForm"
         Me.Text = "库存器材明细"
         CType(Me.BindingNavigator1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.BindingNavigator1.ResumeLayout(False)

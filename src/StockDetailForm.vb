@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class StockDetailForm
 
-    Private Sub frmKCQCMX_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub StockDetailForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is True, so each Fill replaces the table's rows instead of appending to
         ' them.
         DataTable1TableAdapter.Fill(DrabeDexDataSet11.DataTable1)
@@ -47,10 +47,8 @@ Public Class StockDetailForm
     End Sub
 
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
-        Dim msg As Object
         ' DefaultButton2 makes No the default, so pressing Enter cancels the delete.
-        msg = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "提示")
-        If msg = MsgBoxResult.Yes Then
+        If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "提示") = MsgBoxResult.Yes Then
             Try
                 ' Cells(0) is the ID column bound to QCLBKID. With no current row, CurrentRow is
                 ' Nothing and the error lands in the Catch blocks.
@@ -65,8 +63,6 @@ Public Class StockDetailForm
                 MsgBox("内容为空！删除无法进行。", MsgBoxStyle.Exclamation, "提示 ")
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
             End Try
-        Else
-
         End If
 
 

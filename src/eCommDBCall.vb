@@ -90,15 +90,9 @@ Public Class eCommDBCall
     End Function
 End Class
 
-''' <summary>A warehouse; its name is read as MC and as WarehouseName.</summary>
+''' <summary>A warehouse.</summary>
 Public Class WarehouseRecord
     Public Property MC As String
-
-    Public ReadOnly Property WarehouseName As String
-        Get
-            Return MC
-        End Get
-    End Property
 End Class
 
 Public Class Employee
