@@ -338,18 +338,18 @@ Partial Public Class frmHire
         End If
         ' The month count follows the dates as the pickers' ValueChanged handlers set it.
         TextBox11.Text = DateDiff("m", DateOnDateTimePicker.Value, DateTimePicker1.Value)
-        Dim XZ As Single
+        Dim days As Single
         ' Whole calendar days between start and return, which can be negative if the return date
         ' is earlier. The day total is rent×days, for example 10 days at 50 gives 500.
-        XZ = DateDiff("d", DateOnDateTimePicker.Value, DateTimePicker1.Value)
+        days = DateDiff("d", DateOnDateTimePicker.Value, DateTimePicker1.Value)
 
         ' Set for every plan before any branch. The "短租" branch below recomputes the same value.
-        TextBox12.Text = CSng(TextBox8.Text) * XZ
+        TextBox12.Text = CSng(TextBox8.Text) * days
 
         If ComboBox1.Text = "短租" Then
-            TextBox12.Text = CSng(TextBox8.Text) * XZ
+            TextBox12.Text = CSng(TextBox8.Text) * days
             ' For "短租" the payment shown is the full day-based rent plus the deposit.
-            TextBox9.Text = CSng(TextBox8.Text) * XZ + CSng(TextBox7.Text)
+            TextBox9.Text = CSng(TextBox8.Text) * days + CSng(TextBox7.Text)
         End If
 
         If ComboBox1.Text = "月付" Then

@@ -118,19 +118,19 @@ Partial Public Class frmHire
 
             ' Using closes the connection, and with it the reader, on success and on error.
             Using eCon As SqlConnection = New SqlConnection(myConnection)
-            eCon.Open()
-            ' The customer number is passed as the named parameter @CustomerNumber.
-            Dim eCmd As SqlCommand = New SqlCommand("SELECT CustomerName From Cus where CustomerNumber=@CustomerNumber", eCon)
-            eCmd.Parameters.AddWithValue("@CustomerNumber", TextBox1.Text)
-            Dim eDr As SqlDataReader = _
-               eCmd.ExecuteReader()
-            ' Each returned row overwrites TextBox2, so with several matches the last one wins.
-            ' With no match, TextBox2 keeps its previous text.
-            While eDr.Read()
-                TextBox2.Text = eDr.GetValue(0).ToString
+                eCon.Open()
+                ' The customer number is passed as the named parameter @CustomerNumber.
+                Dim eCmd As SqlCommand = New SqlCommand("SELECT CustomerName From Cus where CustomerNumber=@CustomerNumber", eCon)
+                eCmd.Parameters.AddWithValue("@CustomerNumber", TextBox1.Text)
+                Dim eDr As SqlDataReader = _
+                   eCmd.ExecuteReader()
+                ' Each returned row overwrites TextBox2, so with several matches the last one wins.
+                ' With no match, TextBox2 keeps its previous text.
+                While eDr.Read()
+                    TextBox2.Text = eDr.GetValue(0).ToString
 
 
-            End While
+                End While
             End Using
 
         Catch ex As DBConcurrencyException
