@@ -104,7 +104,7 @@ Partial Public Class frmHire
 
                                                                 Dim periods, period As Integer
                                                                 Dim jsdbh As String
-                                                                Dim startDate As New DateTime
+                                                                Dim startDate As DateTime
 
 
                                                                 ' The loop runs months−1 times, starting one month
@@ -141,7 +141,7 @@ Partial Public Class frmHire
                                                                 Dim periods, period As Integer
 
                                                                 Dim jsdbh As String
-                                                                Dim startDate As New DateTime
+                                                                Dim startDate As DateTime
 
                                                                 ' Computed as months/3−1 and rounded to an Integer
                                                                 ' by VB's banker's rounding. 12 months gives 3
@@ -204,7 +204,7 @@ Partial Public Class frmHire
 
                                                                 Dim periods, period As Integer
                                                                 Dim jsdbh As String
-                                                                Dim startDate As New DateTime
+                                                                Dim startDate As DateTime
 
                                                                 ' Computed as months/6−1 and then rounded. 12 months
                                                                 ' gives one extra payment at +6 months, and 15
@@ -252,7 +252,7 @@ Partial Public Class frmHire
                                                                 periods = TextBox11.Text / 12 - 1
 
                                                                 Dim period As Integer
-                                                                Dim startDate As New DateTime
+                                                                Dim startDate As DateTime
                                                                 startDate = DateOnDateTimePicker.Value
                                                                 For period = 1 To periods
                                                                     Dim jsdbh As String
@@ -360,7 +360,7 @@ Partial Public Class frmHire
             schedule = ""
 
             Dim periods, period As Integer
-            Dim startDate As New DateTime
+            Dim startDate As DateTime
 
             ' Same count as the saving code: months−1 schedule lines from one month after the
             ' start.
@@ -379,7 +379,7 @@ Partial Public Class frmHire
             schedule = ""
 
             Dim periods, period As Integer
-            Dim startDate As New DateTime
+            Dim startDate As DateTime
 
             ' months/3−1, rounded exactly as when saving, so the preview and the saved
             ' quarterly receivables list the same dates.
@@ -399,7 +399,7 @@ Partial Public Class frmHire
             schedule = ""
 
             Dim periods, period As Integer
-            Dim startDate As New DateTime
+            Dim startDate As DateTime
 
             ' months/6−1, rounded. 12 months previews one extra half-year at +6 months, each line
             ' showing 180 days of rent.
@@ -423,7 +423,7 @@ Partial Public Class frmHire
             periods = TextBox11.Text / 12 - 1
 
             Dim period As Integer
-            Dim startDate As New DateTime
+            Dim startDate As DateTime
             startDate = DateOnDateTimePicker.Value
             For period = 1 To periods
                 schedule = schedule & startDate.AddYears(period) & "需要付款：" & CSng(TextBox8.Text) * 30 * 12 & "元"
